@@ -1,0 +1,572 @@
+Imports System.Data.SqlClient
+Imports CrystalDecisions.Windows.Forms
+Imports System.Security.Cryptography
+Imports System.Text
+Imports System.Xml
+Imports System.IO
+Imports System.Net
+Imports System.Globalization
+
+Partial Public Class SVToolMain
+    Inherits System.Windows.Forms.Form
+
+    Public Shared Function getClinician(ByVal maindataset As DataSet, ByVal ClinicianCode As String) As String
+        Dim ClinRows() As DataRow = maindataset.Tables("Clinicians").Select("Code = '" & Replace(ClinicianCode, "'", "''") & "'")
+        If ClinRows.Length > 0 Then
+            getClinician = ""
+            If Not IsDBNull(ClinRows(0)("Name")) Then getClinician = Globalization.CultureInfo.CurrentCulture.TextInfo.ToTitleCase((ClinRows(0)("Name")).ToString.ToLower)
+        Else
+            getClinician = ""
+        End If
+    End Function
+
+    Private Sub forceClaim_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim selectedNode As TreeNode = ServiceTab.getSelectedNode(TabControlServices.SelectedTab.Name)
+        If Not selectedNode Is Nothing Then
+            Dim selectedNodeInfo As TreeInfo = Nothing
+            If Not selectedNode.Tag Is Nothing Then
+                If selectedNode.Tag.GetType().ToString().EndsWith("TreeInfo") Then
+                    selectedNodeInfo = selectedNode.Tag
+                End If
+            End If
+            If Not selectedNodeInfo Is Nothing Then
+                Dim tmpNode As TreeNode = selectedNode
+                Dim tmpNodeInfo As TreeInfo = Nothing
+                While True
+                    If tmpNode.Level = 0 Then Exit While
+                    If Not tmpNode.Tag Is Nothing Then
+                        If tmpNode.Tag.GetType().ToString().EndsWith("TreeInfo") Then
+                            tmpNodeInfo = tmpNode.Tag
+                        Else
+                            tmpNodeInfo = Nothing
+                        End If
+                        If Not tmpNodeInfo Is Nothing Then
+                            If tmpNodeInfo.IsMainNode Then
+                                Exit While
+                            Else
+                                tmpNode = tmpNode.Parent
+                            End If
+                        End If
+                    Else
+                        tmpNode = tmpNode.Parent
+                    End If
+
+                End While
+                If Not tmpNodeInfo Is Nothing Then
+                    If tmpNodeInfo.AllowForceClaim And tmpNodeInfo.IsMainNode Then
+                        Cursor.Current = Cursors.WaitCursor
+                        forceClaim(tmpNode)
+                        Cursor.Current = Cursors.Arrow
+                    End If
+                End If
+            End If
+        End If
+    End Sub
+
+    Private Sub forceEmailClaim_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim selectedNode As TreeNode = ServiceTab.getSelectedNode(TabControlServices.SelectedTab.Name)
+        If Not selectedNode Is Nothing Then
+            Dim selectedNodeInfo As TreeInfo = Nothing
+            If Not selectedNode.Tag Is Nothing Then
+                If selectedNode.Tag.GetType().ToString().EndsWith("TreeInfo") Then
+                    selectedNodeInfo = selectedNode.Tag
+                End If
+            End If
+            If Not selectedNodeInfo Is Nothing Then
+                Dim tmpNode As TreeNode = selectedNode
+                Dim tmpNodeInfo As TreeInfo = Nothing
+                While True
+                    If tmpNode.Level = 0 Then Exit While
+                    If Not tmpNode.Tag Is Nothing Then
+                        If tmpNode.Tag.GetType().ToString().EndsWith("TreeInfo") Then
+                            tmpNodeInfo = tmpNode.Tag
+                        Else
+                            tmpNodeInfo = Nothing
+                        End If
+                        If Not tmpNodeInfo Is Nothing Then
+                            If tmpNodeInfo.IsMainNode Then
+                                Exit While
+                            Else
+                                tmpNode = tmpNode.Parent
+                            End If
+                        End If
+                    Else
+                        tmpNode = tmpNode.Parent
+                    End If
+
+                End While
+                If Not tmpNodeInfo Is Nothing Then
+                    If tmpNodeInfo.AllowForceClaim And tmpNodeInfo.IsMainNode Then
+                        Cursor.Current = Cursors.WaitCursor
+                        Me.EmailForceClaim(tmpNode)
+                        Cursor.Current = Cursors.Arrow
+                    End If
+                End If
+            End If
+        End If
+    End Sub
+
+    Public Overridable Sub forceClaim(ByVal ClaimNode As TreeNode)
+    End Sub
+
+    Public Overridable Sub EmailForceClaim(ByVal ClaimNode As TreeNode)
+
+        Dim claimNodeInfo As TreeInfo = Nothing
+        If Not ClaimNode.Tag Is Nothing Then
+            If ClaimNode.Tag.GetType().ToString().EndsWith("TreeInfo") Then
+                claimNodeInfo = ClaimNode.Tag
+            End If
+        End If
+        Dim pendingerrors As String = ""
+        For Each errorNode As TreeNode In ClaimNode.Nodes
+            If errorNode.ImageIndex = 13 Then
+                If pendingerrors = "" Then
+                    pendingerrors = errorNode.Text
+                Else
+                    pendingerrors = pendingerrors & vbCrLf & errorNode.Text
+                End If
+            End If
+        Next
+        If pendingerrors = "" Then
+            pendingerrors = ClaimNode.Text
+        End If
+
+        Dim emailF As New EmailForceClaim(claimNodeInfo.ServiceName, claimNodeInfo.CHINumber, pendingerrors)
+        emailF.ShowDialog()
+    End Sub
+
+    Private Sub menuAllFails_Click(ByVal sender As Object, ByVal e As EventArgs)
+        If HasFails Then
+            ShowFailsReport("TalriVik SV - Fails Report", False, RcData)
+        Else
+            MessageBox.Show("There are no failing patients to report on")
+        End If
+    End Sub
+
+    Public Shared Sub ShowFailsReport(ByVal Title As String, ByVal Annual As Boolean, ByVal MainDataSet As DataSet, Optional ByVal SelectFormula As String = "")
+        Dim Viewer As New Reports
+        Dim FailsReport As New Fails
+        Viewer.Text = Title
+        Viewer.CrystalReportViewer1.ReportSource = FailsReport
+        FailsReport.SetDataSource(MainDataSet.Tables("Fails"))
+        FailsReport.ParameterFields("PracticeName").CurrentValues.AddValue(PracticeName)
+        FailsReport.ParameterFields("PracticeCode").CurrentValues.AddValue(PracticeCode)
+        FailsReport.ParameterFields("Annual").CurrentValues.AddValue(Annual)
+        FailsReport.ParameterFields("AuditStart").CurrentValues.AddValue(AuditStart)
+        FailsReport.ParameterFields("AuditEnd").CurrentValues.AddValue(AuditEnd)
+        If SelectFormula <> "" Then
+            FailsReport.RecordSelectionFormula = SelectFormula
+        End If
+        Viewer.Show()
+    End Sub
+
+    Private Sub btnSubmit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        sendSubmission()
+    End Sub
+
+    Public Overridable Sub sendSubmission()
+        popSubmit()
+        Dim Output As String
+        Dim BindNotes As String = createXML(True)
+        Output = ""
+        Dim submissionemail As String = CHPlist.getEmail(CHP)
+        sendEmail(submissionemail, "Monthly Submission", Output, BindNotes, Nothing)
+
+        Me.BringToFront()
+    End Sub
+
+    Public Sub CheckForUpdates(ByVal Optional reportIfLatest As Boolean = False)
+        Dim req As System.Net.WebRequest = System.Net.WebRequest.Create(updateURL)
+        req.CachePolicy = New System.Net.Cache.HttpRequestCachePolicy(System.Net.Cache.HttpRequestCacheLevel.BypassCache)
+        Dim resp As System.Net.WebResponse = Nothing
+        Try
+            resp = req.GetResponse()
+        Catch ex As Exception
+
+        End Try
+
+        If Not resp Is Nothing Then
+            Try
+                Dim reader As StreamReader
+                Dim UpdateXML As XmlDocument
+                Dim updateversion As String = ""
+                Dim downloadPageUrl As String = ""
+                Dim ServiceNode As XmlElement
+                Dim updateavailable As Boolean = False
+                reader = New StreamReader(resp.GetResponseStream, System.Text.Encoding.ASCII)
+                UpdateXML = New XmlDocument
+                UpdateXML.XmlResolver = Nothing
+                UpdateXML.LoadXml(reader.ReadToEnd)
+                Dim Root As XmlElement = UpdateXML.ChildNodes(1)
+                For Each ServiceNode In Root.ChildNodes
+                    If ServiceNode.Item("name").InnerText = localName Then
+                        updateavailable = True
+                        updateversion = ServiceNode.Item("version").InnerText
+                        downloadPageUrl = ServiceNode.Item("updateUrl").InnerText
+                        Exit For
+                    End If
+                Next
+                If updateavailable Then
+                    Dim updateString As String = ""
+                    Dim updateversionVal As Integer = CInt(updateversion.Replace(".", ""))
+                    Dim localVersionVal As Integer = CInt(localVersion.Replace(".", ""))
+
+                    If updateversionVal <= localVersionVal Then
+                        If reportIfLatest Then
+                            MessageBox.Show("You are currently using the latest version")
+                        End If
+                    ElseIf updateversionVal > localVersionVal Then
+                        If MessageBox.Show("An update is available for download, do you want to visit the download page now?", "Update available", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+                            Dim startInfo As New System.Diagnostics.ProcessStartInfo("explorer", downloadPageUrl)
+                            System.Diagnostics.Process.Start(startInfo)
+                        End If
+                    End If
+                End If
+
+            Catch ex As Exception
+
+            Finally
+                resp.Close()
+            End Try
+        End If
+    End Sub
+
+    Public Shared Function GetTestMailBody(ByVal Optional SettingsForm As settings = Nothing) As String
+        Dim ServiceList As String = ""
+        Dim ActiveServices As String = ""
+        For Each s As ServiceControls In availableServices
+            If ServiceList = "" Then
+                ServiceList = s.fullName
+            Else
+                ServiceList = ServiceList & ", " & s.fullName
+            End If
+            If s.settingsChkBox.Checked = True Then
+                If ActiveServices = "" Then
+                    ActiveServices = s.fullName
+                Else
+                    ActiveServices = ActiveServices & ", " & s.fullName
+                End If
+            End If
+        Next
+        Dim Server As String = ""
+        If SettingsForm Is Nothing Then
+            If UseOutlook Then
+                Server = "This mail was sent using outlook"
+            ElseIf UseSMTPmail Then
+                Server = "This mail was sent using the following settings" & vbNewLine & "Servername: " & MailServer & vbNewLine & "Port: " & MailPort & vbNewLine & "SSL: " & MailUseSSL.ToString
+            Else
+                Server = "This mail was sent using the default web mail settings"
+            End If
+            Dim Clinical As String = ""
+            If UseGPass Then Clinical = "Clinical System: GPass" & vbNewLine
+            If UseVision Then Clinical = "Clinical System: Vision" & vbNewLine
+            If UseEMIS Then Clinical = "Clinical System: EMIS" & vbNewLine
+
+            Dim submissionemail As String = CHPlist.getEmail(CHP)
+            Dim Message As String = localName & " version: " & localVersion & vbNewLine &
+            "Practice Name: " & PracticeName & vbNewLine &
+            "Practice Number: " & PracticeCode & vbNewLine &
+            "CHP: " & CHP & vbNewLine &
+            "Submission Email Address: " & submissionemail & vbNewLine &
+            Clinical & vbNewLine & vbNewLine &
+            "Database Server: " & ServerName & vbCrLf & "Database Name:" & ReportsDB & vbCrLf & vbCrLf &
+            Server & vbCrLf & vbCrLf &
+            Clinical &
+            "Enabled Services:" & ActiveServices & vbCrLf & vbCrLf &
+            "Available Services: " & ServiceList
+            Return Message
+        Else
+            If SettingsForm.RadioBtnOutlook.Checked Then
+                Server = "This mail was sent using outlook"
+            ElseIf SettingsForm.RadioBtnSMTP.Checked Then
+                Dim port As String = SettingsForm.NumTxtPort.Text
+                If port = "" Then
+                    port = "Default (25)"
+                End If
+                Server = "This mail was sent using the following settings" & vbNewLine & "Servername: " & SettingsForm.TxtBoxMailServer.Text & vbNewLine & "Port: " & port & vbNewLine & "SSL: " & SettingsForm.ChkSSL.Checked.ToString
+
+            Else
+                Server = "This mail was sent using the default web mail settings"
+            End If
+
+            Dim Clinical As String = ""
+            If SettingsForm.CheckBoxGpass.Checked Then Clinical = "Clinical System: GPass" & vbNewLine
+            If SettingsForm.CheckBoxVision.Checked Then Clinical = "Clinical System: Vision" & vbNewLine
+            If SettingsForm.CheckBoxEMIS.Checked Then Clinical = "Clinical System: EMIS" & vbNewLine
+
+            Dim submissionemail As String = CHPlist.getEmail(SettingsForm.ComboBoxCHP.Text)
+            Dim Message As String = localName & " version: " & localVersion & vbNewLine &
+            vbNewLine &
+            "Practice Name: " & SettingsForm.TxtBoxPracticeName.Text & vbNewLine &
+            "Practice Number: " & SettingsForm.TxtBoxPracticeCode.Text & vbNewLine &
+            "CHP: " & SettingsForm.ComboBoxCHP.Text & vbNewLine &
+            "Submission Email Address: " & submissionemail & vbNewLine &
+            Clinical & vbNewLine & vbNewLine &
+            "Database Server: " & SettingsForm.txtBoxServerName.Text & vbCrLf & "Database Name:" & SettingsForm.txtBoxReportsDB.Text & vbCrLf & vbCrLf &
+            Server & vbCrLf & vbCrLf &
+            "Enabled Services:" & ActiveServices & vbCrLf & vbCrLf &
+            "Available Services: " & ServiceList
+            Return Message
+        End If
+
+    End Function
+
+
+    Private Sub CheckForUpdatesToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        CheckForUpdates(True)
+    End Sub
+
+
+    Public Overridable Sub menuPrintBlankClaim_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    End Sub
+
+
+    Public Sub checkForAddons()
+        Dim AddonList As New Addons(False)
+        AddonList.Name = localName & " - Addons"
+        If AddonList.AddonsFound Then
+            AddonList.Show()
+        End If
+
+    End Sub
+
+    Private Sub DownloadBackgroundWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+        Dim ErrorMsg As String = ""
+        Dim DownloadLocation As String = e.Argument
+        Dim FileName As String = ""
+        Try
+            Dim myWebClient As New System.Net.WebClient()
+            FileName = DownloadLocation.Split("/")(DownloadLocation.Split("/").Length - 1)
+            myWebClient.DownloadFile(DownloadLocation, System.Windows.Forms.Application.StartupPath & FileName)
+        Catch ex As Exception
+            ErrorMsg = ex.Message
+        End Try
+        If ErrorMsg = "" Then
+            e.Result = FileName
+        End If
+    End Sub
+
+    Private Sub DownloadBackgroundWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        Dim updateLocation As String = Application.StartupPath & e.Result
+        System.Diagnostics.Process.Start(updateLocation)
+    End Sub
+
+    Public Shared Sub AddToFinancial(ByVal MainDataSet As DataSet, ByVal serviceName As String, ByVal claims As Integer, ByVal budget As Decimal, ByVal payment As Decimal)
+        Dim newRow As DataRow = MainDataSet.Tables("Financial").NewRow
+        newRow("Service") = serviceName
+        newRow("Claims") = claims
+        newRow("Budget") = budget
+        newRow("Payment") = payment
+        MainDataSet.Tables("Financial").Rows.Add(newRow)
+    End Sub
+
+    Private Sub menuFinSummary_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Viewer As New Reports
+        Viewer.Text = "TalriVik SV - Period financial summary"
+        Dim FinancialReport As New FinancialSummary
+        Viewer.CrystalReportViewer1.ReportSource = FinancialReport
+        FinancialReport.SetDataSource(RcData.Tables("Financial"))
+        FinancialReport.ParameterFields("PracticeName").CurrentValues.AddValue(PracticeName)
+        FinancialReport.ParameterFields("PracticeCode").CurrentValues.AddValue(PracticeCode)
+        FinancialReport.ParameterFields("AuditStart").CurrentValues.AddValue(AuditStart)
+        FinancialReport.ParameterFields("AuditEnd").CurrentValues.AddValue(AuditEnd)
+        FinancialReport.ParameterFields("TotalBudget").CurrentValues.AddValue(totalAnnualBudget)
+        Viewer.Show()
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim Aboutbox As New About
+        Aboutbox.ShowDialog()
+    End Sub
+
+    Private Sub VisitTalriVikWebsiteToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim startInfo As New System.Diagnostics.ProcessStartInfo("explorer", "http://www.vendor-site.example")
+        System.Diagnostics.Process.Start(startInfo)
+    End Sub
+
+    Private Sub CheckForAddonsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        checkForAddons()
+    End Sub
+
+    Private Sub WebBrowserNews_Navigated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserNavigatedEventArgs)
+        If NavComplete = False Then
+            If Not WebBrowserNews.DocumentTitle = "Talrivik News" Then
+                WebBrowserNews.Hide()
+                PanelDefault.Show()
+            End If
+            NavComplete = True
+        End If
+
+    End Sub
+
+    Public Shared Function GetWebMail() As String
+        Dim EmailFile As System.Uri
+        EmailFile = New System.Uri(mailSettingsUrl)
+        Dim File As New System.Net.WebClient
+        Try
+            File.DownloadFile(EmailFile, Application.StartupPath & "/EmailSettings.talrivik")
+            Return Application.StartupPath & "/EmailSettings.talrivik"
+        Catch ex As Exception
+            If System.IO.File.Exists(Application.StartupPath & "/EmailSettings.talrivik") Then
+                Return Application.StartupPath & "/EmailSettings.talrivik"
+            Else
+                Return ""
+            End If
+        End Try
+    End Function
+
+
+    Private Sub MenuItemReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If MessageBox.Show("This will clear all the results from the current run." & vbCrLf & "Are you sure you want to continue?", "Continue?", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
+            ResetTool()
+        End If
+    End Sub
+
+    Public Overridable Sub ResetServices()
+    End Sub
+
+    Public Sub ResetTool(Optional ByVal EOY As Boolean = False)
+        LaunchEOY = False
+        ServiceTab.Reset()
+        ResetServices()
+        For Each Service As EnhancedService In EnhancedServices
+            Service.ResetService()
+        Next
+        MenuItemReset.Enabled = False
+        DTPStart.Value = Now.ToString("01/MM/yyyy")
+        DTPStart.Enabled = True
+        DTPEnd.Value = Now.Date
+        DTPEnd.Enabled = True
+        If TabControlServices.TabPages.Count <> 1 Then
+            TabControlServices.TabPages.Clear()
+            TabControlServices.Hide()
+        End If
+        ReportsMenu.Enabled = False
+        DataPumpRunLogToolStripMenuItem.Enabled = False
+        queryError = False
+        PanelRun.Visible = True
+        RunMenu.Visible = False
+        RunMenu.Enabled = False
+        RunMenu.DropDownItems.Clear()
+        HasFails = False
+        runStarted = False
+        auditRun = False
+        YearEndAudit = False
+        submissionAudit = False
+        For Each table As DataTable In RcData.Tables
+            table.Clear()
+        Next
+        addRunButtonMenus()
+        AddRangeButtons()
+        RunSplitButton.Enabled = True
+        Me.Text = localName
+        If EOY Then
+            initMonths(13)
+        End If
+    End Sub
+
+    Public Shared Function SimpleCrypt(ByVal Text As String) As String
+        SimpleCrypt = ""
+        For Cnt As Integer = 1 To Len(Text)
+            If Asc(Mid(Text, Cnt, 1)) < 128 Then
+                SimpleCrypt = Asc(Mid(Text, Cnt, 1)) + 128
+            ElseIf Asc(Mid(Text, Cnt, 1)) > 128 Then
+                SimpleCrypt = Asc(Mid(Text, Cnt, 1)) - 128
+            End If
+            Mid(Text, Cnt, 1) = Chr(SimpleCrypt)
+        Next Cnt
+        Return Text
+    End Function
+
+    Private Sub ToolStripMenuItemPeriodSummary_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        SendPeriodSummary()
+    End Sub
+
+    Public Overridable Sub SendPeriodSummary()
+    End Sub
+
+    Public Shared Function GetAge(ByVal DateOfBirth As Date, ByVal Optional AgeOnDate As Date = #12:00:00 AM#) As Integer
+        'This function Will return a persons age in years Or a persons age on a certain given date date.
+        If AgeOnDate = #12:00:00 AM# Then AgeOnDate = Now
+
+        'take the year that is between the given date and TheDateOfBirth and subtract one year.
+        If DateOfBirth.Month < AgeOnDate.Month Then
+            Return AgeOnDate.Year - DateOfBirth.Year
+
+            'If the Months are the same and the Day Of TheDateOfBirth is less than Or equal to
+            'the day of the given date.
+        ElseIf DateOfBirth.Month = AgeOnDate.Month Then
+            If DateOfBirth.Day <= AgeOnDate.Day Then
+                Return AgeOnDate.Year - DateOfBirth.Year
+
+                'If the Months are the same and the Day Of TheDateOfBirth is greater than 
+                'the day of the given date.
+            ElseIf DateOfBirth.Day > AgeOnDate.Day Then
+                Return AgeOnDate.Year - DateOfBirth.Year - 1
+
+            End If
+
+            'If the month of the Given date is less than the month of TheDateOfBirth
+        ElseIf DateOfBirth.Month > AgeOnDate.Month Then
+            Return AgeOnDate.Year - DateOfBirth.Year - 1
+        End If
+
+    End Function
+
+    Private Sub WebBrowserNews_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs)
+    End Sub
+
+    Private Sub DataPumpRunLogToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim DPLogArray(0, 3) As String
+        Dim MainDataSet As DataSet = RcData
+        Dim SelectRows() As DataRow = MainDataSet.Tables("DPLog").Select("", "eventdate desc")
+        If SelectRows.Length > 0 Then
+            Try
+                Dim logID As Integer
+                Dim eventDate As Date
+                Dim clinSys As String
+                Dim result As String
+                For row As Int16 = 0 To SelectRows.GetUpperBound(0)
+                    logID = 0
+                    eventDate = New Date(1880, 1, 1)
+                    clinSys = ""
+                    result = ""
+
+                    If Not IsDBNull(SelectRows(row)("LogID")) Then logID = SelectRows(row)("LogID")
+                    If Not IsDBNull(SelectRows(row)("EventDate")) Then eventDate = SelectRows(row)("EventDate")
+                    If Not IsDBNull(SelectRows(row)("ClinicalSystem")) Then clinSys = SelectRows(row)("ClinicalSystem")
+                    If Not IsDBNull(SelectRows(row)("Result")) Then result = SelectRows(row)("Result")
+                    If LogRedim Then
+                        Dim NewArray As Array = DPLogArray
+                        Dim upperBounds As Integer = UBound(DPLogArray)
+                        ReDim DPLogArray(UBound(DPLogArray) + 1, 3)
+                        For Cnt1 As Integer = 0 To upperBounds
+                            For Cnt2 As Integer = 0 To 3
+                                DPLogArray(Cnt1, Cnt2) = NewArray(Cnt1, Cnt2)
+                            Next
+                        Next
+                    Else
+                        ReDim DPLogArray(0, 3)
+                        LogRedim = True
+                    End If
+                    DPLogArray(UBound(DPLogArray), 0) = logID
+                    DPLogArray(UBound(DPLogArray), 1) = eventDate
+                    DPLogArray(UBound(DPLogArray), 2) = clinSys
+                    DPLogArray(UBound(DPLogArray), 3) = result
+                Next
+            Catch ex As Exception
+
+            End Try
+        End If
+
+        Dim DPLogForm As New DPLog(DPLogArray)
+        DPLogForm.ShowDialog()
+    End Sub
+
+    Public Class Colours
+        Public Shared darkBlue As Color = Color.FromArgb(8, 107, 156)
+        Public Shared lightBlueGrey As Color = Color.FromArgb(181, 191, 206)
+        Public Shared grey As Color = Color.FromArgb(236, 236, 236)
+
+    End Class
+End Class
