@@ -69,10 +69,8 @@ Partial Public Class SVToolMain
     'change of status to wait or available
 #End Region
 #Region "delegates"
-    Delegate Sub ToggleStatusCallBack(ByVal state As Boolean)
 
 
-    Delegate Sub SetStatusTextCallBack(ByVal text As String)
 
 #End Region
 
