@@ -521,4 +521,21 @@ Partial Public Class RCData
         
     End Class
     
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class ReadcodesRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableReadcodes As ReadcodesDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableReadcodes = CType(Me.Table,ReadcodesDataTable)
+        End Sub
+        
+    End Class
+    
 End Class
