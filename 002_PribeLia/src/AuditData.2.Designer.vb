@@ -5,6 +5,94 @@ Partial Public Class AuditData
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
+        Private columnPatientKey As Global.System.Data.DataColumn
+        
+        Private columnCHINumber As Global.System.Data.DataColumn
+        
+        Private columnSurname As Global.System.Data.DataColumn
+        
+        Private columnForename As Global.System.Data.DataColumn
+        
+        Private columnDateOfBirth As Global.System.Data.DataColumn
+        
+        Private columnSeenByClinicianCode As Global.System.Data.DataColumn
+        
+        Private columnRegisteredClinicianCode As Global.System.Data.DataColumn
+        
+        Private columnReadcode As Global.System.Data.DataColumn
+        
+        Private columnEncounterKey As Global.System.Data.DataColumn
+        
+        Private columnStartDate As Global.System.Data.DataColumn
+        
+        Private columnDateRecorded As Global.System.Data.DataColumn
+        
+        Private columnExtension As Global.System.Data.DataColumn
+        
+        Private columnIncluded As Global.System.Data.DataColumn
+        
+        Private columnOnRegister As Global.System.Data.DataColumn
+        
+        Private columnPoints As Global.System.Data.DataColumn
+        
+        Private columnScript As Global.System.Data.DataColumn
+        
+        Private columnSelfHelp As Global.System.Data.DataColumn
+        
+        Private columnDiagnosis As Global.System.Data.DataColumn
+        
+        Private columnPHQ9 As Global.System.Data.DataColumn
+        
+        Private columnManPlan As Global.System.Data.DataColumn
+        
+        Private columnPass As Global.System.Data.DataColumn
+        
+        Private columnDateRemoved As Global.System.Data.DataColumn
+        
+        Private columnDiagnosisText As Global.System.Data.DataColumn
+        
+        Private columnDiagSort As Global.System.Data.DataColumn
+        
+        Private columnSex As Global.System.Data.DataColumn
+        
+        Private columnPayment As Global.System.Data.DataColumn
+        
+        Private columnNodeID As Global.System.Data.DataColumn
+        
+        Private columnSeenByName As Global.System.Data.DataColumn
+        
+        Private columnActive As Global.System.Data.DataColumn
+        
+        Private columnCommenceDate As Global.System.Data.DataColumn
+        
+        Private columnCompleteDate As Global.System.Data.DataColumn
+        
+        Private columnDiagReadCode As Global.System.Data.DataColumn
+        
+        Private columnPHQ9Score As Global.System.Data.DataColumn
+        
+        Private columnEnabled As Global.System.Data.DataColumn
+        
+        Private columnCompleteReadCode As Global.System.Data.DataColumn
+        
+        Private columnIsDeducted As Global.System.Data.DataColumn
+        
+        Private columnDeductionDate As Global.System.Data.DataColumn
+        
+        Private columnLatestESDate As Global.System.Data.DataColumn
+        
+        Private columnBPA As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "DepressionPatients"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -600,6 +688,42 @@ Partial Public Class AuditData
             Return GetType(DepressionPatientsRow)
         End Function
         
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Class DepressionPatientsRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As DepressionPatientsRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New(ByVal row As DepressionPatientsRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Row() As DepressionPatientsRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
     End Class
     
 End Class
