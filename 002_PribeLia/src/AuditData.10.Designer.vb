@@ -11,6 +11,13 @@ Partial Public Class AuditData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableMinorInjuryPatients = CType(Me.Table,MinorInjuryPatientsDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsRegisteredClinicianCodeNull() As Boolean
             Return Me.IsNull(Me.tableMinorInjuryPatients.RegisteredClinicianCodeColumn)
         End Function
