@@ -548,4 +548,206 @@ Partial Public Class AuditData
         Me.InitVars(true)
     End Sub
     
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableAntiCoagPatients = CType(MyBase.Tables("AntiCoagPatients"),AntiCoagPatientsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAntiCoagPatients) Is Nothing) Then
+                Me.tableAntiCoagPatients.InitVars
+            End If
+        End If
+        Me.tableDepressionPatients = CType(MyBase.Tables("DepressionPatients"),DepressionPatientsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableDepressionPatients) Is Nothing) Then
+                Me.tableDepressionPatients.InitVars
+            End If
+        End If
+        Me.tableDiabetesPatients = CType(MyBase.Tables("DiabetesPatients"),DiabetesPatientsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableDiabetesPatients) Is Nothing) Then
+                Me.tableDiabetesPatients.InitVars
+            End If
+        End If
+        Me.tableDrugMisusePatients = CType(MyBase.Tables("DrugMisusePatients"),DrugMisusePatientsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableDrugMisusePatients) Is Nothing) Then
+                Me.tableDrugMisusePatients.InitVars
+            End If
+        End If
+        Me.tableImplanonPatients = CType(MyBase.Tables("ImplanonPatients"),ImplanonPatientsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableImplanonPatients) Is Nothing) Then
+                Me.tableImplanonPatients.InitVars
+            End If
+        End If
+        Me.tableIUCDPatients = CType(MyBase.Tables("IUCDPatients"),IUCDPatientsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableIUCDPatients) Is Nothing) Then
+                Me.tableIUCDPatients.InitVars
+            End If
+        End If
+        Me.tableSexualHealthPatients = CType(MyBase.Tables("SexualHealthPatients"),SexualHealthPatientsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableSexualHealthPatients) Is Nothing) Then
+                Me.tableSexualHealthPatients.InitVars
+            End If
+        End If
+        Me.tableNPTestingPatients = CType(MyBase.Tables("NPTestingPatients"),NPTestingPatientsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableNPTestingPatients) Is Nothing) Then
+                Me.tableNPTestingPatients.InitVars
+            End If
+        End If
+        Me.tableMSPatients = CType(MyBase.Tables("MSPatients"),MSPatientsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableMSPatients) Is Nothing) Then
+                Me.tableMSPatients.InitVars
+            End If
+        End If
+        Me.tableMinorSurgeryPatients = CType(MyBase.Tables("MinorSurgeryPatients"),MinorSurgeryPatientsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableMinorSurgeryPatients) Is Nothing) Then
+                Me.tableMinorSurgeryPatients.InitVars
+            End If
+        End If
+        Me.tableMinorInjuryPatients = CType(MyBase.Tables("MinorInjuryPatients"),MinorInjuryPatientsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableMinorInjuryPatients) Is Nothing) Then
+                Me.tableMinorInjuryPatients.InitVars
+            End If
+        End If
+        Me.tableCOPDpatients = CType(MyBase.Tables("COPDpatients"),COPDpatientsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableCOPDpatients) Is Nothing) Then
+                Me.tableCOPDpatients.InitVars
+            End If
+        End If
+        Me.tableAlcoholBIPatients = CType(MyBase.Tables("AlcoholBIPatients"),AlcoholBIPatientsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAlcoholBIPatients) Is Nothing) Then
+                Me.tableAlcoholBIPatients.InitVars
+            End If
+        End If
+        Me.tableMinorSurgeryResults = CType(MyBase.Tables("MinorSurgeryResults"),MinorSurgeryResultsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableMinorSurgeryResults) Is Nothing) Then
+                Me.tableMinorSurgeryResults.InitVars
+            End If
+        End If
+        Me.tableAlcoholUsersPatients = CType(MyBase.Tables("AlcoholUsersPatients"),AlcoholUsersPatientsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAlcoholUsersPatients) Is Nothing) Then
+                Me.tableAlcoholUsersPatients.InitVars
+            End If
+        End If
+        Me.tableDiabetesPatientsOld = CType(MyBase.Tables("DiabetesPatientsOld"),DiabetesPatientsOldDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableDiabetesPatientsOld) Is Nothing) Then
+                Me.tableDiabetesPatientsOld.InitVars
+            End If
+        End If
+        Me.tableDepressionManagement = CType(MyBase.Tables("DepressionManagement"),DepressionManagementDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableDepressionManagement) Is Nothing) Then
+                Me.tableDepressionManagement.InitVars
+            End If
+        End If
+        Me.tableDVT_Patients = CType(MyBase.Tables("DVT Patients"),DVT_PatientsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableDVT_Patients) Is Nothing) Then
+                Me.tableDVT_Patients.InitVars
+            End If
+        End If
+        Me.tableChronic_Pain_Patients = CType(MyBase.Tables("Chronic_Pain_Patients"),Chronic_Pain_PatientsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableChronic_Pain_Patients) Is Nothing) Then
+                Me.tableChronic_Pain_Patients.InitVars
+            End If
+        End If
+        Me.tableAnticCare_Patients = CType(MyBase.Tables("AnticCare_Patients"),AnticCare_PatientsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAnticCare_Patients) Is Nothing) Then
+                Me.tableAnticCare_Patients.InitVars
+            End If
+        End If
+        Me.tablePolyPharm_Patients = CType(MyBase.Tables("PolyPharm_Patients"),PolyPharm_PatientsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablePolyPharm_Patients) Is Nothing) Then
+                Me.tablePolyPharm_Patients.InitVars
+            End If
+        End If
+        Me.tableLDpatients = CType(MyBase.Tables("LDpatients"),LDpatientsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableLDpatients) Is Nothing) Then
+                Me.tableLDpatients.InitVars
+            End If
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub InitClass()
+        Me.DataSetName = "AuditData"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/AuditData.xsd"
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableAntiCoagPatients = New AntiCoagPatientsDataTable()
+        MyBase.Tables.Add(Me.tableAntiCoagPatients)
+        Me.tableDepressionPatients = New DepressionPatientsDataTable()
+        MyBase.Tables.Add(Me.tableDepressionPatients)
+        Me.tableDiabetesPatients = New DiabetesPatientsDataTable()
+        MyBase.Tables.Add(Me.tableDiabetesPatients)
+        Me.tableDrugMisusePatients = New DrugMisusePatientsDataTable()
+        MyBase.Tables.Add(Me.tableDrugMisusePatients)
+        Me.tableImplanonPatients = New ImplanonPatientsDataTable()
+        MyBase.Tables.Add(Me.tableImplanonPatients)
+        Me.tableIUCDPatients = New IUCDPatientsDataTable()
+        MyBase.Tables.Add(Me.tableIUCDPatients)
+        Me.tableSexualHealthPatients = New SexualHealthPatientsDataTable()
+        MyBase.Tables.Add(Me.tableSexualHealthPatients)
+        Me.tableNPTestingPatients = New NPTestingPatientsDataTable()
+        MyBase.Tables.Add(Me.tableNPTestingPatients)
+        Me.tableMSPatients = New MSPatientsDataTable()
+        MyBase.Tables.Add(Me.tableMSPatients)
+        Me.tableMinorSurgeryPatients = New MinorSurgeryPatientsDataTable()
+        MyBase.Tables.Add(Me.tableMinorSurgeryPatients)
+        Me.tableMinorInjuryPatients = New MinorInjuryPatientsDataTable()
+        MyBase.Tables.Add(Me.tableMinorInjuryPatients)
+        Me.tableCOPDpatients = New COPDpatientsDataTable()
+        MyBase.Tables.Add(Me.tableCOPDpatients)
+        Me.tableAlcoholBIPatients = New AlcoholBIPatientsDataTable()
+        MyBase.Tables.Add(Me.tableAlcoholBIPatients)
+        Me.tableMinorSurgeryResults = New MinorSurgeryResultsDataTable()
+        MyBase.Tables.Add(Me.tableMinorSurgeryResults)
+        Me.tableAlcoholUsersPatients = New AlcoholUsersPatientsDataTable()
+        MyBase.Tables.Add(Me.tableAlcoholUsersPatients)
+        Me.tableDiabetesPatientsOld = New DiabetesPatientsOldDataTable()
+        MyBase.Tables.Add(Me.tableDiabetesPatientsOld)
+        Me.tableDepressionManagement = New DepressionManagementDataTable()
+        MyBase.Tables.Add(Me.tableDepressionManagement)
+        Me.tableDVT_Patients = New DVT_PatientsDataTable()
+        MyBase.Tables.Add(Me.tableDVT_Patients)
+        Me.tableChronic_Pain_Patients = New Chronic_Pain_PatientsDataTable()
+        MyBase.Tables.Add(Me.tableChronic_Pain_Patients)
+        Me.tableAnticCare_Patients = New AnticCare_PatientsDataTable()
+        MyBase.Tables.Add(Me.tableAnticCare_Patients)
+        Me.tablePolyPharm_Patients = New PolyPharm_PatientsDataTable()
+        MyBase.Tables.Add(Me.tablePolyPharm_Patients)
+        Me.tableLDpatients = New LDpatientsDataTable()
+        MyBase.Tables.Add(Me.tableLDpatients)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub DepressionPatientsRowChangeEventHandler(ByVal sender As Object, ByVal e As DepressionPatientsRowChangeEvent)
+    
 End Class
