@@ -62,6 +62,14 @@ Partial Public Class SVToolMain
         _48_RedHouse
         _49_GreenHouse
         _50_BlueHouse
+        ' The names hi_AlcoholUsers uses, joined to the images its legend and comments mean.
+        Result = _00_GreyArrow
+        Test = _12_GreenTick
+        Alert = _13_RedCross
+        CircleCrossRed = _15_OpenFail
+        CircleTickGreen = _16_OpenPass
+        SquareCrossRed = _17_CompletedFail
+        SquareTickGreen = _18_CompletedPass
 
     End Enum
 
