@@ -882,7 +882,7 @@ Public MustInherit Class EnhancedService
     ''' </summary>
     Protected Function DoDateAudit(ByVal Subject As String, ByVal RangeStart As Date, _
                                    ByVal RangeEnd As Date, ByVal pNode As TreeNode, ByVal RCtable As DataTable, ByVal selectCmd As String, _
-                                   ByVal UseRCdesc As Boolean, _
+                                   Optional ByVal UseRCdesc As Boolean = False, _
                                    Optional ByVal ShowFailNode As Boolean = True) As AuditResult
         Dim returnResult As New AuditResult
         Dim rows() As DataRow = RCtable.Select(selectCmd, "StartDate DESC")
