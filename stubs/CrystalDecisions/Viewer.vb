@@ -69,6 +69,7 @@ Namespace CrystalDecisions.Windows.Forms
             Next
             Header.Text = String.Join(vbCrLf, Lines)
             Grid.DataSource = Report.SelectedRows()
+            Grid.AutoResizeColumns()
         End Sub
     End Class
 
