@@ -143,6 +143,44 @@ Partial Public Class SVToolMain
     Public Shared SubmissionDir As String
 
     ''' <summary>
+    ''' Name and version of the tool, set by the local part class. The name is the one the vendor's
+    ''' update and end-of-year lists know the tool by.
+    ''' </summary>
+    Public Shared localName As String
+    Public Shared localVersion As String
+
+    'clinical system in use, one at most (settings)
+    Public Shared UseGPass As Boolean
+    Public Shared UseVision As Boolean
+    Public Shared UseEMIS As Boolean
+
+    Public Shared EnableReceiptEmail As Boolean = True
+    ''' <summary>
+    ''' Nothing prints a force claim in this part, so the print option is not offered.
+    ''' </summary>
+    Public Shared EnablePrintForcedClaims As Boolean = False
+    Public Shared EnableEmailForcedClaims As Boolean = True
+
+    ''' <summary>
+    ''' The CHPs a practice may submit to, with their submission addresses. Filled at start-up.
+    ''' </summary>
+    Public Shared CHPlist As New locationsList
+    Public Const ServerSuffix As String = ".mailhost.example"
+    ''' <summary>
+    ''' Outgoing mail server offered by Settings' reset button and used by default mail when the
+    ''' vendor's mail settings can't be had.
+    ''' </summary>
+    Public Const EmailDefaultServer As String = "localhost"
+    Public Const EmailDefaultPort As String = "2525"
+    Public Const EmailDefaultUseSSL As Boolean = False
+    Public Const mailSettingsUrl As String = "http://updates.example/versions/EmailSettings.talrivik"
+    ''' <summary>
+    ''' Registry defaults for the end-of-year module before one has been downloaded.
+    ''' </summary>
+    Public Const EOYDefaultFileName As String = ""
+    Public Const EOYDefaultVersion As Long = 0
+
+    ''' <summary>
     ''' Public constants are copied into every assembly that references them at compile time.
     ''' Changing one means rebuilding those assemblies too, or they keep the old value.
     ''' </summary>
