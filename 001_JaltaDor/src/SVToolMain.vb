@@ -203,6 +203,15 @@ Partial Public Class SVToolMain
 
     Public Shared submissionAudit As Boolean
     ''' <summary>
+    ''' Set by addToFails; lets the All fails report open. Cleared by ResetTool.
+    ''' </summary>
+    Public Shared HasFails As Boolean
+    ''' <summary>
+    ''' The right-click menu every service tree shares (ServiceTab.treeContextMenu). Its items are
+    ''' added at start-up.
+    ''' </summary>
+    Public Shared TreeContextMenu As New ContextMenu
+    ''' <summary>
     ''' Decimal keeps the exact decimal amounts that Double would round in binary.
     ''' </summary>
     Public Shared totalAnnualBudget As Decimal
