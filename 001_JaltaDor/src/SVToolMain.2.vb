@@ -251,6 +251,212 @@ Partial Public Class SVToolMain
         End Select
     End Function
 
+    ''' <summary>
+    ''' Populate the triggers table with every patient who has one of the trigger read codes, one row
+    ''' per trigger event. Group 1 reads the registered patients (xv_Patients); group 2 reads
+    ''' xv_PatientsPlusDeducted.
+    ''' </summary>
+    ''' <param name="triggers">the trigger where clause</param>
+    ''' <param name="fillTable">The table to fill</param>
+    ''' <param name="connection">The database Connection to run the query on</param>
+    ''' <param name="registered">True reads xv_Patients, False xv_PatientsPlusDeducted</param>
+    ''' <returns>Boolean to indicate Success or Failure</returns>
+    ''' <remarks>Triggers dated after the audit end are kept; FillPatients reports them.</remarks>
+    Public Shared Function poptriggers(ByVal triggers As String, ByVal fillTable As DataTable, ByVal connection As OleDbConnection, ByVal registered As Boolean) As Boolean
+        If registered Then
+            Return PopTriggerPatients(triggers, fillTable, connection, "xv_Patients")
+        Else
+            Return PopTriggerPatients(triggers, fillTable, connection, "xv_PatientsPlusDeducted")
+        End If
+    End Function
+
+    ''' <summary>
+    ''' Trigger group 3: services that include deducted patients read xv_PatientsPlusDeducted.
+    ''' </summary>
+    Public Shared Function PopTriggersNew(ByVal triggers As String, ByVal fillTable As DataTable, ByVal connection As OleDbConnection) As Boolean
+        Return PopTriggerPatients(triggers, fillTable, connection, "xv_PatientsPlusDeducted")
+    End Function
+
+    Private Shared Function PopTriggerPatients(ByVal triggers As String, ByVal fillTable As DataTable, ByVal connection As OleDbConnection, ByVal patientTable As String) As Boolean
+        Dim dbSuccess As Boolean = True
+        ' A trigger without a start date takes the date it was recorded, as the criteria do.
+        Dim dbCommand As New OleDbCommand("SELECT p.PatientKey, p.CHINumber, p.Surname, p.Forename, p.DateOfBirth, p.Sex, p.RegisteredClinicianCode, " & _
+            "p.IsDeducted, p.DeductionDate, p.RegDate, r.SeenByClinicianCode, r.ReadCode, r.EncounterKey, ISNULL(r.StartDate, r.DateRecorded) as StartDate, " & _
+            "r.DateRecorded, r.Extension FROM " & patientTable & " p INNER JOIN xv_ReadCodeEvent r ON r.PatientKey = p.PatientKey WHERE " & triggers, connection)
+        Try
+            Dim dbReader As OleDbDataReader = dbCommand.ExecuteReader
+            Do While (dbReader.Read())
+                Dim row As DataRow = fillTable.NewRow
+                For Each column As String In New String() {"PatientKey", "CHINumber", "Surname", "Forename", "DateOfBirth", "SeenByClinicianCode", "RegisteredClinicianCode", _
+                                                           "ReadCode", "EncounterKey", "StartDate", "DateRecorded", "Extension", "Sex", "DeductionDate", "RegDate"}
+                    row.Item(column) = dbReader.Item(column)
+                Next
+                row.Item("IsDeducted") = Not IsDBNull(dbReader.Item("IsDeducted")) AndAlso CBool(dbReader.Item("IsDeducted"))
+                fillTable.Rows.Add(row)
+            Loop
+            dbReader.Close()
+        Catch ex As Exception
+            queryErrorTables.Add("Triggers (" & patientTable & "): " & ex.Message)
+            dbSuccess = False
+        End Try
+        Return dbSuccess
+    End Function
+
+    ''' <summary>
+    ''' Populate the criteria table with the read codes the services audit
+    ''' </summary>
+    ''' <param name="readcodes">the read code where clause</param>
+    ''' <param name="all">true returns all results up to the Audit End date. False returns results only within the Audit period</param>
+    ''' <returns>Boolean to indicate Success or Failure</returns>
+    ''' <remarks>Source keeps the table's default, "ReadCode".</remarks>
+    Public Shared Function PopCriteria(ByVal readcodes As String, ByVal fillTable As DataTable, ByVal connection As OleDbConnection, Optional ByVal all As Boolean = True) As Boolean
+        Dim dbSuccess As Boolean = True
+        Dim dbComText As String = "SELECT ReadCode, ISNULL(StartDate, DateRecorded) as RealStartDate, ISNULL(Extension, '') as Value, PatientKey, EncounterKey " & _
+            "FROM xv_ReadCodeEvent WHERE " & readcodes & " AND ISNULL(StartDate, DateRecorded) < ?"
+        If Not all Then
+            dbComText &= " AND ISNULL(StartDate, DateRecorded) >= ?"
+        End If
+        Dim dbCommand As New OleDbCommand(dbComText, connection)
+        ' The day after the audit end, so a code recorded at any time on the last day is included.
+        dbCommand.Parameters.AddWithValue("AuditEnd", AuditEnd.Date.AddDays(1))
+        If Not all Then
+            dbCommand.Parameters.AddWithValue("AuditStart", AuditStart.Date)
+        End If
+        Try
+            Dim dbReader As OleDbDataReader = dbCommand.ExecuteReader
+            Do While (dbReader.Read())
+                Dim row As DataRow = fillTable.NewRow
+                row.Item("Readcode") = dbReader.Item("ReadCode")
+                row.Item("StartDate") = dbReader.Item("RealStartDate")
+                row.Item("Value") = dbReader.Item("Value")
+                row.Item("PatientKey") = dbReader.Item("PatientKey")
+                row.Item("EncounterKey") = dbReader.Item("EncounterKey")
+                fillTable.Rows.Add(row)
+            Loop
+            dbReader.Close()
+        Catch ex As Exception
+            queryErrorTables.Add("Read Codes: " & ex.Message)
+            dbSuccess = False
+        End Try
+        Return dbSuccess
+    End Function
+
+    ''' <summary>
+    ''' Populate the scripts table with the repeat issues up to the audit end of the drugs the
+    ''' services look for.
+    ''' </summary>
+    ''' <param name="scripts">the OR-ed script clauses of the services</param>
+    Public Shared Function popScripts(ByVal scripts As String, ByVal fillTable As DataTable, ByVal connection As OleDbConnection) As Boolean
+        Dim dbSuccess As Boolean = True
+        Dim dbCommand As New OleDbCommand("SELECT r.PatientKey, r.DateIssued, p.BNFCode, p.DrugName FROM xv_RepeatDates r " & _
+            "INNER JOIN xv_PrescribedDrug p ON r.PrescriptionKey = p.PrescriptionKey WHERE (" & scripts & ") AND r.DateIssued < ?", connection)
+        dbCommand.Parameters.AddWithValue("AuditEnd", AuditEnd.Date.AddDays(1))
+        Try
+            Dim dbReader As OleDbDataReader = dbCommand.ExecuteReader
+            Do While (dbReader.Read())
+                Dim row As DataRow = fillTable.NewRow
+                row.Item("PatientKey") = dbReader.Item("PatientKey")
+                row.Item("DateIssued") = dbReader.Item("DateIssued")
+                row.Item("BNFCode") = dbReader.Item("BNFCode")
+                row.Item("DrugName") = dbReader.Item("DrugName")
+                fillTable.Rows.Add(row)
+            Loop
+            dbReader.Close()
+        Catch ex As Exception
+            queryErrorTables.Add("Scripts: " & ex.Message)
+            dbSuccess = False
+        End Try
+        Return dbSuccess
+    End Function
+
+    ''' <summary>
+    ''' Reads the data pump's latest run into DPVersion and DPDate. A failure leaves both as they
+    ''' were; the caller swallows it.
+    ''' </summary>
+    Public Shared Sub PopDPLog(ByVal connection As OleDbConnection)
+        Dim dbCommand As New OleDbCommand("SELECT Version, EventDate FROM DataPumpRunLog ORDER BY EventDate DESC", connection)
+        Dim dbReader As OleDbDataReader = dbCommand.ExecuteReader
+        If dbReader.Read() Then
+            If Not IsDBNull(dbReader.Item("Version")) Then DPVersion = dbReader.Item("Version")
+            If Not IsDBNull(dbReader.Item("EventDate")) Then DPDate = dbReader.Item("EventDate")
+        End If
+        dbReader.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Fills a service's audit table from the triggers table, one row per trigger, for the services
+    ''' that do not use the EnhancedService class.
+    ''' </summary>
+    ''' <param name="fillTable">the service's audit table</param>
+    ''' <param name="triggerWhere">the service's trigger where clause</param>
+    ''' <param name="incidentBased">only triggers from the audit start are taken and deducted patients are kept</param>
+    ''' <param name="triggerErrors">node that collects the triggers dated after the audit end</param>
+    ''' <param name="label">service name shown in the status text</param>
+    ''' <param name="includeDeducted">deducted patients are kept whatever their deduction date</param>
+    Public Shared Sub FillPatients(ByVal fillTable As DataTable, ByVal triggerWhere As String, ByVal MainDataSet As DataSet, ByVal worker As BackgroundWorker, _
+                                   ByVal incidentBased As Boolean, ByVal triggerErrors As TreeNode, ByVal label As String, ByVal includeDeducted As Boolean)
+        fillTable.Clear()
+        SetStatusText(label & " Filling data table")
+        Dim rows() As DataRow = MainDataSet.Tables("Triggers").Select(triggerWhere, "Surname ASC, Forename ASC, StartDate DESC")
+        For i As Integer = 0 To rows.GetUpperBound(0)
+            Dim PlainDate As Date = CDate(rows(i)("StartDate")).Date
+            If Date.Compare(PlainDate, AuditEnd) > 0 Then
+                Dim trgTreeNode As New TreeNode("ReadCode dated after audit end: " & rows(i)("Surname") & ", " & rows(i)("Forename") & ", " & _
+                                                "DOB: " & CDate(rows(i)("DateOfBirth")).ToString("dd/MM/yyyy"))
+                trgTreeNode.Nodes.Add("Start Date: " & PlainDate.ToString("dd/MM/yyyy"))
+                trgTreeNode.Nodes.Add("Read code: " & rows(i)("Readcode"))
+                triggerErrors.Nodes.Add(trgTreeNode)
+            ElseIf Not incidentBased Or Date.Compare(PlainDate, AuditStart) >= 0 Then
+                ' A patient deducted on or before the audit end is left out, unless deducted
+                ' patients are kept.
+                Dim deducted As Boolean = rows(i)("IsDeducted") And Not (includeDeducted Or incidentBased)
+                If deducted And Not IsDBNull(rows(i)("DeductionDate")) Then
+                    deducted = Date.Compare(CDate(rows(i)("DeductionDate")), AuditEnd) <= 0
+                End If
+                If Not deducted Then
+                    Dim NewRow As DataRow = fillTable.NewRow()
+                    For Each column As DataColumn In rows(i).Table.Columns
+                        If fillTable.Columns.Contains(column.ColumnName) Then NewRow(column.ColumnName) = rows(i)(column)
+                    Next
+                    If fillTable.Columns.Contains("SeenByName") And Not IsDBNull(rows(i)("SeenByClinicianCode")) Then
+                        NewRow("SeenByName") = getClinician(MainDataSet, rows(i)("SeenByClinicianCode"))
+                    End If
+                    fillTable.Rows.Add(NewRow)
+                End If
+            End If
+            worker.ReportProgress(Convert.ToInt32(100 * (i + 1) / rows.Length))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Joins another clause to an OR-ed query string.
+    ''' </summary>
+    Public Function AppendSqlOr(ByVal query As String, ByVal clause As String) As String
+        If query = "" Then
+            Return "(" & clause & ")"
+        Else
+            Return query & " OR (" & clause & ")"
+        End If
+    End Function
+
+    ''' <summary>
+    ''' The first day of the financial year (1 April to 31 March) that holds the date.
+    ''' </summary>
+    Public Shared Function yearStart(ByVal dateInYear As Date) As Date
+        If dateInYear.Month < 4 Then
+            Return New Date(dateInYear.Year - 1, 4, 1)
+        Else
+            Return New Date(dateInYear.Year, 4, 1)
+        End If
+    End Function
+
+    ''' <summary>
+    ''' The last day of the financial year that holds the date.
+    ''' </summary>
+    Public Shared Function yearEnd(ByVal dateInYear As Date) As Date
+        Return yearStart(dateInYear).AddYears(1).AddDays(-1)
+    End Function
+
 #Region "UI Functions"
     Public Delegate Sub SetStatusTextCallBack(ByVal [text] As String)                                               'delegate used to set status text from another thread
     Public Delegate Sub ToggleStatusCallBack(ByVal [state] As Boolean)                                              'delegage used to set panel visibility from another thread
@@ -415,6 +621,10 @@ Partial Public Class SVToolMain
                     ' while they remain empty.
                     ScriptOr = ""                                                                                       'reset the query strings
                     careString = ""
+                    useScreeningEvents = False
+                    QueryReadcodes = New readCodeList
+                    QueryCareValues = New CareValueList
+                    QueryScripts = New ScriptList
 
                     CurrentService = service                                                                            'determines if we are running one or multiple reports
                     ' Must run before the loop below, which reads EnhancedServices. The base
@@ -442,8 +652,10 @@ Partial Public Class SVToolMain
                                 ' scripts step receives a single combined clause.
                                 ScriptOr = Me.AppendSqlOr(ScriptOr, SV.AuditScriptQuery)
                             End If
+                            If SV.UseScreening Then useScreeningEvents = True
                         End If
                     Next
+                    careString = QueryCareValues.ValuesQuery
 
                     ' Inputs are disabled before the worker starts. RunWorkerAsync throws
                     ' InvalidOperationException if the worker is already busy.

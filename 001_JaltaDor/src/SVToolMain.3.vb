@@ -133,6 +133,27 @@ Partial Public Class SVToolMain
         Return ""
     End Function
 
+    ''' <summary>
+    ''' The number of services ticked in the settings.
+    ''' </summary>
+    Public Function ServicesCount() As Integer
+        Dim count As Integer = 0
+        For Each service As ServiceControls In availableServices
+            If service.settingsChkBox.Checked Then count += 1
+        Next
+        Return count
+    End Function
+
+    ''' <summary>
+    ''' True when every service ticked in the settings is an annual one.
+    ''' </summary>
+    Public Function onlyAnnual() As Boolean
+        For Each service As ServiceControls In availableServices
+            If service.settingsChkBox.Checked And Not service.annual Then Return False
+        Next
+        Return True
+    End Function
+
     'To highlight hot-track item with a gradient
     Private Sub BasePaintToolStrips(ByVal sender As System.Object, _
   ByVal e As System.Windows.Forms.PaintEventArgs)
@@ -451,7 +472,7 @@ Partial Public Class SVToolMain
     
     End Sub
 
-    Private Sub contextDebug_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub contextDebug_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles contextDebug.Click
 
         Dim currentNode As TreeNode
         Dim currentInfo As TreeInfo
@@ -482,16 +503,16 @@ Partial Public Class SVToolMain
 
     End Sub
 
-    Private Sub contextColapse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub contextColapse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles contextColapse.Click
         ServiceTab.colapseTree(TabControlServices.SelectedTab.Name)
 
     End Sub
 
-    Private Sub ViewSubmissonInformationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ViewSubmissonInformationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gotoSubmitToolStripMenuItem.Click
         TabControlServices.SelectedTab = TabControlServices.TabPages("TabPageExport")
     End Sub
 
-    Private Sub ImportDebugMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ImportDebugMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportDebugMenu.Click
         Dim cancel As Boolean = False
         Dim debugData As DataTable = RcData.Tables("Debug")
         ' Existing debug rows are cleared only after the user agrees; answering No cancels the
@@ -580,7 +601,7 @@ Partial Public Class SVToolMain
         End If
     End Sub
 
-    Private Sub PatientDebuggerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PatientDebuggerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PatientDebuggerToolStripMenuItem.Click
         Dim PatientDebugWin As New PatientDebug()
         Dim debugTable As DataTable
 
@@ -623,62 +644,91 @@ Partial Public Class SVToolMain
 
     End Sub
 
-    Public Overridable Sub btnRunJan_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Overridable Sub btnRunJan_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRunJan.Click
         ' Drops the first three characters of the button text, so every month button needs at
         ' least three.
         rangeSplitButton.Text = "Running " & btnRunJan.Text.Substring(3)
         initMonths(1)
     End Sub
 
-    Public Overridable Sub btnRunFeb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Overridable Sub btnRunFeb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRunFeb.Click
         rangeSplitButton.Text = "Running " & btnRunFeb.Text.Substring(3)
         initMonths(2)
     End Sub
 
-    Public Overridable Sub btnRunMar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Overridable Sub btnRunMar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRunMar.Click
         rangeSplitButton.Text = "Running " & btnRunMar.Text.Substring(3)
         initMonths(3)
     End Sub
 
-    Public Overridable Sub btnRunApr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Overridable Sub btnRunApr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRunApr.Click
         rangeSplitButton.Text = "Running " & btnRunApr.Text.Substring(3)
         initMonths(4)
     End Sub
 
-    Public Overridable Sub btnRunMay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Overridable Sub btnRunMay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRunMay.Click
         rangeSplitButton.Text = "Running " & btnRunMay.Text.Substring(3)
         initMonths(5)
     End Sub
-    Public Overridable Sub btnRunJun_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Overridable Sub btnRunJun_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRunJun.Click
         rangeSplitButton.Text = "Running " & btnRunJun.Text.Substring(3)
         initMonths(6)
     End Sub
-    Public Overridable Sub btnRunJul_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Overridable Sub btnRunJul_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRunJul.Click
         rangeSplitButton.Text = "Running " & btnRunJul.Text.Substring(3)
         initMonths(7)
     End Sub
-    Public Overridable Sub btnRunAug_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Overridable Sub btnRunAug_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRunAug.Click
         rangeSplitButton.Text = "Running " & btnRunAug.Text.Substring(3)
         initMonths(8)
     End Sub
-    Public Overridable Sub btnRunSep_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Overridable Sub btnRunSep_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRunSep.Click
         rangeSplitButton.Text = "Running " & btnRunSep.Text.Substring(3)
         initMonths(9)
     End Sub
-    Public Overridable Sub btnRunOct_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Overridable Sub btnRunOct_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRunOct.Click
         rangeSplitButton.Text = "Running " & btnRunOct.Text.Substring(3)
         initMonths(10)
     End Sub
-    Public Overridable Sub btnRunNov_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Overridable Sub btnRunNov_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRunNov.Click
         rangeSplitButton.Text = "Running " & btnRunNov.Text.Substring(3)
         initMonths(11)
     End Sub
-    Public Overridable Sub btnRunDec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Overridable Sub btnRunDec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRunDec.Click
         rangeSplitButton.Text = "Running " & btnRunDec.Text.Substring(3)
         initMonths(12)
     End Sub
 
-    Public Overridable Sub RangeSplitButton_ButtonClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    ''' <summary>
+    ''' Offers the twelve most recently completed months under the range button, newest first. Each
+    ''' item's text starts with the month's number, which its Click handler leaves out.
+    ''' </summary>
+    Public Sub AddRangeButtons()
+        If btnRunJan Is Nothing Then
+            btnRunJan = New ToolStripMenuItem
+            btnRunFeb = New ToolStripMenuItem
+            btnRunMar = New ToolStripMenuItem
+            btnRunApr = New ToolStripMenuItem
+            btnRunMay = New ToolStripMenuItem
+            btnRunJun = New ToolStripMenuItem
+            btnRunJul = New ToolStripMenuItem
+            btnRunAug = New ToolStripMenuItem
+            btnRunSep = New ToolStripMenuItem
+            btnRunOct = New ToolStripMenuItem
+            btnRunNov = New ToolStripMenuItem
+            btnRunDec = New ToolStripMenuItem
+        End If
+        Dim monthButtons() As ToolStripMenuItem = {btnRunJan, btnRunFeb, btnRunMar, btnRunApr, btnRunMay, btnRunJun, btnRunJul, btnRunAug, btnRunSep, btnRunOct, btnRunNov, btnRunDec}
+        rangeSplitButton.DropDownItems.Clear()
+        For monthsBack As Integer = 1 To 12
+            Dim period As Date = Now.Date.AddMonths(-monthsBack)
+            monthButtons(period.Month - 1).Text = period.ToString("MM MMMM yyyy")
+            rangeSplitButton.DropDownItems.Add(monthButtons(period.Month - 1))
+        Next
+        rangeSplitButton.Text = "Run " & Now.Date.AddMonths(-1).ToString("MMMM yyyy")
+    End Sub
+
+    Public Overridable Sub RangeSplitButton_ButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles rangeSplitButton.ButtonClick
         submissionAudit = True
         ' Runs the previous month. January wraps to 12, which initMonths places in last year.
         If Now.Month = 1 Then
@@ -725,6 +775,51 @@ Partial Public Class SVToolMain
         ' The shared flag stays set for later fails; nothing here resets it.
         HasFails = True
         
+    End Sub
+
+    ''' <summary>
+    ''' Adds a node to a service tree. The tooltip goes in the node's TreeInfo tag, where the tree
+    ''' looks for it; an existing node is given the text, icon and colour instead of a new one.
+    ''' </summary>
+    Public Shared Function addNode(ByVal ParentNode As TreeNode, ByVal Icon As TreeIcon, ByVal Text As String, Optional ByVal ToolTip As String = "", _
+                                   Optional ByVal ToolTipTitle As String = "", Optional ByVal Colour As Color = Nothing, Optional ByVal ExistingNode As TreeNode = Nothing) As TreeNode
+        Dim newNode As TreeNode = ExistingNode
+        If newNode Is Nothing Then newNode = New TreeNode
+        newNode.Text = Text
+        newNode.ImageIndex = Icon
+        newNode.SelectedImageIndex = Icon
+        If Not Colour.IsEmpty Then newNode.ForeColor = Colour
+        newNode.Tag = TreeInfo.ToolTipOnly(ToolTip, ToolTipTitle)
+        ParentNode.Nodes.Add(newNode)
+        Return newNode
+    End Function
+
+    ''' <summary>
+    ''' Adds a claim to the export table. Without a start date the patient row's own is used.
+    ''' </summary>
+    Public Shared Sub AddToExport(ByVal MainDataSet As DataSet, ByVal PatientRow As DataRow, ByVal Service As String, Optional ByVal ServiceCode As String = "", _
+                                  Optional ByVal StartDate As Date = Nothing, Optional ByVal Payment1 As Decimal = 0, Optional ByVal Payment2 As Decimal = 0, Optional ByVal Payment3 As Decimal = 0)
+        Dim newrow As DataRow = MainDataSet.Tables("Export").NewRow
+        newrow("Surname") = PatientRow("Surname")
+        newrow("Forename") = PatientRow("Forename")
+        newrow("DateOfBirth") = PatientRow("DateOfBirth")
+        newrow("CHINumber") = PatientRow("CHINumber")
+        newrow("EncounterKey") = PatientRow("EncounterKey")
+        newrow("Service") = Service
+        newrow("ServiceCode") = ServiceCode
+        If StartDate = Nothing Then
+            newrow("StartDate") = PatientRow("StartDate")
+        Else
+            newrow("StartDate") = StartDate
+        End If
+        newrow("Payment1") = Payment1
+        newrow("Payment2") = Payment2
+        newrow("Payment3") = Payment3
+        newrow("TotalPayment") = Payment1 + Payment2 + Payment3
+        If Not IsDBNull(PatientRow("RegisteredClinicianCode")) Then
+            newrow("RegisteredClinician") = getClinician(MainDataSet, PatientRow("RegisteredClinicianCode"))
+        End If
+        MainDataSet.Tables("Export").Rows.Add(newrow)
     End Sub
 
 End Class

@@ -20,7 +20,7 @@ Partial Public Class SVToolMain
         End If
     End Function
 
-    Private Sub forceClaim_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub forceClaim_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles contextClaim.Click
         Dim selectedNode As TreeNode = ServiceTab.getSelectedNode(TabControlServices.SelectedTab.Name)
         If Not selectedNode Is Nothing Then
             Dim selectedNodeInfo As TreeInfo = Nothing
@@ -63,7 +63,7 @@ Partial Public Class SVToolMain
         End If
     End Sub
 
-    Private Sub forceEmailClaim_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub forceEmailClaim_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContextEmailClaim.Click
         Dim selectedNode As TreeNode = ServiceTab.getSelectedNode(TabControlServices.SelectedTab.Name)
         If Not selectedNode Is Nothing Then
             Dim selectedNodeInfo As TreeInfo = Nothing
@@ -135,7 +135,7 @@ Partial Public Class SVToolMain
         emailF.ShowDialog()
     End Sub
 
-    Private Sub menuAllFails_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub menuAllFails_Click(ByVal sender As Object, ByVal e As EventArgs) Handles menuAllFails.Click
         If HasFails Then
             ShowFailsReport("TalriVik SV - Fails Report", False, RcData)
         Else
@@ -160,7 +160,7 @@ Partial Public Class SVToolMain
         Viewer.Show()
     End Sub
 
-    Private Sub btnSubmit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSubmit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSubmit.Click
         sendSubmission()
     End Sub
 
@@ -312,12 +312,12 @@ Partial Public Class SVToolMain
     End Function
 
 
-    Private Sub CheckForUpdatesToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckForUpdatesToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckForUpdatesToolStripMenuItem.Click
         CheckForUpdates(True)
     End Sub
 
 
-    Public Overridable Sub menuPrintBlankClaim_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Overridable Sub menuPrintBlankClaim_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuPrintBlankClaim.Click
     End Sub
 
 
@@ -330,7 +330,7 @@ Partial Public Class SVToolMain
 
     End Sub
 
-    Private Sub DownloadBackgroundWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub DownloadBackgroundWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles DownloadBackgroundWorker.DoWork
         Dim ErrorMsg As String = ""
         Dim DownloadLocation As String = e.Argument
         Dim FileName As String = ""
@@ -346,7 +346,7 @@ Partial Public Class SVToolMain
         End If
     End Sub
 
-    Private Sub DownloadBackgroundWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    Private Sub DownloadBackgroundWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles DownloadBackgroundWorker.RunWorkerCompleted
         Dim updateLocation As String = Application.StartupPath & e.Result
         System.Diagnostics.Process.Start(updateLocation)
     End Sub
@@ -360,7 +360,7 @@ Partial Public Class SVToolMain
         MainDataSet.Tables("Financial").Rows.Add(newRow)
     End Sub
 
-    Private Sub menuFinSummary_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub menuFinSummary_Click(ByVal sender As Object, ByVal e As EventArgs) Handles menuFinSummary.Click
         Dim Viewer As New Reports
         Viewer.Text = "TalriVik SV - Period financial summary"
         Dim FinancialReport As New FinancialSummary
@@ -374,21 +374,21 @@ Partial Public Class SVToolMain
         Viewer.Show()
     End Sub
 
-    Private Sub AboutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         Dim Aboutbox As New About
         Aboutbox.ShowDialog()
     End Sub
 
-    Private Sub VisitTalriVikWebsiteToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub VisitTalriVikWebsiteToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles VisitTalriVikWebsiteToolStripMenuItem.Click
         Dim startInfo As New System.Diagnostics.ProcessStartInfo("explorer", "http://www.vendor-site.example")
         System.Diagnostics.Process.Start(startInfo)
     End Sub
 
-    Private Sub CheckForAddonsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckForAddonsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckForAddonsToolStripMenuItem.Click
         checkForAddons()
     End Sub
 
-    Private Sub WebBrowserNews_Navigated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserNavigatedEventArgs)
+    Private Sub WebBrowserNews_Navigated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserNavigatedEventArgs) Handles WebBrowserNews.Navigated
         If NavComplete = False Then
             If Not WebBrowserNews.DocumentTitle = "Talrivik News" Then
                 WebBrowserNews.Hide()
@@ -416,7 +416,7 @@ Partial Public Class SVToolMain
     End Function
 
 
-    Private Sub MenuItemReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItemReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemReset.Click
         If MessageBox.Show("This will clear all the results from the current run." & vbCrLf & "Are you sure you want to continue?", "Continue?", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
             ResetTool()
         End If
@@ -465,6 +465,180 @@ Partial Public Class SVToolMain
         End If
     End Sub
 
+    ''' <summary>
+    ''' Start-up: the shared lists, the status controls, the tree menu, the report menu items, the
+    ''' settings and the services, then the main screen as ResetTool leaves it.
+    ''' </summary>
+    Private Sub SVToolMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        availableServices = New List(Of ServiceControls)
+        EnhancedServices = New List(Of EnhancedService)
+        queryErrorTables = New Collections.ObjectModel.Collection(Of String)
+        AuditFailed = New Collections.ObjectModel.Collection(Of String)
+        AuditNoPatients = New Collections.ObjectModel.Collection(Of String)
+        QueryReadcodes = New readCodeList
+        QueryCareValues = New CareValueList
+        QueryScripts = New ScriptList
+        ES_labelStatus = LabelStatus
+        ES_statusPanel = PanelStatus
+        EnhancedService.Initialize(RcData, MainBackgroundWorker, ShowErrors, ReportsMenu, treeImageList, Me)
+
+        'the right-click menu of the service trees; ServiceTab finds the items by name
+        contextDebug = New MenuItem("Debug")
+        contextDebug.Name = "Debug"
+        contextClaim = New MenuItem("Print force claim")
+        contextClaim.Name = "Claim"
+        ContextEmailClaim = New MenuItem("Email force claim")
+        ContextEmailClaim.Name = "EmailClaim"
+        contextColapse = New MenuItem("Collapse all")
+        contextExtras = New MenuItem("Data Entry")
+        contextExtras.Name = "Data Entry"
+        TreeContextMenu.MenuItems.Clear()
+        TreeContextMenu.MenuItems.AddRange(New MenuItem() {contextDebug, contextClaim, ContextEmailClaim, contextExtras, contextColapse})
+
+        menuAllFails = New ToolStripMenuItem("All fails")
+        menuFinSummary = New ToolStripMenuItem("Financial summary")
+        menuEoYReport = New ToolStripMenuItem("End of year report")
+        ReportsMenu.DropDownItems.AddRange(New ToolStripItem() {menuAllFails, menuFinSummary, menuEoYReport})
+
+        initServices()
+        ReadSettings()
+        LabelVersion.Text = "Version: " & localVersion
+        ResetTool()
+        If ServerName = "" Or ReportsDB = "" Then
+            gotoSettings(True, True)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Reads every value the settings dialog saves, the services' own included, creating the key
+    ''' when it is absent, and builds the connection string as the dialog does.
+    ''' </summary>
+    Private Sub ReadSettings()
+        Dim objBaseKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("SOFTWARE\Talrivik")
+        ServerName = objBaseKey.GetValue("Servername", "")
+        ReportsDB = objBaseKey.GetValue("ReportsDB", "")
+        PracticeName = objBaseKey.GetValue("PracticeName", "")
+        PracticeCode = objBaseKey.GetValue("PracticeCode", "")
+        CHP = objBaseKey.GetValue("CHP", "")
+        PracticeSize = objBaseKey.GetValue("PracticeSize", 0)
+        UserEmail = objBaseKey.GetValue("UserEmail", "")
+        MailServer = objBaseKey.GetValue("MailServer", "")
+        UseGPass = objBaseKey.GetValue("UseGPass", False)
+        UseVision = objBaseKey.GetValue("UseVision", False)
+        UseEMIS = objBaseKey.GetValue("UseEMIS", False)
+        Dim mailType As Integer = objBaseKey.GetValue("MailType", 0)
+        UseOutlook = (mailType = 1)
+        UseSMTPmail = (mailType = 2)
+        UseDefaultMail = (mailType = 3)
+        SubmissionDir = objBaseKey.GetValue("SubmissionDir", "")
+        totalAnnualBudget = objBaseKey.GetValue("TotalAnnualBudget", 0)
+        MailPort = objBaseKey.GetValue("MailPort", "")
+        MailUserName = objBaseKey.GetValue("MailUserName", "")
+        MailPassword = SimpleCrypt(objBaseKey.GetValue("MailPassword", ""))
+        MailUseSSL = objBaseKey.GetValue("MailUseSSL", False)
+        ReceiptEmail = objBaseKey.GetValue("ReceiptEmail", "")
+        For Each service As ServiceControls In availableServices
+            service.settingsChkBox.Checked = objBaseKey.GetValue("Audit" & service.serviceName, service.DefaultValue)
+            service.budgetTxt.Text = objBaseKey.GetValue("Budget" & service.serviceName, 0)
+            For Each extra As ServiceControls.ExtraControl In service.ExtraControls
+                If extra.HasValue Then
+                    extra.value = objBaseKey.GetValue(service.serviceName & "_" & extra.name, extra.defaultValue)
+                End If
+            Next
+        Next
+        If ServerName <> "" And ReportsDB <> "" Then
+            ConnectionString = "Integrated Security=SSPI;Packet Size=4096;Data Source=" & ServerName & ";Tag with column collation when " & _
+                          "possible=False;Initial Catalog=" & ReportsDB & ";" & _
+                          "Use Procedure for Prepare=1;Auto Translate=" & _
+                          "True;Persist Security Info=False;Connect Timeout=60;Provider=" & _
+                          """SQLOLEDB.1"";Workstation ID=DEVSTATION;Use Encryption for Data=False;OLE DB Services=-4"
+        Else
+            ConnectionString = ""
+        End If
+        objBaseKey.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Opens the settings dialog. showMessage asks for the server and reporting database names
+    ''' first; refreshMenus offers the services chosen there on the run buttons afterwards.
+    ''' </summary>
+    Public Sub gotoSettings(ByVal showMessage As Boolean, ByVal refreshMenus As Boolean)
+        Dim settingsForm As New settings
+        settingsForm.showMessage = showMessage
+        settingsForm.ShowDialog(Me)
+        If refreshMenus Then
+            addRunButtonMenus()
+        End If
+    End Sub
+
+    Private Sub SettingsToolStripMI_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SettingsToolStripMI.Click
+        gotoSettings(False, True)
+    End Sub
+
+    Private Sub ExitToolStripMI_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitToolStripMI.Click
+        Me.Close()
+    End Sub
+
+    Private Sub ShowErrors_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ShowErrors.Click
+        ShowErrors.Checked = Not ShowErrors.Checked
+        For Each Service As EnhancedService In EnhancedServices
+            Service.ToggleErrors(ShowErrors.Checked)
+        Next
+    End Sub
+
+    Private Sub RunSplitButton_ButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RunSplitButton.ButtonClick
+        InitAudit("")
+    End Sub
+
+    ''' <summary>
+    ''' Shows the results once the audit thread has finished: each completed service's tab, tree,
+    ''' output and reports, then what failed. With no trigger patients the tool returns to the
+    ''' start.
+    ''' </summary>
+    Private Sub MainBackgroundWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles MainBackgroundWorker.RunWorkerCompleted
+        ToggleStatus(False)
+        Cursor.Current = Cursors.Arrow
+        Dim message As String = ""
+        If e.Error IsNot Nothing Then queryErrorTables.Add(e.Error.Message)
+        If auditRun Then
+            AuditNoPatients.Clear()
+            addRunMenuItems()
+            For Each service As EnhancedService In EnhancedServices
+                If service.AuditComplete Then
+                    removeRunMenuItem(service.ServiceName)
+                    If Not TabControlServices.TabPages.Contains(service.getTab) Then
+                        TabControlServices.TabPages.Add(service.getTab)
+                        service.createNodes()
+                        service.renderOutput()
+                        service.AddReportToMenu(ReportsMenu)
+                    End If
+                    If service.NoPatients Then AuditNoPatients.Add(service.ServiceName)
+                End If
+            Next
+            If submissionAudit And Not TabControlServices.TabPages.Contains(TabPageExport) Then
+                TabControlServices.TabPages.Add(TabPageExport)
+            End If
+            RunMenu.Enabled = True
+            ReportsMenu.Enabled = True
+            MenuItemReset.Enabled = True
+            DataPumpRunLogToolStripMenuItem.Enabled = True
+            PanelRun.Visible = False
+            If AuditFailed.Count > 0 Then message = "The following services could not be audited: " & String.Join(", ", AuditFailed) & vbNewLine & vbNewLine
+            If AuditNoPatients.Count > 0 Then message &= "No patients were found for: " & String.Join(", ", AuditNoPatients) & vbNewLine & vbNewLine
+        Else
+            message = "No patients were found for the selected services and dates." & vbNewLine & vbNewLine
+        End If
+        If queryErrorTables.Count > 0 Then
+            message &= "The following queries failed:" & vbNewLine & String.Join(vbNewLine, queryErrorTables)
+        End If
+        If message <> "" Then
+            MessageBox.Show(message, localName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+        If Not auditRun Then
+            ResetTool()
+        End If
+    End Sub
+
     Public Shared Function SimpleCrypt(ByVal Text As String) As String
         SimpleCrypt = ""
         For Cnt As Integer = 1 To Len(Text)
@@ -478,7 +652,7 @@ Partial Public Class SVToolMain
         Return Text
     End Function
 
-    Private Sub ToolStripMenuItemPeriodSummary_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItemPeriodSummary_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemPeriodSummary.Click
         SendPeriodSummary()
     End Sub
 
@@ -513,10 +687,10 @@ Partial Public Class SVToolMain
 
     End Function
 
-    Private Sub WebBrowserNews_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs)
+    Private Sub WebBrowserNews_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowserNews.DocumentCompleted
     End Sub
 
-    Private Sub DataPumpRunLogToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DataPumpRunLogToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataPumpRunLogToolStripMenuItem.Click
         Dim DPLogArray(0, 3) As String
         Dim MainDataSet As DataSet = RcData
         Dim SelectRows() As DataRow = MainDataSet.Tables("DPLog").Select("", "eventdate desc")
