@@ -480,6 +480,10 @@ Partial Public Class SVToolMain
         QueryScripts = New ScriptList
         ES_labelStatus = LabelStatus
         ES_statusPanel = PanelStatus
+        CHPlist = New locationsList
+        CHPlist.addCHP("North CHP", "claims.north@chp.example")
+        CHPlist.addCHP("South CHP", "claims.south@chp.example")
+        CHPlist.addCHP("West CHP", "claims.west@chp.example")
         EnhancedService.Initialize(RcData, MainBackgroundWorker, ShowErrors, ReportsMenu, treeImageList, Me)
 
         'the right-click menu of the service trees; ServiceTab finds the items by name

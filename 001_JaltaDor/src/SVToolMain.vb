@@ -164,7 +164,7 @@ Partial Public Class SVToolMain
     ''' <summary>
     ''' The CHPs a practice may submit to, with their submission addresses. Filled at start-up.
     ''' </summary>
-    Public Shared CHPlist As New locationsList
+    Public Shared CHPlist As locationsList
     Public Const ServerSuffix As String = ".mailhost.example"
     ''' <summary>
     ''' Outgoing mail server offered by Settings' reset button and used by default mail when the
