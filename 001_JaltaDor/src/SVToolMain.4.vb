@@ -480,6 +480,9 @@ Partial Public Class SVToolMain
         QueryScripts = New ScriptList
         ES_labelStatus = LabelStatus
         ES_statusPanel = PanelStatus
+        ' Mono makes a hidden control's window on the thread that first shows it, and the status
+        ' panel is first shown from the audit thread; so its windows are made here, on this one.
+        Dim statusHandles() As IntPtr = {PanelStatus.Handle, LabelStatus.Handle}
         CHPlist = New locationsList
         CHPlist.addCHP("North CHP", "claims.north@chp.example")
         CHPlist.addCHP("South CHP", "claims.south@chp.example")
@@ -622,6 +625,7 @@ Partial Public Class SVToolMain
             If submissionAudit And Not TabControlServices.TabPages.Contains(TabPageExport) Then
                 TabControlServices.TabPages.Add(TabPageExport)
             End If
+            TabControlServices.Show()
             RunMenu.Enabled = True
             ReportsMenu.Enabled = True
             MenuItemReset.Enabled = True
