@@ -622,6 +622,7 @@ Partial Public Class SVToolMain
                     ScriptOr = ""                                                                                       'reset the query strings
                     careString = ""
                     useScreeningEvents = False
+                    AuditNoPatients.Clear()
                     QueryReadcodes = New readCodeList
                     QueryCareValues = New CareValueList
                     QueryScripts = New ScriptList

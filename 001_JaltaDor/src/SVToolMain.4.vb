@@ -608,7 +608,6 @@ Partial Public Class SVToolMain
         Dim message As String = ""
         If e.Error IsNot Nothing Then queryErrorTables.Add(e.Error.Message)
         If auditRun Then
-            AuditNoPatients.Clear()
             addRunMenuItems()
             For Each service As EnhancedService In EnhancedServices
                 If service.AuditComplete Then
@@ -618,8 +617,8 @@ Partial Public Class SVToolMain
                         service.createNodes()
                         service.renderOutput()
                         service.AddReportToMenu(ReportsMenu)
+                        If service.NoPatients Then AuditNoPatients.Add(service.ServiceName)
                     End If
-                    If service.NoPatients Then AuditNoPatients.Add(service.ServiceName)
                 End If
             Next
             If submissionAudit And Not TabControlServices.TabPages.Contains(TabPageExport) Then
