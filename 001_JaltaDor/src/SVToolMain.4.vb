@@ -388,6 +388,22 @@ Partial Public Class SVToolMain
         checkForAddons()
     End Sub
 
+    Private Sub MenuEOYrun_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuEOYrun.Click
+        Dim EOY As New EOYDownloader(localName)
+        EOY.RunEOY(True)
+    End Sub
+
+    Private Sub MenuForceEOYUpdate_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuForceEOYUpdate.Click
+        ' The module on disk is put aside, so a new downloader finds none and downloads it again.
+        Dim EOY As New EOYDownloader(localName)
+        If EOY.Available Then
+            EOY.DeleteModule()
+            EOY.Dispose()
+            EOY = New EOYDownloader(localName)
+            EOY.RunEOY(True)
+        End If
+    End Sub
+
     Private Sub WebBrowserNews_Navigated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserNavigatedEventArgs)
         If NavComplete = False Then
             If Not WebBrowserNews.DocumentTitle = "Talrivik News" Then
