@@ -404,6 +404,17 @@ Partial Public Class SVToolMain
         End If
     End Sub
 
+    Private Sub SVToolMain_WebLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The local part class may set NewsURL and CheckVersion before the form loads.
+        If NewsURL <> "" Then
+            NewsUri = New UriBuilder(NewsURL)
+            WebBrowserNews.Navigate(NewsUri.Uri)
+        End If
+        If CheckVersion Then
+            CheckForUpdates()
+        End If
+    End Sub
+
     Private Sub WebBrowserNews_Navigated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserNavigatedEventArgs)
         If NavComplete = False Then
             If Not WebBrowserNews.DocumentTitle = "Talrivik News" Then

@@ -187,7 +187,10 @@ Partial Public Class SVToolMain
     Public Const helpDeskEmail As String = "support@helpdesk.example"
     Public Const defaultCHI As String = "1000000000"
     Public Const updateURL As String = "http://updates.example/versions/sv_updates.xml"
-    Protected NewsURL As String
+    ''' <summary>
+    ''' The vendor's news page, shown on the Latest News tab.
+    ''' </summary>
+    Protected NewsURL As String = "http://updates.example/news/sv_news.htm"
     ''' <summary>
     ''' Encryption password used for AES encrypted strings.
     ''' </summary>
