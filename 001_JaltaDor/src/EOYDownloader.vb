@@ -50,11 +50,11 @@ Public Class EOYDownloader
         If response Is Nothing Then 'Is no internet connection, try and used downloaded version
 
             If d_reg_FileName <> "" And d_reg_FileVersion > 0 Then
-                If System.IO.File.Exists(System.IO.Path.Combine(Application.StartupPath, d_reg_FileName)) Then
+                If System.IO.File.Exists(Application.StartupPath & "\" & d_reg_FileName) Then
 
-                    Dim fi As New System.IO.FileInfo(System.IO.Path.Combine(Application.StartupPath, d_reg_FileName))
+                    Dim fi As New System.IO.FileInfo(Application.StartupPath & "\" & d_reg_FileName)
                     Dim fvi As System.Diagnostics.FileVersionInfo
-                    fvi = System.Diagnostics.FileVersionInfo.GetVersionInfo(System.IO.Path.Combine(Application.StartupPath, d_reg_FileName))
+                    fvi = System.Diagnostics.FileVersionInfo.GetVersionInfo(Application.StartupPath & "\" & d_reg_FileName)
                     Dim fileVersion As String = ""
                     If fvi.ProductVersion <> Nothing Then fileVersion = fvi.ProductVersion
                     If fi.Length > 0 And CDbl(fileVersion.Replace(".", "")) = d_reg_FileVersion Then
@@ -87,14 +87,14 @@ Public Class EOYDownloader
                 If d_DownloadURL <> "" And fVersion <> "" And d_FileName <> "" Then
                     d_available = True
 
-                    If System.IO.File.Exists(System.IO.Path.Combine(Application.StartupPath, d_FileName)) Then
+                    If System.IO.File.Exists(Application.StartupPath & "\" & d_FileName) Then
                         Dim fvi As System.Diagnostics.FileVersionInfo
-                        fvi = System.Diagnostics.FileVersionInfo.GetVersionInfo(System.IO.Path.Combine(Application.StartupPath, d_FileName))
+                        fvi = System.Diagnostics.FileVersionInfo.GetVersionInfo(Application.StartupPath & "\" & d_FileName)
 
 
                         If fvi.ProductVersion <> Nothing Then
                             Dim fVersionFromFile As Integer = CInt(fvi.ProductVersion.Replace(".", ""))
-                            Dim fi As New System.IO.FileInfo(System.IO.Path.Combine(Application.StartupPath, d_FileName))
+                            Dim fi As New System.IO.FileInfo(Application.StartupPath & "\" & d_FileName)
                             If fVersionFromFile = d_VersionNumber Then d_downloaded = True
                         End If
 
@@ -133,25 +133,25 @@ Public Class EOYDownloader
         If e.Cancelled Then 'delete file if cancell download
             wc.Dispose()
 
-            System.IO.File.Delete(System.IO.Path.Combine(Application.StartupPath, d_FileName))
+            System.IO.File.Delete(Application.StartupPath & "\" & d_FileName)
             If Me.Visible Then Me.Close()
 
         Else
 
-            If System.IO.File.Exists(System.IO.Path.Combine(Application.StartupPath, d_FileName)) Then
+            If System.IO.File.Exists(Application.StartupPath & "\" & d_FileName) Then
                 Dim fvi As System.Diagnostics.FileVersionInfo
-                fvi = System.Diagnostics.FileVersionInfo.GetVersionInfo(System.IO.Path.Combine(Application.StartupPath, d_FileName))
-                Dim fi As New System.IO.FileInfo(System.IO.Path.Combine(Application.StartupPath, d_FileName))
+                fvi = System.Diagnostics.FileVersionInfo.GetVersionInfo(Application.StartupPath & "\" & d_FileName)
+                Dim fi As New System.IO.FileInfo(Application.StartupPath & "\" & d_FileName)
 
                 If fvi.ProductVersion <> "" And fi.Length > 0 Then
                     d_downloaded = True
                     launchEOY()
                 Else
-                    If System.IO.File.Exists(System.IO.Path.Combine(Application.StartupPath, d_FileName.Replace("exe", "old"))) Then System.IO.File.Delete(System.IO.Path.Combine(Application.StartupPath, d_FileName.Replace("exe", "old")))
-                    System.IO.File.Move(System.IO.Path.Combine(Application.StartupPath, d_FileName), System.IO.Path.Combine(Application.StartupPath, d_FileName.Replace("exe", "old")))
+                    If System.IO.File.Exists(Application.StartupPath & "\" & d_FileName.Replace("exe", "old")) Then System.IO.File.Delete(Application.StartupPath & "\" & d_FileName.Replace("exe", "old"))
+                    System.IO.File.Move(Application.StartupPath & "\" & d_FileName, Application.StartupPath & "\" & d_FileName.Replace("exe", "old"))
 
                     If MessageBox.Show("There was a problem downloading the latest end of year tool." & vbCrLf + "Do you want to try again now?" & vbCrLf + "(You can run this tool at any time from the file menu)", "Problem downloading", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
-                        wc.DownloadFileAsync(New Uri(d_DownloadURL & d_FileName), System.IO.Path.Combine(Application.StartupPath, d_FileName))
+                        wc.DownloadFileAsync(New Uri(d_DownloadURL & d_FileName), Application.StartupPath & "\" & d_FileName)
                     Else
                         If Me.Visible Then Me.Close()
                     End If
@@ -184,10 +184,10 @@ Public Class EOYDownloader
 
     Private Sub launchEOY()
         If d_downloaded Then
-            If System.IO.File.Exists(System.IO.Path.Combine(Application.StartupPath, d_FileName)) Then
+            If System.IO.File.Exists(Application.StartupPath & "\" & d_FileName) Then
                 Try
                     UpdateRegistry()
-                    Process.Start(System.IO.Path.Combine(Application.StartupPath, d_FileName))
+                    Process.Start(Application.StartupPath & "\" & d_FileName)
                     If Me.Visible Then Me.Close()
                 Catch ex As Exception
                     MessageBox.Show("The End of Year module could not be found, try running the End of Year tool again from the File menu.")
@@ -223,12 +223,12 @@ Public Class EOYDownloader
     End Sub
 
     Private Sub EOYDownloader_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        If System.IO.File.Exists(System.IO.Path.Combine(Application.StartupPath, d_FileName)) Then
-            If System.IO.File.Exists(System.IO.Path.Combine(Application.StartupPath, d_FileName.Replace("exe", "old"))) Then System.IO.File.Delete(System.IO.Path.Combine(Application.StartupPath, d_FileName.Replace("exe", "old")))
-            System.IO.File.Move(System.IO.Path.Combine(Application.StartupPath, d_FileName), System.IO.Path.Combine(Application.StartupPath, d_FileName.Replace("exe", "old")))
+        If System.IO.File.Exists(Application.StartupPath & "\" & d_FileName) Then
+            If System.IO.File.Exists(Application.StartupPath & "\" & d_FileName.Replace("exe", "old")) Then System.IO.File.Delete(Application.StartupPath & "\" & d_FileName.Replace("exe", "old"))
+            System.IO.File.Move(Application.StartupPath & "\" & d_FileName, Application.StartupPath & "\" & d_FileName.Replace("exe", "old"))
 
         End If
-        wc.DownloadFileAsync(New Uri(d_DownloadURL & d_FileName), System.IO.Path.Combine(Application.StartupPath, d_FileName))
+        wc.DownloadFileAsync(New Uri(d_DownloadURL & d_FileName), Application.StartupPath & "\" & d_FileName)
     End Sub
 
 #End Region
@@ -257,9 +257,9 @@ Public Class EOYDownloader
 
     Public Sub DeleteModule()
         Try
-            If System.IO.File.Exists(System.IO.Path.Combine(Application.StartupPath, d_reg_FileName)) Then
-                If System.IO.File.Exists(System.IO.Path.Combine(Application.StartupPath, d_reg_FileName.Replace("exe", "old"))) Then System.IO.File.Delete(System.IO.Path.Combine(Application.StartupPath, d_reg_FileName.Replace("exe", "old")))
-                System.IO.File.Move(System.IO.Path.Combine(Application.StartupPath, d_reg_FileName), System.IO.Path.Combine(Application.StartupPath, d_reg_FileName.Replace("exe", "old")))
+            If System.IO.File.Exists(Application.StartupPath & "\" & d_reg_FileName) Then
+                If System.IO.File.Exists(Application.StartupPath & "\" & d_reg_FileName.Replace("exe", "old")) Then System.IO.File.Delete(Application.StartupPath & "\" & d_reg_FileName.Replace("exe", "old"))
+                System.IO.File.Move(Application.StartupPath & "\" & d_reg_FileName, Application.StartupPath & "\" & d_reg_FileName.Replace("exe", "old"))
             End If
         Catch ex As Exception
         End Try
