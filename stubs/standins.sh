@@ -17,6 +17,7 @@ fi
 bash "$STUBS/db/start.sh"
 for standin in smtp web; do
     if [ -f "$STUBS/$standin/start.sh" ]; then
-        source "$STUBS/$standin/start.sh"
+        bash "$STUBS/$standin/start.sh"
     fi
 done
+export http_proxy=http://127.0.0.1:${WEB_STUB_PORT:-8765}

@@ -1,0 +1,91 @@
+Imports PribeLia
+
+''' <summary>
+''' Runs of both services over the sample practice through the main window's own run button.
+''' </summary>
+Public Class AuditRunTests
+
+    Private Shared Function Names(ByVal rows() As DataRow) As String
+        Dim surnames As New List(Of String)
+        For Each row As DataRow In rows
+            surnames.Add(row("Surname"))
+        Next
+        Return String.Join(",", surnames)
+    End Function
+
+    ''' <summary>
+    ''' The counts of the sample's run: claims, fails and financial rows of each service.
+    ''' </summary>
+    Private Shared Sub AssertSampleResults(ByVal main As SVToolLocal)
+        Dim data As JaltaDor.RCData = main.RcData
+        Assert.Equal("CAMPBELL,MACLEOD", Names(RowsOf(data.Export, "Alcohol Users")))
+        Assert.Equal("HENDERSON", Names(RowsOf(data.Export, "Anti-Coag Monitoring")))
+        Assert.Equal("STEWART,STEWART", Names(RowsOf(data.Fails, "Alcohol Users")))
+        Assert.Equal("WILSON,WILSON", Names(RowsOf(data.Fails, "Anti-Coagulation Monitoring")))
+        Assert.Equal(2, data.Financial.Rows.Count)
+        Assert.Equal(2, RowsOf(data.Financial, "Alcohol Users")(0)("Claims"))
+        Assert.Equal(426.22D, RowsOf(data.Financial, "Alcohol Users")(0)("Payment"))
+        Assert.Equal(1, RowsOf(data.Financial, "Anti-Coagulation")(0)("Claims"))
+        Dim tabs As New List(Of String)
+        For Each page As TabPage In main.TabControlServices.TabPages
+            tabs.Add(page.Text)
+        Next
+        Assert.Equal("Alcohol Users,Anti-Coagulation", String.Join(",", tabs))
+    End Sub
+
+    <Fact>
+    Public Sub RunAuditsBothServicesAndASecondRunAfterResetGivesTheSame()
+        Dim main = StartMain()
+        RunAudit(main, #4/1/2026#, #11/30/2026#)
+        Assert.True(main.RcData.Triggers.Rows.Count > 0)
+        Assert.True(main.RcData.Readcodes.Rows.Count > 0)
+        Assert.True(main.RcData.Scripts.Rows.Count > 0)
+        Assert.Empty(JaltaDor.SVToolMain.queryErrorTables)
+        AssertSampleResults(main)
+        Assert.True(main.ReportsMenu.Enabled And main.MenuItemReset.Enabled)
+
+        main.ResetTool()
+        Assert.True(main.PanelRun.Visible)
+        Assert.Equal(0, main.RcData.Export.Rows.Count)
+        RunAudit(main, #4/1/2026#, #11/30/2026#)
+        AssertSampleResults(main)
+        Assert.Equal(1, JaltaDor.SVToolMain.EnhancedServices.Count)
+        Assert.Equal(2, JaltaDor.SVToolMain.availableServices.Count)
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DebugFillsThePatientsHistoryForEitherService()
+        Dim main = StartMain()
+        RunAudit(main, #4/1/2026#, #11/30/2026#)
+        JaltaDor.SVToolMain.EnhancedServices(0).DebugPatient("P003")
+        Assert.NotEmpty(main.RcData.Debug.Select("PatientID = 'P003'"))
+        main.RcData.Debug.Clear()
+        main.DebugPatientLocal(New JaltaDor.TreeInfo("WILSON", "THOMAS", #3/8/1952#, "", "P007", "Anti-Coagulation"))
+        Assert.NotEmpty(main.RcData.Debug.Select("PatientID = 'P007'"))
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FinancialYearRunsFromAprilToMarch()
+        Assert.Equal(#4/1/2026#, JaltaDor.SVToolMain.yearStart(#3/31/2027#))
+        Assert.Equal(#4/1/2027#, JaltaDor.SVToolMain.yearStart(#4/1/2027#))
+        Assert.Equal(#3/31/2027#, JaltaDor.SVToolMain.yearEnd(#4/1/2026#))
+        Assert.Equal(#3/31/2026#, JaltaDor.SVToolMain.yearEnd(#3/31/2026#))
+    End Sub
+
+    <Fact>
+    Public Sub AFailingQueryIsRecordedAndReturnsFalse()
+        SaveSettings()
+        Dim con As New JaltaDor.OleDbConnection("Data Source=localhost,5433;Initial Catalog=svreports")
+        con.Open()
+        JaltaDor.SVToolMain.queryErrorTables = New System.Collections.ObjectModel.Collection(Of String)
+        Dim readcodes As New JaltaDor.RCData.ReadcodesDataTable
+        Assert.False(JaltaDor.SVToolMain.PopCriteria("NoSuchColumn = 'x'", readcodes, con))
+        Assert.True(JaltaDor.SVToolMain.PopCriteria("ReadCode = '9k1..'", readcodes, con))
+        con.Close()
+        Assert.Equal(1, JaltaDor.SVToolMain.queryErrorTables.Count)
+        Assert.StartsWith("Read Codes: ", JaltaDor.SVToolMain.queryErrorTables(0))
+        Assert.NotEmpty(readcodes.Rows)
+    End Sub
+End Class
