@@ -415,6 +415,117 @@ Partial Public Class SVToolMain
         End Try
     End Function
 
+    ''' <summary>
+    ''' Sends a mail by the chosen method: Outlook, SMTP (MailServer, MailPort, MailUserName,
+    ''' MailPassword, MailUseSSL, from UserEmail) or the default mail settings that GetWebMail
+    ''' fetches (EmailDefaultServer, EmailDefaultPort and EmailDefaultUseSSL when there are none).
+    ''' When the SMTP server refuses the credentials, EmailAuthentication asks for them again.
+    ''' A failure is shown to the user.
+    ''' </summary>
+    ''' <param name="toAddress">Address the mail goes to.</param>
+    ''' <param name="subject">Subject line.</param>
+    ''' <param name="body">Plain text of the mail.</param>
+    ''' <param name="Attachment">Path of the file to attach (Nothing or "" for none), or the settings
+    ''' dialog: a test mail is sent with the dialog's unsaved mail settings.</param>
+    ''' <param name="CopyTo">Addresses that get a copy; Nothing or empty for none.</param>
+    ''' <returns>True when the mail went.</returns>
+    Public Shared Function sendEmail(ByVal toAddress As String, ByVal subject As String, ByVal body As String, ByVal Attachment As Object, Optional ByVal CopyTo() As String = Nothing) As Boolean
+        Dim SettingsForm As settings = TryCast(Attachment, settings)
+        Dim AttachFile As String = ""
+        If SettingsForm Is Nothing And Not Attachment Is Nothing Then AttachFile = Attachment.ToString
+        Dim Copies As String = ""
+        If Not CopyTo Is Nothing Then Copies = Join(CopyTo, ",")
+        Dim byOutlook As Boolean = UseOutlook
+        Dim bySMTP As Boolean = UseSMTPmail
+        If Not SettingsForm Is Nothing Then
+            byOutlook = SettingsForm.RadioBtnOutlook.Checked
+            bySMTP = SettingsForm.RadioBtnSMTP.Checked
+        End If
+
+        Try
+            If byOutlook Then
+                Dim olApp As Object = CreateObject("Outlook.Application")
+                Dim olMail As Object = olApp.CreateItem(0)                                  '0 = mail item
+                olMail.To = toAddress
+                If Copies <> "" Then olMail.CC = Copies
+                olMail.Subject = subject
+                olMail.Body = body
+                If AttachFile <> "" Then olMail.Attachments.Add(AttachFile)
+                olMail.Send()
+                Return True
+            End If
+
+            Dim Server As String = EmailDefaultServer
+            Dim Port As String = EmailDefaultPort
+            Dim SSL As Boolean = EmailDefaultUseSSL
+            Dim FromAddress As String = UserEmail
+            Dim UserName As String = ""
+            Dim Password As String = ""
+            If bySMTP And SettingsForm Is Nothing Then
+                Server = MailServer
+                Port = MailPort
+                SSL = MailUseSSL
+                UserName = MailUserName
+                Password = MailPassword
+            ElseIf bySMTP Then
+                Server = SettingsForm.TxtBoxMailServer.Text
+                Port = SettingsForm.NumTxtPort.Text
+                SSL = SettingsForm.ChkSSL.Checked
+                FromAddress = SettingsForm.txtBoxEmail.Text
+                UserName = SettingsForm.TxtBoxMailUser.Text
+                Password = SettingsForm.TxtBoxMailPW.Text
+            Else
+                'default mail: <EmailSettings> with <server>, <port>, <ssl> and <from>
+                Dim SettingsFile As String = GetWebMail()
+                If SettingsFile <> "" Then
+                    Dim MailXML As New XmlDocument
+                    MailXML.XmlResolver = Nothing
+                    MailXML.Load(SettingsFile)
+                    Server = MailXML.DocumentElement.Item("server").InnerText
+                    Port = MailXML.DocumentElement.Item("port").InnerText
+                    SSL = CBool(MailXML.DocumentElement.Item("ssl").InnerText)
+                    FromAddress = MailXML.DocumentElement.Item("from").InnerText
+                End If
+            End If
+
+            Dim Message As New Mail.MailMessage(FromAddress, toAddress, subject, body)
+            If Copies <> "" Then Message.CC.Add(Copies)
+            If AttachFile <> "" Then Message.Attachments.Add(New Mail.Attachment(AttachFile))
+            Dim Client As New Mail.SmtpClient(Server)
+            If Port <> "" Then Client.Port = CInt(Port)                                    'empty: the SMTP default (25)
+            Client.EnableSsl = SSL
+            While True
+                If UserName <> "" Then Client.Credentials = New NetworkCredential(UserName, Password)
+                Try
+                    Client.Send(Message)
+                    Exit While
+                Catch ex As Mail.SmtpException When bySMTP And (CInt(ex.StatusCode) = 530 Or CInt(ex.StatusCode) = 535)
+                    'authentication required or refused: ask for the address, account and password
+                    Dim Authentication As New EmailAuthentication(FromAddress, UserName)
+                    If Authentication.ShowDialog() <> DialogResult.OK Then Return False
+                    FromAddress = Authentication.EmailAddress
+                    UserName = Authentication.AccountName
+                    Password = Authentication.AccountPassword
+                    Message.From = New Mail.MailAddress(FromAddress)
+                    If SettingsForm Is Nothing Then
+                        UserEmail = FromAddress
+                        MailUserName = UserName
+                        MailPassword = Password
+                    Else
+                        SettingsForm.txtBoxEmail.Text = FromAddress
+                        SettingsForm.TxtBoxMailUser.Text = UserName
+                        SettingsForm.TxtBoxMailPW.Text = Password
+                    End If
+                End Try
+            End While
+            Message.Dispose()
+            Return True
+        Catch ex As Exception
+            MessageBox.Show("The email could not be sent, please check the email settings and try again." & vbCrLf & vbCrLf & ex.Message, "Email Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
+        End Try
+    End Function
+
 
     Private Sub MenuItemReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If MessageBox.Show("This will clear all the results from the current run." & vbCrLf & "Are you sure you want to continue?", "Continue?", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
