@@ -170,9 +170,86 @@ Partial Public Class SVToolMain
         Dim BindNotes As String = createXML(True)
         Output = ""
         Dim submissionemail As String = CHPlist.getEmail(CHP)
-        sendEmail(submissionemail, "Monthly Submission", Output, BindNotes, Nothing)
+        Dim receipt() As String = Nothing
+        If EnableReceiptEmail And ReceiptEmail <> "" Then receipt = New String() {ReceiptEmail}
+        sendEmail(submissionemail, "Monthly Submission", Output, BindNotes, receipt)
 
         Me.BringToFront()
+    End Sub
+
+    ''' <summary>
+    ''' Fills the Submit table from the claims left in the Export table, with the practice's name
+    ''' and code on each row. Rows from an earlier submission are cleared first.
+    ''' </summary>
+    Public Sub popSubmit()
+        RcData.Submit.Clear()
+        For Each claim As DataRow In RcData.Export.Select()
+            Dim newRow As DataRow = RcData.Submit.NewRow
+            If Not IsDBNull(claim("StartDate")) Then newRow("Date") = CDate(claim("StartDate")).ToString("dd/MM/yyyy")
+            newRow("CHINumber") = claim("CHINumber")
+            newRow("Service") = claim("Service")
+            newRow("Code") = claim("ServiceCode")
+            newRow("Amount1") = claim("Payment1")
+            newRow("Amount2") = claim("Payment2")
+            newRow("Amount3") = claim("Payment3")
+            newRow("TotalAmount") = claim("TotalPayment")
+            newRow("Practice") = PracticeName
+            newRow("PracticeCode") = PracticeCode
+            newRow("Encounter") = claim("EncounterKey")
+            RcData.Submit.Rows.Add(newRow)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Writes the submission file: the practice's details and the rows of the Submit table, in
+    ''' SubmissionDir, named from the practice code and the audit end date. A file of that name is
+    ''' replaced.
+    ''' </summary>
+    ''' <param name="ForSubmission">True when the file goes with the submission e-mail; False
+    ''' (Export) tells the user where it was saved.</param>
+    ''' <returns>The path of the file, or "" when it could not be written.</returns>
+    Public Function createXML(ByVal ForSubmission As Boolean) As String
+        Dim SubmitFile As String = ""
+        Try
+            SubmitFile = Path.Combine(SubmissionDir, PracticeCode & "_" & AuditEnd.ToString("yyyyMMdd") & ".xml")
+            Dim w As New XmlTextWriter(SubmitFile, Encoding.UTF8)
+            w.Formatting = Formatting.Indented
+            w.Indentation = 4
+            w.WriteStartDocument()
+            w.WriteStartElement("Submission")
+            w.WriteStartElement("PracticeDetails")
+            w.WriteElementString("PracticeName", PracticeName)
+            w.WriteElementString("PracticeCode", PracticeCode)
+            w.WriteElementString("CHP", CHP)
+            w.WriteElementString("AuditStart", AuditStart.ToString("dd/MM/yyyy"))
+            w.WriteElementString("AuditEnd", AuditEnd.ToString("dd/MM/yyyy"))
+            w.WriteEndElement()
+            RcData.Submit.WriteXml(w)
+            w.WriteEndElement()
+            w.Close()
+        Catch ex As Exception
+            MessageBox.Show("The submission file could not be saved." & vbCrLf & vbCrLf & ex.Message, "Submission file", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return ""
+        End Try
+        If Not ForSubmission Then
+            MessageBox.Show("The submission file has been saved as" & vbCrLf & SubmitFile, "Submission file", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+        Return SubmitFile
+    End Function
+
+    Private Sub btnExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExport.Click
+        popSubmit()
+        createXML(False)
+    End Sub
+
+    ''' <summary>
+    ''' The Delete button of a claim's row takes the claim out of the Export table, so it is
+    ''' neither exported nor submitted.
+    ''' </summary>
+    Private Sub ExportDataGridView_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles ExportDataGridView.CellContentClick
+        If e.RowIndex >= 0 AndAlso ExportDataGridView.Columns(e.ColumnIndex) Is Delete Then
+            ExportBindingSource1.RemoveAt(e.RowIndex)
+        End If
     End Sub
 
     Public Sub CheckForUpdates(ByVal Optional reportIfLatest As Boolean = False)
