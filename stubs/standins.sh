@@ -15,6 +15,7 @@ if ! [ -e "/tmp/.X11-unix/X${DISPLAY#:}" ]; then
     sleep 2
 fi
 bash "$STUBS/db/start.sh"
+export SMTP_SINK_LOG=${SMTP_SINK_LOG:-${TMPDIR:-/tmp}/smtp-sink.log}
 for standin in smtp web; do
     if [ -f "$STUBS/$standin/start.sh" ]; then
         bash "$STUBS/$standin/start.sh"

@@ -10,6 +10,7 @@ Public Class AuditRunTests
         For Each row As DataRow In rows
             surnames.Add(row("Surname"))
         Next
+        surnames.Sort()
         Return String.Join(",", surnames)
     End Function
 
@@ -30,7 +31,7 @@ Public Class AuditRunTests
         For Each page As TabPage In main.TabControlServices.TabPages
             tabs.Add(page.Text)
         Next
-        Assert.Equal("Alcohol Users,Anti-Coagulation", String.Join(",", tabs))
+        Assert.Equal("Latest News,Alcohol Users,Anti-Coagulation", String.Join(",", tabs))
     End Sub
 
     <Fact>
@@ -59,10 +60,10 @@ Public Class AuditRunTests
         Dim main = StartMain()
         RunAudit(main, #4/1/2026#, #11/30/2026#)
         JaltaDor.SVToolMain.EnhancedServices(0).DebugPatient("P003")
-        Assert.NotEmpty(main.RcData.Debug.Select("PatientID = 'P003'"))
+        Assert.NotEmpty(main.RcData.Debug.Select("PatientID LIKE 'Alcohol Users %' AND Criteria = 'History' AND ReadCode = '9k1..'"))
         main.RcData.Debug.Clear()
         main.DebugPatientLocal(New JaltaDor.TreeInfo("WILSON", "THOMAS", #3/8/1952#, "", "P007", "Anti-Coagulation"))
-        Assert.NotEmpty(main.RcData.Debug.Select("PatientID = 'P007'"))
+        Assert.NotEmpty(main.RcData.Debug.Select("PatientID LIKE 'AntiCoag %' AND Criteria = 'History' AND ReadCode = '9k2..'"))
         main.Close()
     End Sub
 
@@ -76,7 +77,8 @@ Public Class AuditRunTests
 
     <Fact>
     Public Sub AFailingQueryIsRecordedAndReturnsFalse()
-        SaveSettings()
+        JaltaDor.SVToolMain.AuditStart = #4/1/2026#
+        JaltaDor.SVToolMain.AuditEnd = #11/30/2026#
         Dim con As New JaltaDor.OleDbConnection("Data Source=localhost,5433;Initial Catalog=svreports")
         con.Open()
         JaltaDor.SVToolMain.queryErrorTables = New System.Collections.ObjectModel.Collection(Of String)

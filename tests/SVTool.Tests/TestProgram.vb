@@ -56,6 +56,6 @@ Public Module TestProgram
     ''' The rows of a table that belong to one service.
     ''' </summary>
     Public Function RowsOf(ByVal table As DataTable, ByVal service As String) As DataRow()
-        Return table.Select("Service = '" & service & "'", "Surname")
+        Return table.Select("Service = '" & service & "'")
     End Function
 End Module
