@@ -1,0 +1,51 @@
+Imports JaltaDor
+Imports Microsoft.Win32
+
+''' <summary>
+''' The start of the program and its main window's joins: menus, services, settings.
+''' </summary>
+Public Class MainWindowTests
+
+    <Fact>
+    Public Sub StartJoinsTheMenusAndOffersBothServices()
+        Dim main = StartMain()
+        Assert.Equal("PribeLia SV Tool", main.Text)
+        Assert.Equal("Version: 1.0.0", main.LabelVersion.Text)
+        Assert.Equal("Click to run all services from", main.RunSplitButton.Text)
+        Assert.Equal(2, main.RunSplitButton.DropDownItems.Count)
+        Assert.Equal(12, main.rangeSplitButton.DropDownItems.Count)
+        Assert.Equal(Now.Date.AddMonths(-1).ToString("MM MMMM yyyy"), main.rangeSplitButton.DropDownItems(0).Text)
+        For Each name As String In {"Debug", "Claim", "EmailClaim", "Data Entry"}
+            Assert.NotNull(SVToolMain.TreeContextMenu.MenuItems(name))
+        Next
+        Assert.Contains(main.menuFinSummary, main.ReportsMenu.DropDownItems.Cast(Of ToolStripItem))
+        Assert.Equal("North CHP", SVToolMain.CHP)
+        Assert.Equal("claims.north@chp.example", SVToolMain.CHPlist.getEmail(SVToolMain.CHP))
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SettingsSavedAreReadBackAtTheNextStart()
+        Dim main = StartMain()
+        Dim dialog As New settings
+        dialog.Show()
+        dialog.TxtBoxPracticeName.Text = "Saved Practice"
+        dialog.txtBoxTotalBudget.Text = "1500"
+        SVToolMain.ServiceControls.getServiceChkbox("AntiCoag").Checked = False
+        SVToolMain.ServiceControls.getBudgetTxt("Alcohol Users").Text = "900"
+        dialog.SaveButton.PerformClick()
+        main.Close()
+
+        SVToolMain.PracticeName = ""
+        SVToolMain.totalAnnualBudget = 0
+        Dim restarted As New PribeLia.SVToolLocal
+        restarted.Show()
+        Assert.Equal("Saved Practice", SVToolMain.PracticeName)
+        Assert.Equal(1500D, SVToolMain.totalAnnualBudget)
+        Assert.False(SVToolMain.ServiceControls.getServiceState("AntiCoag"))
+        Assert.Equal(900D, SVToolMain.ServiceControls.getBudget("Alcohol Users"))
+        Assert.Equal("Run Alcohol Users", restarted.RunSplitButton.Text)
+        restarted.Close()
+        Registry.CurrentUser.DeleteSubKeyTree("SOFTWARE\Talrivik")
+    End Sub
+End Class
