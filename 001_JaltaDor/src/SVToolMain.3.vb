@@ -156,7 +156,7 @@ Partial Public Class SVToolMain
 
     'To highlight hot-track item with a gradient
     Private Sub BasePaintToolStrips(ByVal sender As System.Object, _
-  ByVal e As System.Windows.Forms.PaintEventArgs)
+  ByVal e As System.Windows.Forms.PaintEventArgs) Handles runToolStrip.Paint, rangeToolStrip.Paint
 
         PaintToolStrip(sender, e)
 

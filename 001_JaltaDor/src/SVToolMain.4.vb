@@ -637,6 +637,13 @@ Partial Public Class SVToolMain
         End If
     End Sub
 
+    ''' <summary>
+    ''' The end of year report: the tool returns to the start and audits the last financial year.
+    ''' </summary>
+    Private Sub EndOfYearReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEndOfYearRep.Click, menuEoYReport.Click
+        ResetTool(True)
+    End Sub
+
     Public Overridable Sub ResetServices()
     End Sub
 

@@ -22,6 +22,7 @@ Public Class SVToolLocal
         MyBase.New()
         localName = "PribeLia SV Tool"
         localVersion = My.Application.Info.Version.ToString(3)
+        CheckVersion = True
     End Sub
 
     ''' <summary>
