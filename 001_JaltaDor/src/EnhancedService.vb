@@ -225,7 +225,7 @@ Public MustInherit Class EnhancedService
             Return _DefaultState
         End Get
         Set(ByVal value As Boolean)
-            _DefaultState = True
+            _DefaultState = value
         End Set
     End Property
     Public Property Budget() As String
@@ -574,7 +574,7 @@ Public MustInherit Class EnhancedService
                         'Start date is after end date
                         If Not _TriggerErrors Is Nothing Then
                             Dim trgTreeNode As New TreeNode
-                            trgTreeNode.Text = "ReadCode dated after date recorded: " & NewRow("Surname") & ", " & NewRow("Forename") & ", " & _
+                            trgTreeNode.Text = "ReadCode dated after audit end: " & NewRow("Surname") & ", " & NewRow("Forename") & ", " & _
                                         "DOB: " & CDate(NewRow("DateOfBirth")).ToString("dd/MM/yyyy")
                             trgTreeNode.ToolTipText = "Date: " & CDate(NewRow("StartDate")).ToString("dd/MM/yyyy") & vbNewLine & _
                                         "Date Recorded: " & CDate(NewRow("DateRecorded")).ToString("dd/MM/yyyy") & vbNewLine & _

@@ -481,6 +481,11 @@ Partial Public Class SVToolMain
 
         If Not (currentNode Is Nothing) Then
             currentInfo = Nothing
+            ' The menu offers the patient of the main node above the clicked one, as ServiceTab
+            ' and forceClaim_Click find it.
+            Do Until currentNode.Level = 0 OrElse (TypeOf currentNode.Tag Is TreeInfo AndAlso CType(currentNode.Tag, TreeInfo).IsMainNode)
+                currentNode = currentNode.Parent
+            Loop
 
             If Not CObj(currentNode.Tag) Is Nothing Then
                 ' The tag's type name is checked first, so tags of other types are ignored rather

@@ -348,7 +348,6 @@ Partial Public Class SVToolMain
             Clinical & vbNewLine & vbNewLine &
             "Database Server: " & ServerName & vbCrLf & "Database Name:" & ReportsDB & vbCrLf & vbCrLf &
             Server & vbCrLf & vbCrLf &
-            Clinical &
             "Enabled Services:" & ActiveServices & vbCrLf & vbCrLf &
             "Available Services: " & ServiceList
             Return Message
@@ -400,7 +399,7 @@ Partial Public Class SVToolMain
 
     Public Sub checkForAddons()
         Dim AddonList As New Addons(False)
-        AddonList.Name = localName & " - Addons"
+        AddonList.Text = localName & " - Addons"
         If AddonList.AddonsFound Then
             AddonList.Show()
         End If
@@ -921,6 +920,7 @@ Partial Public Class SVToolMain
 
     Private Sub DataPumpRunLogToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataPumpRunLogToolStripMenuItem.Click
         Dim DPLogArray(0, 3) As String
+        LogRedim = False
         Dim MainDataSet As DataSet = RcData
         Dim SelectRows() As DataRow = MainDataSet.Tables("DPLog").Select("", "eventdate desc")
         If SelectRows.Length > 0 Then

@@ -67,6 +67,37 @@ Public Class AuditRunTests
         main.Close()
     End Sub
 
+    Private Shared Function AlcoholUsersTree() As TreeView
+        Return JaltaDor.ServiceTab.Trees.Single(Function(tree) tree.Name = "TreeView_AlcoholUsers")
+    End Function
+
+    <Fact>
+    Public Sub ShowErrorsListsATriggerDatedAfterTheAuditEnd()
+        Dim main = StartMain()
+        RunAudit(main, #4/1/2026#, #11/30/2026#)
+        main.ShowErrors.PerformClick()
+        Dim errors As TreeNode = AlcoholUsersTree().Nodes.Cast(Of TreeNode).Single(Function(node) node.Text = "Trigger Errors")
+        Assert.StartsWith("ReadCode dated after audit end: MURRAY, ", errors.Nodes(0).Text)
+        main.ShowErrors.PerformClick()
+        Assert.DoesNotContain(errors, AlcoholUsersTree().Nodes.Cast(Of TreeNode))
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DebugOnACriterionNodeDebugsItsPatient()
+        Dim main = StartMain()
+        RunAudit(main, #4/1/2026#, #11/30/2026#)
+        main.TabControlServices.SelectedTab = main.TabControlServices.TabPages("TabPage_AlcoholUsers")
+        Dim tree As TreeView = AlcoholUsersTree()
+        Dim patient As TreeNode = tree.Nodes(0).Nodes(1).Nodes(0)
+        Assert.StartsWith("STEWART", CType(patient.Tag, JaltaDor.TreeInfo).Surname)
+        tree.SelectedNode = patient.Nodes(0)
+        Dim debugged As Integer = 0
+        ModalWindowsOpenedBy(Sub() main.contextDebug.PerformClick(), Sub(window) debugged = main.RcData.Debug.Rows.Count)
+        Assert.True(debugged > 0)
+        main.Close()
+    End Sub
+
     <Fact>
     Public Sub FinancialYearRunsFromAprilToMarch()
         Assert.Equal(#4/1/2026#, JaltaDor.SVToolMain.yearStart(#3/31/2027#))

@@ -25,6 +25,21 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub DataPumpLogShowsTheSameRowsEachTimeItOpens()
+        Dim main = StartMain()
+        RunAudit(main, #4/1/2026#, #11/30/2026#)
+        Dim logs As New List(Of String)
+        For Each opening As Integer In {1, 2}
+            ModalWindowsOpenedBy(Sub() main.DataPumpRunLogToolStripMenuItem.PerformClick(), Sub(window) logs.Add(window.Controls("TextBox1").Text))
+        Next
+        Assert.Equal(2, logs.Count)
+        Assert.Equal(logs(0), logs(1))
+        'the heading and the sample's two runs of the data pump
+        Assert.Equal(3, logs(0).Split(New String() {vbCrLf}, StringSplitOptions.RemoveEmptyEntries).Length)
+        main.Close()
+    End Sub
+
+    <Fact>
     Public Sub SettingsSavedAreReadBackAtTheNextStart()
         Dim main = StartMain()
         Dim dialog As New settings

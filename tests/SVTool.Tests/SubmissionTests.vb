@@ -130,6 +130,16 @@ Public Class SubmissionTests
     End Sub
 
     <Fact>
+    Public Sub TestMailBodyNamesTheClinicalSystemOnce()
+        SVToolMain.availableServices = New List(Of SVToolMain.ServiceControls)
+        SVToolMain.CHPlist = New locationsList
+        SVToolMain.UseGPass = True
+        Dim body As String = SVToolMain.GetTestMailBody()
+        SVToolMain.UseGPass = False
+        Assert.Equal(2, Split(body, "Clinical System: GPass").Length)
+    End Sub
+
+    <Fact>
     Public Sub DefaultMailGoesThroughTheDefaultSettings()
         SVToolMain.UseDefaultMail = True
         Dim subject As String = "Default mail " & Guid.NewGuid().ToString("N")
@@ -164,22 +174,7 @@ Public Class SubmissionTests
     Public Sub EmptyServerShowsTheFailureAndReturnsFalse()
         SVToolMain.UseSMTPmail = True
         SVToolMain.MailServer = ""
-        Dim shown As String = ""
-        'closes the failure message, which would otherwise wait for a click
-        Dim closer As New Timer With {.Interval = 200}
-        AddHandler closer.Tick, Sub()
-                                    For Each box As Form In Application.OpenForms
-                                        If box.GetType().Name = "MessageBoxForm" And box.Text = "Email Error" Then
-                                            shown = box.Text
-                                            box.Close()
-                                            Exit For
-                                        End If
-                                    Next
-                                End Sub
-        closer.Start()
-
-        Assert.False(SVToolMain.sendEmail("claims@chp.example", "Monthly Submission", "", Nothing, Nothing))
-        closer.Stop()
-        Assert.Equal("Email Error", shown)
+        Dim shown As List(Of String) = ModalWindowsOpenedBy(Sub() Assert.False(SVToolMain.sendEmail("claims@chp.example", "Monthly Submission", "", Nothing, Nothing)))
+        Assert.Equal(New String() {"Email Error"}, shown.ToArray)
     End Sub
 End Class

@@ -53,6 +53,29 @@ Public Module TestProgram
     End Sub
 
     ''' <summary>
+    ''' Runs the action and closes every modal window it opens, after handing it to inspect, so
+    ''' that a wrong outcome fails the test instead of waiting for a click. Returns the captions of
+    ''' the windows it closed.
+    ''' </summary>
+    Public Function ModalWindowsOpenedBy(ByVal action As Action, Optional ByVal inspect As Action(Of Form) = Nothing) As List(Of String)
+        Dim opened As New List(Of String)
+        Using closer As New System.Windows.Forms.Timer With {.Interval = 200}
+            AddHandler closer.Tick, Sub()
+                                        For Each window As Form In New ArrayList(Application.OpenForms)
+                                            If window.Modal Then
+                                                opened.Add(window.Text)
+                                                If inspect IsNot Nothing Then inspect(window)
+                                                window.Close()
+                                            End If
+                                        Next
+                                    End Sub
+            closer.Start()
+            action()
+        End Using
+        Return opened
+    End Function
+
+    ''' <summary>
     ''' The rows of a table that belong to one service.
     ''' </summary>
     Public Function RowsOf(ByVal table As DataTable, ByVal service As String) As DataRow()

@@ -10,27 +10,6 @@ Public Class VendorWebTests
     ''' </summary>
     Private Const ToolName As String = "PribeLia SV Tool"
 
-    ''' <summary>
-    ''' Runs the action and closes every modal window it opens, so that a wrong outcome fails the
-    ''' test instead of waiting for a click. Returns the captions of the windows it closed.
-    ''' </summary>
-    Private Shared Function ModalWindowsOpenedBy(ByVal action As Action) As List(Of String)
-        Dim opened As New List(Of String)
-        Using closer As New Timer With {.Interval = 200}
-            AddHandler closer.Tick, Sub()
-                                        For Each window As Form In New ArrayList(Application.OpenForms)
-                                            If window.Modal Then
-                                                opened.Add(window.Text)
-                                                window.Close()
-                                            End If
-                                        Next
-                                    End Sub
-            closer.Start()
-            action()
-        End Using
-        Return opened
-    End Function
-
     <Fact>
     Public Sub CheckForUpdatesKeepsQuietWhenTheStandInListsThisVersion()
         ' Run as at start-up (reportIfLatest off): only an update on offer would open a window.
@@ -52,6 +31,16 @@ Public Class VendorWebTests
             Next
             Assert.Equal(New String() {"Practice Summary Reports 1.2", "Claims Calendar 1.0.3"}, names.ToArray)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub AddonsMenuShowsTheListUnderTheToolsName()
+        Dim main = StartMain()
+        main.CheckForAddonsToolStripMenuItem.PerformClick()
+        Dim list As Addons = Application.OpenForms.OfType(Of Addons).Single()
+        Assert.Equal("PribeLia SV Tool - Addons", list.Text)
+        list.Close()
+        main.Close()
     End Sub
 
     <Fact>
