@@ -128,12 +128,43 @@ Public Class TreeInfo
 
     ''' <summary>
     ''' Adds a Data Entry item titled Title for the read code and its term id; Message is what the
-    ''' user is told before the code is written.
+    ''' user is told before the code is written. A click on the item writes it (InsertReadCode).
     ''' </summary>
     Public Sub AddReadCodeInsert(ByVal ReadCode As String, ByVal TermID As String, ByVal Title As String, ByVal Message As String)
         Dim item As New MenuItem(Title)
         item.Tag = New ReadCodeInsert(ReadCode, TermID, Message)
+        AddHandler item.Click, AddressOf InsertReadCode
         _ReadCodeInsertMenus.Add(item)
+    End Sub
+
+    ''' <summary>
+    ''' Asks for the event's date, showing the item's message, then writes the item's read code to
+    ''' this patient's record in the clinical system and says how that went. Once it is written the
+    ''' patient offers no more data entry.
+    ''' </summary>
+    Private Sub InsertReadCode(ByVal sender As Object, ByVal e As EventArgs)
+        Dim item As MenuItem = CType(sender, MenuItem)
+        Dim insert As ReadCodeInsert = CType(item.Tag, ReadCodeInsert)
+        If Not SVToolMain.UseGPass Then Exit Sub
+
+        Dim datePicker As New DatePopup
+        datePicker.Text = item.Text
+        datePicker.InfoText = insert.Message
+        datePicker.SelectedDate = Today
+        datePicker.ShowDialog()
+        If Not datePicker.Result Then Exit Sub
+
+        Select Case New sGpass().SubmitReadCode(Surname, Forename, DateOfBirth, CHINumber, insert.ReadCode, insert.TermID, item.Text, datePicker.SelectedDate.Date)
+            Case 0
+                AllowInserts = False
+                MessageBox.Show("The read code " & insert.ReadCode & " has been added to the record of " & NodeText() & " on " & datePicker.SelectedDate.ToString("dd/MM/yyyy") & ".", item.Text)
+            Case 1
+                MessageBox.Show("The patient " & NodeText() & " could not be found in the clinical system. Nothing has been added.", item.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Case 2
+                MessageBox.Show("The record of " & NodeText() & " is in use in the clinical system. Nothing has been added; please try again once the record has been closed.", item.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Case Else
+                MessageBox.Show("The read code could not be added to the record of " & NodeText() & ": the clinical system reported an error.", item.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Select
     End Sub
 #End Region
 
