@@ -170,9 +170,86 @@ Partial Public Class SVToolMain
         Dim BindNotes As String = createXML(True)
         Output = ""
         Dim submissionemail As String = CHPlist.getEmail(CHP)
-        sendEmail(submissionemail, "Monthly Submission", Output, BindNotes, Nothing)
+        Dim receipt() As String = Nothing
+        If EnableReceiptEmail And ReceiptEmail <> "" Then receipt = New String() {ReceiptEmail}
+        sendEmail(submissionemail, "Monthly Submission", Output, BindNotes, receipt)
 
         Me.BringToFront()
+    End Sub
+
+    ''' <summary>
+    ''' Fills the Submit table from the claims left in the Export table, with the practice's name
+    ''' and code on each row. Rows from an earlier submission are cleared first.
+    ''' </summary>
+    Public Sub popSubmit()
+        RcData.Submit.Clear()
+        For Each claim As DataRow In RcData.Export.Select()
+            Dim newRow As DataRow = RcData.Submit.NewRow
+            If Not IsDBNull(claim("StartDate")) Then newRow("Date") = CDate(claim("StartDate")).ToString("dd/MM/yyyy")
+            newRow("CHINumber") = claim("CHINumber")
+            newRow("Service") = claim("Service")
+            newRow("Code") = claim("ServiceCode")
+            newRow("Amount1") = claim("Payment1")
+            newRow("Amount2") = claim("Payment2")
+            newRow("Amount3") = claim("Payment3")
+            newRow("TotalAmount") = claim("TotalPayment")
+            newRow("Practice") = PracticeName
+            newRow("PracticeCode") = PracticeCode
+            newRow("Encounter") = claim("EncounterKey")
+            RcData.Submit.Rows.Add(newRow)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Writes the submission file: the practice's details and the rows of the Submit table, in
+    ''' SubmissionDir, named from the practice code and the audit end date. A file of that name is
+    ''' replaced.
+    ''' </summary>
+    ''' <param name="ForSubmission">True when the file goes with the submission e-mail; False
+    ''' (Export) tells the user where it was saved.</param>
+    ''' <returns>The path of the file, or "" when it could not be written.</returns>
+    Public Function createXML(ByVal ForSubmission As Boolean) As String
+        Dim SubmitFile As String = ""
+        Try
+            SubmitFile = Path.Combine(SubmissionDir, PracticeCode & "_" & AuditEnd.ToString("yyyyMMdd") & ".xml")
+            Dim w As New XmlTextWriter(SubmitFile, Encoding.UTF8)
+            w.Formatting = Formatting.Indented
+            w.Indentation = 4
+            w.WriteStartDocument()
+            w.WriteStartElement("Submission")
+            w.WriteStartElement("PracticeDetails")
+            w.WriteElementString("PracticeName", PracticeName)
+            w.WriteElementString("PracticeCode", PracticeCode)
+            w.WriteElementString("CHP", CHP)
+            w.WriteElementString("AuditStart", AuditStart.ToString("dd/MM/yyyy"))
+            w.WriteElementString("AuditEnd", AuditEnd.ToString("dd/MM/yyyy"))
+            w.WriteEndElement()
+            RcData.Submit.WriteXml(w)
+            w.WriteEndElement()
+            w.Close()
+        Catch ex As Exception
+            MessageBox.Show("The submission file could not be saved." & vbCrLf & vbCrLf & ex.Message, "Submission file", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return ""
+        End Try
+        If Not ForSubmission Then
+            MessageBox.Show("The submission file has been saved as" & vbCrLf & SubmitFile, "Submission file", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+        Return SubmitFile
+    End Function
+
+    Private Sub btnExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExport.Click
+        popSubmit()
+        createXML(False)
+    End Sub
+
+    ''' <summary>
+    ''' The Delete button of a claim's row takes the claim out of the Export table, so it is
+    ''' neither exported nor submitted.
+    ''' </summary>
+    Private Sub ExportDataGridView_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles ExportDataGridView.CellContentClick
+        If e.RowIndex >= 0 AndAlso ExportDataGridView.Columns(e.ColumnIndex) Is Delete Then
+            ExportBindingSource1.RemoveAt(e.RowIndex)
+        End If
     End Sub
 
     Public Sub CheckForUpdates(ByVal Optional reportIfLatest As Boolean = False)
@@ -388,6 +465,33 @@ Partial Public Class SVToolMain
         checkForAddons()
     End Sub
 
+    Private Sub MenuEOYrun_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuEOYrun.Click
+        Dim EOY As New EOYDownloader(localName)
+        EOY.RunEOY(True)
+    End Sub
+
+    Private Sub MenuForceEOYUpdate_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuForceEOYUpdate.Click
+        ' The module on disk is put aside, so a new downloader finds none and downloads it again.
+        Dim EOY As New EOYDownloader(localName)
+        If EOY.Available Then
+            EOY.DeleteModule()
+            EOY.Dispose()
+            EOY = New EOYDownloader(localName)
+            EOY.RunEOY(True)
+        End If
+    End Sub
+
+    Private Sub SVToolMain_WebLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The local part class may set NewsURL and CheckVersion before the form loads.
+        If NewsURL <> "" Then
+            NewsUri = New UriBuilder(NewsURL)
+            WebBrowserNews.Navigate(NewsUri.Uri)
+        End If
+        If CheckVersion Then
+            CheckForUpdates()
+        End If
+    End Sub
+
     Private Sub WebBrowserNews_Navigated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserNavigatedEventArgs) Handles WebBrowserNews.Navigated
         If NavComplete = False Then
             If Not WebBrowserNews.DocumentTitle = "Talrivik News" Then
@@ -412,6 +516,117 @@ Partial Public Class SVToolMain
             Else
                 Return ""
             End If
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Sends a mail by the chosen method: Outlook, SMTP (MailServer, MailPort, MailUserName,
+    ''' MailPassword, MailUseSSL, from UserEmail) or the default mail settings that GetWebMail
+    ''' fetches (EmailDefaultServer, EmailDefaultPort and EmailDefaultUseSSL when there are none).
+    ''' When the SMTP server refuses the credentials, EmailAuthentication asks for them again.
+    ''' A failure is shown to the user.
+    ''' </summary>
+    ''' <param name="toAddress">Address the mail goes to.</param>
+    ''' <param name="subject">Subject line.</param>
+    ''' <param name="body">Plain text of the mail.</param>
+    ''' <param name="Attachment">Path of the file to attach (Nothing or "" for none), or the settings
+    ''' dialog: a test mail is sent with the dialog's unsaved mail settings.</param>
+    ''' <param name="CopyTo">Addresses that get a copy; Nothing or empty for none.</param>
+    ''' <returns>True when the mail went.</returns>
+    Public Shared Function sendEmail(ByVal toAddress As String, ByVal subject As String, ByVal body As String, ByVal Attachment As Object, Optional ByVal CopyTo() As String = Nothing) As Boolean
+        Dim SettingsForm As settings = TryCast(Attachment, settings)
+        Dim AttachFile As String = ""
+        If SettingsForm Is Nothing And Not Attachment Is Nothing Then AttachFile = Attachment.ToString
+        Dim Copies As String = ""
+        If Not CopyTo Is Nothing Then Copies = Join(CopyTo, ",")
+        Dim byOutlook As Boolean = UseOutlook
+        Dim bySMTP As Boolean = UseSMTPmail
+        If Not SettingsForm Is Nothing Then
+            byOutlook = SettingsForm.RadioBtnOutlook.Checked
+            bySMTP = SettingsForm.RadioBtnSMTP.Checked
+        End If
+
+        Try
+            If byOutlook Then
+                Dim olApp As Object = CreateObject("Outlook.Application")
+                Dim olMail As Object = olApp.CreateItem(0)                                  '0 = mail item
+                olMail.To = toAddress
+                If Copies <> "" Then olMail.CC = Copies
+                olMail.Subject = subject
+                olMail.Body = body
+                If AttachFile <> "" Then olMail.Attachments.Add(AttachFile)
+                olMail.Send()
+                Return True
+            End If
+
+            Dim Server As String = EmailDefaultServer
+            Dim Port As String = EmailDefaultPort
+            Dim SSL As Boolean = EmailDefaultUseSSL
+            Dim FromAddress As String = UserEmail
+            Dim UserName As String = ""
+            Dim Password As String = ""
+            If bySMTP And SettingsForm Is Nothing Then
+                Server = MailServer
+                Port = MailPort
+                SSL = MailUseSSL
+                UserName = MailUserName
+                Password = MailPassword
+            ElseIf bySMTP Then
+                Server = SettingsForm.TxtBoxMailServer.Text
+                Port = SettingsForm.NumTxtPort.Text
+                SSL = SettingsForm.ChkSSL.Checked
+                FromAddress = SettingsForm.txtBoxEmail.Text
+                UserName = SettingsForm.TxtBoxMailUser.Text
+                Password = SettingsForm.TxtBoxMailPW.Text
+            Else
+                'default mail: <EmailSettings> with <server>, <port>, <ssl> and <from>
+                Dim SettingsFile As String = GetWebMail()
+                If SettingsFile <> "" Then
+                    Dim MailXML As New XmlDocument
+                    MailXML.XmlResolver = Nothing
+                    MailXML.Load(SettingsFile)
+                    Server = MailXML.DocumentElement.Item("server").InnerText
+                    Port = MailXML.DocumentElement.Item("port").InnerText
+                    SSL = CBool(MailXML.DocumentElement.Item("ssl").InnerText)
+                    FromAddress = MailXML.DocumentElement.Item("from").InnerText
+                End If
+            End If
+
+            Dim Message As New Mail.MailMessage(FromAddress, toAddress, subject, body)
+            If Copies <> "" Then Message.CC.Add(Copies)
+            If AttachFile <> "" Then Message.Attachments.Add(New Mail.Attachment(AttachFile))
+            Dim Client As New Mail.SmtpClient(Server)
+            If Port <> "" Then Client.Port = CInt(Port)                                    'empty: the SMTP default (25)
+            Client.EnableSsl = SSL
+            While True
+                If UserName <> "" Then Client.Credentials = New NetworkCredential(UserName, Password)
+                Try
+                    Client.Send(Message)
+                    Exit While
+                Catch ex As Mail.SmtpException When bySMTP And (CInt(ex.StatusCode) = 530 Or CInt(ex.StatusCode) = 535)
+                    'authentication required or refused: ask for the address, account and password
+                    Dim Authentication As New EmailAuthentication(FromAddress, UserName)
+                    If Authentication.ShowDialog() <> DialogResult.OK Then Return False
+                    FromAddress = Authentication.EmailAddress
+                    UserName = Authentication.AccountName
+                    Password = Authentication.AccountPassword
+                    Message.From = New Mail.MailAddress(FromAddress)
+                    If SettingsForm Is Nothing Then
+                        UserEmail = FromAddress
+                        MailUserName = UserName
+                        MailPassword = Password
+                    Else
+                        SettingsForm.txtBoxEmail.Text = FromAddress
+                        SettingsForm.TxtBoxMailUser.Text = UserName
+                        SettingsForm.TxtBoxMailPW.Text = Password
+                    End If
+                End Try
+            End While
+            Message.Dispose()
+            Return True
+        Catch ex As Exception
+            MessageBox.Show("The email could not be sent, please check the email settings and try again." & vbCrLf & vbCrLf & ex.Message, "Email Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
         End Try
     End Function
 
@@ -480,6 +695,9 @@ Partial Public Class SVToolMain
         QueryScripts = New ScriptList
         ES_labelStatus = LabelStatus
         ES_statusPanel = PanelStatus
+        ' Mono makes a hidden control's window on the thread that first shows it, and the status
+        ' panel is first shown from the audit thread; so its windows are made here, on this one.
+        Dim statusHandles() As IntPtr = {PanelStatus.Handle, LabelStatus.Handle}
         CHPlist = New locationsList
         CHPlist.addCHP("North CHP", "claims.north@chp.example")
         CHPlist.addCHP("South CHP", "claims.south@chp.example")
@@ -605,7 +823,6 @@ Partial Public Class SVToolMain
         Dim message As String = ""
         If e.Error IsNot Nothing Then queryErrorTables.Add(e.Error.Message)
         If auditRun Then
-            AuditNoPatients.Clear()
             addRunMenuItems()
             For Each service As EnhancedService In EnhancedServices
                 If service.AuditComplete Then
@@ -615,13 +832,14 @@ Partial Public Class SVToolMain
                         service.createNodes()
                         service.renderOutput()
                         service.AddReportToMenu(ReportsMenu)
+                        If service.NoPatients Then AuditNoPatients.Add(service.ServiceName)
                     End If
-                    If service.NoPatients Then AuditNoPatients.Add(service.ServiceName)
                 End If
             Next
             If submissionAudit And Not TabControlServices.TabPages.Contains(TabPageExport) Then
                 TabControlServices.TabPages.Add(TabPageExport)
             End If
+            TabControlServices.Show()
             RunMenu.Enabled = True
             ReportsMenu.Enabled = True
             MenuItemReset.Enabled = True
