@@ -26,12 +26,13 @@ Public Class ClinicalSystemTests
 
     <Fact>
     Public Sub SubmitReadCodeWritesTheCodeToTheFoundPatient()
-        ' P003 STEWART, the sample's Data Entry candidate, completing Alcohol Users.
-        Dim before As Integer = ReadCodeRows("P003", "9k12.").Rows.Count
-        Dim result As Integer = New sGpass().SubmitReadCode("STEWART", "ROBERT", New Date(1970, 11, 10), "1011702468", "9k12.", "YanOX", "Complete Alcohol Users Enhanced Service", New Date(2026, 11, 20))
+        ' Alcohol Users' completion code, for P009 PATERSON, who is on no service: the audits that
+        ' other tests run on the same database stay as the sample has them.
+        Dim before As Integer = ReadCodeRows("P009", "9k12.").Rows.Count
+        Dim result As Integer = New sGpass().SubmitReadCode("PATERSON", "EWAN", New Date(1990, 2, 14), "1402907788", "9k12.", "YanOX", "Complete Alcohol Users Enhanced Service", New Date(2026, 11, 20))
 
         Assert.Equal(0, result)
-        Dim rows As DataTable = ReadCodeRows("P003", "9k12.")
+        Dim rows As DataTable = ReadCodeRows("P009", "9k12.")
         Assert.Equal(before + 1, rows.Rows.Count)
         Assert.Equal("YanOX", rows.Rows(rows.Rows.Count - 1)("Extension"))
         Assert.Equal(New Date(2026, 11, 20), rows.Rows(rows.Rows.Count - 1)("StartDate"))
