@@ -124,7 +124,7 @@ Partial Class EmailForceClaim
         Me.MinimizeBox = False
         Me.Name = "EmailForceClaim"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Force claim"
         Me.ResumeLayout(False)
         Me.PerformLayout()
