@@ -22,7 +22,7 @@ as_owner() {
 if [ ! -f "$DIR/PG_VERSION" ]; then
     mkdir -p "$DIR"
     if [ "$(id -u)" = 0 ]; then chown postgres "$DIR"; fi
-    as_owner "$BIN/initdb" -D "$DIR" -A trust -U postgres >/dev/null
+    as_owner "$BIN/initdb" -D "$DIR" -A trust -U postgres --no-locale -E UTF8 >/dev/null
 fi
 if ! as_owner "$BIN/pg_ctl" -D "$DIR" status >/dev/null 2>&1; then
     as_owner "$BIN/pg_ctl" -D "$DIR" -o "-p $PORT -c listen_addresses=127.0.0.1 -k $DIR" \
