@@ -480,17 +480,6 @@ Partial Public Class SVToolMain
         End If
     End Sub
 
-    Private Sub SVToolMain_WebLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The local part class may set NewsURL and CheckVersion before the form loads.
-        If NewsURL <> "" Then
-            NewsUri = New UriBuilder(NewsURL)
-            WebBrowserNews.Navigate(NewsUri.Uri)
-        End If
-        If CheckVersion Then
-            CheckForUpdates()
-        End If
-    End Sub
-
     Private Sub WebBrowserNews_Navigated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserNavigatedEventArgs) Handles WebBrowserNews.Navigated
         If NavComplete = False Then
             If Not WebBrowserNews.DocumentTitle = "Talrivik News" Then
@@ -731,6 +720,14 @@ Partial Public Class SVToolMain
         initServices()
         ReadSettings()
         LabelVersion.Text = "Version: " & localVersion
+        ' The local part class may set NewsURL and CheckVersion before the form loads.
+        If NewsURL <> "" Then
+            NewsUri = New UriBuilder(NewsURL)
+            WebBrowserNews.Navigate(NewsUri.Uri)
+        End If
+        If CheckVersion Then
+            CheckForUpdates()
+        End If
         ResetTool()
         If ServerName = "" Or ReportsDB = "" Then
             gotoSettings(True, True)

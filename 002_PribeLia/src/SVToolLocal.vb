@@ -51,7 +51,6 @@ Public Class SVToolLocal
             AntiCoagControls.runSplitBtnItem = AntiCoagRunButton
             availableServices.Add(AntiCoagControls)
         End If
-        If AntiCoag Is Nothing Then ResetServices()
 
         If AntiCoagControls.settingsChkBox.Checked Then
             QueryReadcodes.AddTrigger(AntiCoagName, 1, AntiCoag.GetTriggers)
