@@ -1,18 +1,20 @@
 #!/bin/bash
 # Sourced by run-tests.sh and run-program.sh: starts the stand-ins that the program and the tests
 # need, each from its own folder here, and points the environment at them.
-#   a display     Xvfb on $DISPLAY (default :99) when none is set
+#   a display     Xvfb on a free display when none is set or its server has stopped
 #   db/           the reporting database (PostgreSQL on 127.0.0.1:5433, re-created fresh)
 #   smtp/         the SMTP sink on 127.0.0.1:2525
 #   web/          the vendor's web addresses, reached through http_proxy
 STUBS=$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)
 export LANG=en_GB.UTF-8 MONO_IOMAP=all
-if [ -z "$DISPLAY" ]; then
-    export DISPLAY=:99
-fi
-if ! [ -e "/tmp/.X11-unix/X${DISPLAY#:}" ]; then
-    Xvfb "$DISPLAY" -screen 0 1280x1024x24 >/dev/null 2>&1 &
-    sleep 2
+# A local display counts only while the X server in its lock file runs: a stopped one leaves its
+# socket and lock behind.
+xpid=$(tr -d ' ' < "/tmp/.X${DISPLAY#:}-lock" 2>/dev/null || true)
+if [ -z "$DISPLAY" ] || { [ "${DISPLAY#:}" != "$DISPLAY" ] && ! grep -qs '^X' "/proc/$xpid/comm"; }; then
+    displayfile=$(mktemp)
+    Xvfb -displayfd 3 -screen 0 1280x1024x24 3>"$displayfile" >/dev/null 2>&1 &
+    for i in $(seq 100); do [ -s "$displayfile" ] && break; sleep 0.1; done
+    export DISPLAY=:$(tr -d '\n' < "$displayfile")
 fi
 bash "$STUBS/db/start.sh"
 export SMTP_SINK_LOG=${SMTP_SINK_LOG:-${TMPDIR:-/tmp}/smtp-sink.log}

@@ -24,7 +24,9 @@ if [ ! -f "$DIR/PG_VERSION" ]; then
     if [ "$(id -u)" = 0 ]; then chown postgres "$DIR"; fi
     as_owner "$BIN/initdb" -D "$DIR" -A trust -U postgres --no-locale -E UTF8 >/dev/null
 fi
-if ! as_owner "$BIN/pg_ctl" -D "$DIR" status >/dev/null 2>&1; then
+# Asked by port, not by pid file: a server stopped with the machine leaves its pid behind.
+if ! "$BIN/pg_isready" -q -h 127.0.0.1 -p "$PORT"; then
+    rm -f "$DIR/postmaster.pid"
     as_owner "$BIN/pg_ctl" -D "$DIR" -o "-p $PORT -c listen_addresses=127.0.0.1 -k $DIR" \
         -l "$DIR/server.log" -w start >/dev/null
 fi

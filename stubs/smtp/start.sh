@@ -8,8 +8,8 @@ HOST="${SMTP_SINK_HOST:-127.0.0.1}"
 PORT="${SMTP_SINK_PORT:-2525}"
 LOG="${SMTP_SINK_LOG:-${TMPDIR:-/tmp}/smtp-sink.log}"
 PIDFILE="$LOG.pid"
-if [ -f "$PIDFILE" ] && kill -0 "$(cat "$PIDFILE")" 2>/dev/null; then
-    echo "SMTP sink already running (pid $(cat "$PIDFILE")) on $HOST:$PORT, log $LOG"
+if python3 -c "import socket; socket.create_connection(('$HOST', $PORT), 1).close()" 2>/dev/null; then
+    echo "SMTP sink already running on $HOST:$PORT, log $LOG"
     exit 0
 fi
 mkdir -p "$(dirname "$LOG")"

@@ -6,7 +6,7 @@ cd "$(dirname "$0")" || exit 1
 PORT=${WEB_STUB_PORT:-8765}
 PIDFILE=${WEB_STUB_PIDFILE:-${TMPDIR:-/tmp}/svtool-web-$PORT.pid}
 LOG=${WEB_STUB_LOG:-${TMPDIR:-/tmp}/svtool-web-$PORT.log}
-if [ -f "$PIDFILE" ] && kill -0 "$(cat "$PIDFILE")" 2>/dev/null; then
+if python3 -c "import socket,sys; socket.create_connection(('127.0.0.1', int(sys.argv[1])), 1)" "$PORT" 2>/dev/null; then
     exit 0
 fi
 python3 server.py "$PORT" >>"$LOG" 2>&1 &
