@@ -9,7 +9,7 @@ STUBS=$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)
 export LANG=en_GB.UTF-8 MONO_IOMAP=all
 # A local display counts only while the X server in its lock file runs: a stopped one leaves its
 # socket and lock behind.
-xpid=$(tr -d ' ' < "/tmp/.X${DISPLAY#:}-lock" 2>/dev/null || true)
+xpid=$(tr -d ' ' 2>/dev/null < "/tmp/.X${DISPLAY#:}-lock" || true)
 if [ -z "$DISPLAY" ] || { [ "${DISPLAY#:}" != "$DISPLAY" ] && ! grep -qs '^X' "/proc/$xpid/comm"; }; then
     displayfile=$(mktemp)
     Xvfb -displayfd 3 -screen 0 1280x1024x24 3>"$displayfile" >/dev/null 2>&1 &
