@@ -7,10 +7,10 @@
 #   web/          the vendor's web addresses, reached through http_proxy
 STUBS=$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)
 export LANG=en_GB.UTF-8 MONO_IOMAP=all
-# A local display counts only while the X server in its lock file runs: a stopped one leaves its
-# socket and lock behind.
-xpid=$(tr -d ' ' 2>/dev/null < "/tmp/.X${DISPLAY#:}-lock" || true)
-if [ -z "$DISPLAY" ] || { [ "${DISPLAY#:}" != "$DISPLAY" ] && ! grep -qs '^X' "/proc/$xpid/comm"; }; then
+# A local display counts only while its X server answers: a stopped one leaves its socket behind.
+xscreen=${DISPLAY#:}
+if [ -z "$DISPLAY" ] || { [ "${DISPLAY#:}" != "$DISPLAY" ] &&
+    ! python3 -c "import socket,sys; socket.socket(socket.AF_UNIX).connect(sys.argv[1])" "/tmp/.X11-unix/X${xscreen%.*}" 2>/dev/null; }; then
     displayfile=$(mktemp)
     Xvfb -displayfd 3 -screen 0 1280x1024x24 3>"$displayfile" >/dev/null 2>&1 &
     for i in $(seq 100); do [ -s "$displayfile" ] && break; sleep 0.1; done
