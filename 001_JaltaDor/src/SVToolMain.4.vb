@@ -582,7 +582,8 @@ Partial Public Class SVToolMain
 
             Dim Message As New Mail.MailMessage(FromAddress, toAddress, subject, body)
             If Copies <> "" Then Message.CC.Add(Copies)
-            If AttachFile <> "" Then Message.Attachments.Add(New Mail.Attachment(AttachFile))
+            'read into memory: under Mono, disposing the message leaves a file attachment open
+            If AttachFile <> "" Then Message.Attachments.Add(New Mail.Attachment(New MemoryStream(File.ReadAllBytes(AttachFile)), Path.GetFileName(AttachFile)))
             Dim Client As New Mail.SmtpClient(Server)
             If Port <> "" Then Client.Port = CInt(Port)                                    'empty: the SMTP default (25)
             Client.EnableSsl = SSL
@@ -648,6 +649,7 @@ Partial Public Class SVToolMain
         DTPEnd.Value = Now.Date
         DTPEnd.Enabled = True
         If TabControlServices.TabPages.Count <> 1 Then
+            TabControlServices.Focus()                                                  'Mono: focus in a removed page makes Clear throw
             TabControlServices.TabPages.Clear()
             TabControlServices.Hide()
         End If

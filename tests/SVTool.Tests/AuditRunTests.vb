@@ -35,7 +35,7 @@ Public Class AuditRunTests
     End Sub
 
     <Fact>
-    Public Sub RunAuditsBothServicesAndASecondRunAfterResetGivesTheSame()
+    Public Sub RunAuditsBothServicesAndASecondRunAfterResetFromAFocusedTreeGivesTheSame()
         Dim main = StartMain()
         RunAudit(main, #4/1/2026#, #11/30/2026#)
         Assert.True(main.RcData.Triggers.Rows.Count > 0)
@@ -45,6 +45,9 @@ Public Class AuditRunTests
         AssertSampleResults(main)
         Assert.True(main.ReportsMenu.Enabled And main.MenuItemReset.Enabled)
 
+        'as after a click on a patient: the focus is in the tab that the reset removes
+        main.TabControlServices.SelectedTab = main.TabControlServices.TabPages("TabPage_AlcoholUsers")
+        Assert.True(AlcoholUsersTree().Focus())
         main.ResetTool()
         Assert.True(main.PanelRun.Visible)
         Assert.Equal(0, main.RcData.Export.Rows.Count)

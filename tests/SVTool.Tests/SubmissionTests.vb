@@ -114,6 +114,34 @@ Public Class SubmissionTests
     End Sub
 
     <Fact>
+    Public Sub ASecondSubmissionOfTheMonthRewritesAndSendsTheFileTheFirstMailed()
+        SVToolMain.CHPlist = New locationsList
+        SVToolMain.CHPlist.addCHP("Test CHP", "claims@chp.example")
+        SVToolMain.CHP = "Test CHP"
+        SVToolMain.UseSMTPmail = True
+        AddClaim("0101500001", "Alcohol Users", New Date(2024, 3, 5), 25, 0)
+        Dim outbox As String = Path.Combine(Folder, "outlook")
+        Dim standinDir As String = Environment.GetEnvironmentVariable("OUTLOOK_STANDIN_DIR")
+        Environment.SetEnvironmentVariable("OUTLOOK_STANDIN_DIR", outbox)
+
+        Dim shown As List(Of String)
+        Try
+            shown = ModalWindowsOpenedBy(Sub()
+                                             MainForm.sendSubmission()
+                                             SVToolMain.UseSMTPmail = False
+                                             SVToolMain.UseOutlook = True
+                                             MainForm.sendSubmission()
+                                         End Sub)
+        Finally
+            Environment.SetEnvironmentVariable("OUTLOOK_STANDIN_DIR", standinDir)
+        End Try
+
+        Assert.Empty(shown)
+        Assert.NotEqual("", SinkMessage("filename=" & SVToolMain.PracticeCode & "_20240331.xml"))
+        Assert.Contains("Attachment: " & SVToolMain.PracticeCode & "_20240331.xml", File.ReadAllText(Assert.Single(Directory.GetFiles(outbox, "*.txt"))))
+    End Sub
+
+    <Fact>
     Public Sub TestMailUsesTheSettingsDialogsUnsavedValues()
         SVToolMain.UseOutlook = True
         Dim subject As String = "Test mail " & Guid.NewGuid().ToString("N")
