@@ -713,6 +713,7 @@ Partial Public Class SVToolMain
         contextExtras.Name = "Data Entry"
         TreeContextMenu.MenuItems.Clear()
         TreeContextMenu.MenuItems.AddRange(New MenuItem() {contextDebug, contextClaim, ContextEmailClaim, contextExtras, contextColapse})
+        menuPrintBlankClaim.Visible = EnablePrintForcedClaims
 
         menuAllFails = New ToolStripMenuItem("All fails")
         menuFinSummary = New ToolStripMenuItem("Financial summary")
@@ -730,6 +731,9 @@ Partial Public Class SVToolMain
         If CheckVersion Then
             CheckForUpdates()
         End If
+        Using EOY As New EOYDownloader(localName)
+            MenuEOYModule.Visible = EOY.Available
+        End Using
         ResetTool()
         If ServerName = "" Or ReportsDB = "" Then
             gotoSettings(True, True)

@@ -17,6 +17,10 @@ Public Class SVToolLocal
     Private Const AntiCoagName As String = "AntiCoag"
     Private WithEvents AntiCoagRunMenu As New ToolStripMenuItem("Anti-Coagulation")
     Private WithEvents AntiCoagRunButton As New ToolStripMenuItem("Run only Anti-Coagulation")
+    ''' <summary>
+    ''' The Reports submenu that the last Anti-Coagulation run added; a reset takes it away.
+    ''' </summary>
+    Private AntiCoagReports As ToolStripItem
 
     Public Sub New()
         MyBase.New()
@@ -83,6 +87,7 @@ Public Class SVToolLocal
             AntiCoag.createNodes()
             AntiCoag.renderOutput()
             AntiCoag.AddReportMenu(ReportsMenu)
+            AntiCoagReports = ReportsMenu.DropDownItems(ReportsMenu.DropDownItems.Count - 1)
             removeRunMenuItem(AntiCoagName)
         End If
     End Sub
@@ -94,6 +99,7 @@ Public Class SVToolLocal
     End Sub
 
     Public Overrides Sub ResetServices()
+        If AntiCoagReports IsNot Nothing Then ReportsMenu.DropDownItems.Remove(AntiCoagReports)
         AntiCoag = New hi_AntiCoagulation(RcData, AuditTables.AntiCoagPatients, treeImageList, ShowErrors)
     End Sub
 

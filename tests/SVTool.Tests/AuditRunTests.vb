@@ -53,6 +53,7 @@ Public Class AuditRunTests
         Assert.Equal(0, main.RcData.Export.Rows.Count)
         RunAudit(main, #4/1/2026#, #11/30/2026#)
         AssertSampleResults(main)
+        Assert.Single(main.ReportsMenu.DropDownItems.Cast(Of ToolStripItem).Where(Function(item) item.Text = "Anti-Coagulation"))
         Assert.Equal(1, JaltaDor.SVToolMain.EnhancedServices.Count)
         Assert.Equal(2, JaltaDor.SVToolMain.availableServices.Count)
         main.Close()

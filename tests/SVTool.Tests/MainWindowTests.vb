@@ -19,6 +19,9 @@ Public Class MainWindowTests
             Assert.NotNull(SVToolMain.TreeContextMenu.MenuItems(name))
         Next
         Assert.Contains(main.menuFinSummary, main.ReportsMenu.DropDownItems.Cast(Of ToolStripItem))
+        'the vendor's stand-in offers the end-of-year module to this tool; no force claim prints here
+        Assert.True(main.MenuEOYModule.Available)
+        Assert.False(main.menuPrintBlankClaim.Available)
         Assert.Equal("North CHP", SVToolMain.CHP)
         Assert.Equal("claims.north@chp.example", SVToolMain.CHPlist.getEmail(SVToolMain.CHP))
         main.Close()
