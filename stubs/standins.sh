@@ -5,6 +5,7 @@
 #   db/           the reporting database (PostgreSQL on 127.0.0.1:5433, re-created fresh)
 #   smtp/         the SMTP sink on 127.0.0.1:2525
 #   web/          the vendor's web addresses, reached through http_proxy
+#   explorer/     Windows Explorer opening a web page, first on PATH
 STUBS=$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)
 export LANG=en_GB.UTF-8 MONO_IOMAP=all
 # A local display counts only while its X server answers: a stopped one leaves its socket behind.
@@ -24,3 +25,4 @@ for standin in smtp web; do
     fi
 done
 export http_proxy=http://127.0.0.1:${WEB_STUB_PORT:-8765}
+export PATH="$STUBS/explorer:$PATH"

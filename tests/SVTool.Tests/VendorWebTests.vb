@@ -44,6 +44,23 @@ Public Class VendorWebTests
     End Sub
 
     <Fact>
+    Public Sub VisitWebsiteHandsTheAddressToExplorersStandIn()
+        Dim record As String = IO.Path.Combine(IO.Path.GetTempPath(), "svtool-explorer-" & Guid.NewGuid().ToString("N"))
+        Environment.SetEnvironmentVariable("EXPLORER_STANDIN_DIR", record)
+        Dim main = StartMain()
+        main.VisitTalriVikWebsiteToolStripMenuItem.PerformClick()
+        Dim limit As Date = Now.AddSeconds(30)
+        While Not (IO.Directory.Exists(record) AndAlso IO.Directory.GetFiles(record).Any(Function(file) New IO.FileInfo(file).Length > 0)) And Now < limit
+            Threading.Thread.Sleep(100)
+        End While
+        Environment.SetEnvironmentVariable("EXPLORER_STANDIN_DIR", Nothing)
+        Assert.Equal("Address: http://www.vendor-site.example", IO.File.ReadAllLines(Assert.Single(IO.Directory.GetFiles(record)))(0))
+        Assert.True(main.Visible)
+        main.Close()
+        IO.Directory.Delete(record, True)
+    End Sub
+
+    <Fact>
     Public Sub EndOfYearModuleIsAvailableOnlyForAToolTheServerOffersItTo()
         Using offered As New EOYDownloader(ToolName)
             Assert.True(offered.Available)
