@@ -8,6 +8,8 @@
 #   explorer/     Windows Explorer opening a web page, first on PATH
 STUBS=$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)
 export LANG=en_GB.UTF-8 MONO_IOMAP=all
+# Windows-like font metrics (fonts.conf): Mono draws a fixed-height label only when its line fits.
+export FONTCONFIG_FILE="$STUBS/fonts.conf"
 # A local display counts only while its X server answers: a stopped one leaves its socket behind.
 xscreen=${DISPLAY#:}
 if [ -z "$DISPLAY" ] || { [ "${DISPLAY#:}" != "$DISPLAY" ] &&

@@ -102,6 +102,30 @@ Public Class AuditRunTests
         main.Close()
     End Sub
 
+    ''' <summary>
+    ''' The output panel's fixed-height rows draw their text only when the font's line fits them.
+    ''' </summary>
+    <Fact>
+    Public Sub CriteriaBoxDrawsItsHeadingsAndCounts()
+        Dim main = StartMain()
+        RunAudit(main, #4/1/2026#, #11/30/2026#)
+        Dim page As TabPage = main.TabControlServices.TabPages("TabPage_AlcoholUsers")
+        Dim criteria As GroupBox = page.Controls.Cast(Of Control).SelectMany(Function(part) part.Controls.OfType(Of GroupBox)).Single(Function(box) box.Text = "Criteria")
+        For Each row As Label In criteria.Controls.OfType(Of Label).Where(Function(label) label.Text = "Passed" Or label.Text = "Diagnosis")
+            Using picture As New Drawing.Bitmap(row.Width, row.Height)
+                row.DrawToBitmap(picture, New Drawing.Rectangle(0, 0, row.Width, row.Height))
+                Dim inked As Integer = 0
+                For x As Integer = 0 To row.Width - 1
+                    For y As Integer = 0 To row.Height - 1
+                        If picture.GetPixel(x, y).GetBrightness() < 0.5 Then inked += 1
+                    Next
+                Next
+                Assert.True(inked > 10, "no text drawn in the row " & row.Text)
+            End Using
+        Next
+        main.Close()
+    End Sub
+
     <Fact>
     Public Sub FinancialYearRunsFromAprilToMarch()
         Assert.Equal(#4/1/2026#, JaltaDor.SVToolMain.yearStart(#3/31/2027#))
