@@ -96,7 +96,7 @@ Public Class SubmissionTests
     End Sub
 
     <Fact>
-    Public Sub SubmitMailsTheFileToTheCHPWithACopyToTheReceiptAddress()
+    Public Sub SubmitMailsTheFileToTheCHPWithACopyToTheReceiptAddressAndASecondSubmitSendsItAgain()
         SVToolMain.CHPlist = New locationsList
         SVToolMain.CHPlist.addCHP("Test CHP", "claims@chp.example")
         SVToolMain.CHP = "Test CHP"
@@ -111,33 +111,18 @@ Public Class SubmissionTests
         Assert.Contains("Subject: Monthly Submission", message)
         Assert.Contains("To: claims@chp.example", message)
         Assert.Contains("Cc: receipt@practice.example", message)
-    End Sub
 
-    <Fact>
-    Public Sub ASecondSubmissionOfTheMonthRewritesAndSendsTheFileTheFirstMailed()
-        SVToolMain.CHPlist = New locationsList
-        SVToolMain.CHPlist.addCHP("Test CHP", "claims@chp.example")
-        SVToolMain.CHP = "Test CHP"
-        SVToolMain.UseSMTPmail = True
-        AddClaim("0101500001", "Alcohol Users", New Date(2024, 3, 5), 25, 0)
+        'the first mail has let go of the file: the second submission writes it again and attaches it
         Dim outbox As String = Path.Combine(Folder, "outlook")
         Dim standinDir As String = Environment.GetEnvironmentVariable("OUTLOOK_STANDIN_DIR")
         Environment.SetEnvironmentVariable("OUTLOOK_STANDIN_DIR", outbox)
-
-        Dim shown As List(Of String)
+        SVToolMain.UseSMTPmail = False
+        SVToolMain.UseOutlook = True
         Try
-            shown = ModalWindowsOpenedBy(Sub()
-                                             MainForm.sendSubmission()
-                                             SVToolMain.UseSMTPmail = False
-                                             SVToolMain.UseOutlook = True
-                                             MainForm.sendSubmission()
-                                         End Sub)
+            Assert.Empty(ModalWindowsOpenedBy(Sub() MainForm.sendSubmission()))
         Finally
             Environment.SetEnvironmentVariable("OUTLOOK_STANDIN_DIR", standinDir)
         End Try
-
-        Assert.Empty(shown)
-        Assert.NotEqual("", SinkMessage("filename=" & SVToolMain.PracticeCode & "_20240331.xml"))
         Assert.Contains("Attachment: " & SVToolMain.PracticeCode & "_20240331.xml", File.ReadAllText(Assert.Single(Directory.GetFiles(outbox, "*.txt"))))
     End Sub
 
