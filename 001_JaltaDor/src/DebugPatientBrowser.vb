@@ -56,12 +56,18 @@ Public Class DebugPatientBrowser
         ' All patients are read once here; later searches only filter this copy and never requery.
         Dim gPass2 As New OleDb.OleDbConnection(SVToolMain.ConnectionString)
         Dim prCmd As New OleDb.OleDbCommand
-        prCmd.CommandText = "SELECT PatientKey, Surname, Forename, DateOfBirth, CHINumber, IsDeducted, IsPrivate FROM xv_PatientsPlusDeducted ORDER BY Surname, Forename, DateOfBirth"
-        prCmd.Connection = gPass2
-        gPass2.Open()
-        Dim prDA As New OleDb.OleDbDataAdapter(prCmd)
-        prDA.Fill(PatientsTable)
-        gPass2.Close()
+        Try
+            prCmd.CommandText = "SELECT PatientKey, Surname, Forename, DateOfBirth, CHINumber, IsDeducted, IsPrivate FROM xv_PatientsPlusDeducted ORDER BY Surname, Forename, DateOfBirth"
+            prCmd.Connection = gPass2
+            gPass2.Open()
+            Using prDA As New OleDb.OleDbDataAdapter(prCmd)
+                prDA.Fill(PatientsTable)
+            End Using
+        Finally
+            gPass2.Close()
+            prCmd.Dispose()
+            gPass2.Dispose()
+        End Try
 
         patientBind = New BindingSource
         patientBind.DataSource = PatientsTable

@@ -4,6 +4,7 @@ Imports System.Text
 Imports Npgsql
 
 Public Class OleDbCommand
+    Inherits System.ComponentModel.Component
     Public CommandText As String
     Public Connection As OleDbConnection
     Public ReadOnly Parameters As New OleDbParameterCollection

@@ -9,6 +9,7 @@ Imports Npgsql
 ''' Timeout" is kept; the rest is ignored. The user is postgres, with no password.
 ''' </summary>
 Public Class OleDbConnection
+    Inherits System.ComponentModel.Component
     Private ReadOnly c_ConnectionString As String
     Friend Inner As NpgsqlConnection
     ''' <summary>
@@ -46,6 +47,11 @@ Public Class OleDbConnection
 
     Public Sub Close()
         If Inner IsNot Nothing Then Inner.Close()
+    End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then Close()
+        MyBase.Dispose(disposing)
     End Sub
 
     Public ReadOnly Property State() As ConnectionState

@@ -3,6 +3,7 @@
 Imports Npgsql
 
 Public Class OleDbDataAdapter
+    Inherits System.ComponentModel.Component
     Private ReadOnly a_SelectCommand As OleDbCommand
 
     Public Sub New(ByVal selectCommand As OleDbCommand)
