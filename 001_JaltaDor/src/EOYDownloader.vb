@@ -158,6 +158,7 @@ Public Class EOYDownloader
                 End If
             Else
                 MessageBox.Show("The download completed but the SV Tool could not find the end of year tool, please try and download the tool again")
+                If Me.Visible Then Me.Close()
             End If
 
         End If
