@@ -20,9 +20,8 @@ Public Class Patient
     End Sub
 
     ''' <summary>
-    ''' Any failure here (missing column, DBNull in a non-CHI field, bad cast) is silently
-    ''' swallowed. Fields set before the failure keep their values, and the rest keep their
-    ''' defaults: empty strings, IsDeducted True and the default Date.
+    ''' Any failure here (missing column, DBNull in a non-CHI field, bad cast) is passed
+    ''' on to the caller, so no partly filled patient is returned.
     ''' </summary>
     Public Sub New(ByVal PatientRow As DataRow)
         Try
@@ -39,6 +38,7 @@ Public Class Patient
             End If
             Me._IsDeducted = CType(PatientRow("IsDeducted"), Boolean)
         Catch ex As Exception
+            Throw
         End Try
 
     End Sub
