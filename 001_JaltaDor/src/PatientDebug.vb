@@ -96,11 +96,12 @@ Public Class PatientDebug
     Private Function WriteXML(ByVal filename As String) As Boolean
 
         Dim result As Boolean = True
+        Dim fs As System.IO.FileStream = Nothing
         Try
             If System.IO.File.Exists(filename) Then
                 System.IO.File.Delete(filename)
             End If
-            Dim fs As New System.IO.FileStream(filename, System.IO.FileMode.Create)
+            fs = New System.IO.FileStream(filename, System.IO.FileMode.Create)
             ' Create an XmlTextWriter with the fs filestream
             Dim w As New System.Xml.XmlTextWriter(fs, System.Text.Encoding.Unicode)
             w.Formatting = Formatting.Indented
@@ -134,6 +135,10 @@ Public Class PatientDebug
         Catch ex As Exception
             result = False
             MessageBox.Show(ex.Message)
+        Finally
+            If fs IsNot Nothing Then
+                fs.Close()
+            End If
         End Try
         Return result
     End Function
