@@ -71,8 +71,9 @@ Partial Public Class SVToolMain
 
         ' On any failure the message goes to queryErrorTables, which must already exist, and False
         ' is returned. Rows added before the failure stay in fillTable.
+        Dim dbReader As OleDbDataReader = Nothing
         Try                                                                                                                 'attempt connection to database table and query for data
-            Dim dbReader As OleDbDataReader = dbCommand.ExecuteReader
+            dbReader = dbCommand.ExecuteReader
 
             Do While (dbReader.Read())
                 Dim row As DataRow = fillTable.NewRow
@@ -90,6 +91,7 @@ Partial Public Class SVToolMain
             Loop
             dbReader.Close()
         Catch ex As Exception
+            If dbReader IsNot Nothing Then dbReader.Close()
             queryErrorTables.Add("Care Values: " & ex.Message)
             dbSuccess = False                                                     ' indicate that query failed
         End Try
@@ -124,8 +126,9 @@ Partial Public Class SVToolMain
             "protocolName from xv_screeningevent where (protocolName in ('B P Screening$$', 'Weight$$', 'Height$$') or protocolName is null) and ScreeningDate <= '" & dbEndDate & " 23:59:59.99'"
         dbCommand = New OleDbCommand(dbComText, connection)
 
+        Dim dbReader As OleDbDataReader = Nothing
         Try
-            Dim dbReader As OleDbDataReader = dbCommand.ExecuteReader
+            dbReader = dbCommand.ExecuteReader
             Do While (dbReader.Read())                                                                                  'do for each non empty result from screeningEvents
                 If IsDBNull(dbReader.Item("protocolName")) Then                                                         'screeningEvents has no protocolname. get value for each column
                     dbScreenSource = "Screening"
@@ -210,6 +213,7 @@ Partial Public Class SVToolMain
         Catch ex As Exception
             ' Same failure rule as PopCriteriaCV: the message is recorded, False is returned and
             ' rows added earlier stay.
+            If dbReader IsNot Nothing Then dbReader.Close()
             queryErrorTables.Add("Screening Events: " & ex.Message)
             dbSuccess = False
         End Try
@@ -283,8 +287,9 @@ Partial Public Class SVToolMain
         Dim dbCommand As New OleDbCommand("SELECT p.PatientKey, p.CHINumber, p.Surname, p.Forename, p.DateOfBirth, p.Sex, p.RegisteredClinicianCode, " & _
             "p.IsDeducted, p.DeductionDate, p.RegDate, r.SeenByClinicianCode, r.ReadCode, r.EncounterKey, ISNULL(r.StartDate, r.DateRecorded) as StartDate, " & _
             "r.DateRecorded, r.Extension FROM " & patientTable & " p INNER JOIN xv_ReadCodeEvent r ON r.PatientKey = p.PatientKey WHERE " & triggers, connection)
+        Dim dbReader As OleDbDataReader = Nothing
         Try
-            Dim dbReader As OleDbDataReader = dbCommand.ExecuteReader
+            dbReader = dbCommand.ExecuteReader
             Do While (dbReader.Read())
                 Dim row As DataRow = fillTable.NewRow
                 For Each column As String In New String() {"PatientKey", "CHINumber", "Surname", "Forename", "DateOfBirth", "SeenByClinicianCode", "RegisteredClinicianCode", _
@@ -296,6 +301,7 @@ Partial Public Class SVToolMain
             Loop
             dbReader.Close()
         Catch ex As Exception
+            If dbReader IsNot Nothing Then dbReader.Close()
             queryErrorTables.Add("Triggers (" & patientTable & "): " & ex.Message)
             dbSuccess = False
         End Try
@@ -322,8 +328,9 @@ Partial Public Class SVToolMain
         If Not all Then
             dbCommand.Parameters.AddWithValue("AuditStart", AuditStart.Date)
         End If
+        Dim dbReader As OleDbDataReader = Nothing
         Try
-            Dim dbReader As OleDbDataReader = dbCommand.ExecuteReader
+            dbReader = dbCommand.ExecuteReader
             Do While (dbReader.Read())
                 Dim row As DataRow = fillTable.NewRow
                 row.Item("Readcode") = dbReader.Item("ReadCode")
@@ -335,6 +342,7 @@ Partial Public Class SVToolMain
             Loop
             dbReader.Close()
         Catch ex As Exception
+            If dbReader IsNot Nothing Then dbReader.Close()
             queryErrorTables.Add("Read Codes: " & ex.Message)
             dbSuccess = False
         End Try
@@ -351,8 +359,9 @@ Partial Public Class SVToolMain
         Dim dbCommand As New OleDbCommand("SELECT r.PatientKey, r.DateIssued, p.BNFCode, p.DrugName FROM xv_RepeatDates r " & _
             "INNER JOIN xv_PrescribedDrug p ON r.PrescriptionKey = p.PrescriptionKey WHERE (" & scripts & ") AND r.DateIssued < ?", connection)
         dbCommand.Parameters.AddWithValue("AuditEnd", AuditEnd.Date.AddDays(1))
+        Dim dbReader As OleDbDataReader = Nothing
         Try
-            Dim dbReader As OleDbDataReader = dbCommand.ExecuteReader
+            dbReader = dbCommand.ExecuteReader
             Do While (dbReader.Read())
                 Dim row As DataRow = fillTable.NewRow
                 row.Item("PatientKey") = dbReader.Item("PatientKey")
@@ -363,6 +372,7 @@ Partial Public Class SVToolMain
             Loop
             dbReader.Close()
         Catch ex As Exception
+            If dbReader IsNot Nothing Then dbReader.Close()
             queryErrorTables.Add("Scripts: " & ex.Message)
             dbSuccess = False
         End Try
@@ -541,6 +551,7 @@ Partial Public Class SVToolMain
             'run through various checks to see the user wants to continue or if they have selected a valid option.
             SetStatusText("Initializing Audits")
 
+            Dim resetEnabled As Boolean = Me.MenuItemReset.Enabled
             Me.MenuItemReset.Enabled = False
             ' The news tab is added only when a news address is set and the tab is not already
             ' present, so it is never added twice.
@@ -673,8 +684,10 @@ Partial Public Class SVToolMain
                                                                    vbNewLine & vbNewLine & "Do you want to view the settings page now?", "Database Connection Problem", MessageBoxButtons.YesNo, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                     If response = Windows.Forms.DialogResult.Yes Then
                         gotoSettings(True, False)
-                        AddRangeButtons()
                     End If
+                    AddRangeButtons()
+                    addRunButtonMenus()
+                    Me.MenuItemReset.Enabled = resetEnabled
                 End If
             Else
                 Dim response As DialogResult = MessageBox.Show("Server and reporting database names are both required before the audit can be run, please enter these names in the settings." & _
@@ -683,6 +696,8 @@ Partial Public Class SVToolMain
                     gotoSettings(True, False)
                 End If
                 AddRangeButtons()
+                addRunButtonMenus()
+                Me.MenuItemReset.Enabled = resetEnabled
             End If
         Else
             'this is where the user has selected more than one financial year and cancelled the run.

@@ -37,6 +37,12 @@ Public Class AuditRunTests
     <Fact>
     Public Sub RunAuditsBothServicesAndASecondRunAfterResetFromAFocusedTreeGivesTheSame()
         Dim main = StartMain()
+        'a database that does not answer: no run is left showing as started
+        Dim connection As String = JaltaDor.SVToolMain.ConnectionString
+        JaltaDor.SVToolMain.ConnectionString = "Data Source=nosuchhost.invalid,5433;Initial Catalog=svreports"
+        Assert.Equal(New String() {"Database Connection Problem"}, ModalWindowsOpenedBy(Sub() main.RunSplitButton.PerformButtonClick()).ToArray)
+        Assert.Equal("Click to run all services from", main.RunSplitButton.Text)
+        JaltaDor.SVToolMain.ConnectionString = connection
         RunAudit(main, #4/1/2026#, #11/30/2026#)
         Assert.True(main.RcData.Triggers.Rows.Count > 0)
         Assert.True(main.RcData.Readcodes.Rows.Count > 0)
