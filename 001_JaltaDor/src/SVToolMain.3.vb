@@ -174,7 +174,11 @@ Partial Public Class SVToolMain
           Drawing2D.LinearGradientBrush(startPoint, endPoint, Color.FromArgb(CType(231, Byte), CType(234, Byte), CType(239, Byte)), Color.FromArgb(CType(197, Byte), CType(204, Byte), CType(216, Byte)))
 
         Dim p As New Pen(bottomGradientBrush)
-        e.Graphics.FillPath(bottomGradientBrush, CreateRoundedRectPath(e.ClipRectangle, 2))
+        Dim roundedPath As Drawing2D.GraphicsPath = CreateRoundedRectPath(e.ClipRectangle, 2)
+        e.Graphics.FillPath(bottomGradientBrush, roundedPath)
+        roundedPath.Dispose()
+        p.Dispose()
+        bottomGradientBrush.Dispose()
 
     End Sub
 
@@ -548,11 +552,16 @@ Partial Public Class SVToolMain
                 ' With no resolver, DTDs and external entities named in the chosen file are not
                 ' fetched.
                 xmlDebug.XmlResolver = Nothing
-                xmlDebug.Load(opendialog.FileName)
+                Try
+                    xmlDebug.Load(opendialog.FileName)
+                Catch ex As System.Xml.XmlException
+                    MessageBox.Show("The selected file did not contain any patient debug information")
+                    Exit Sub
+                End Try
                 ' The root element is read as the second child node, so the file must open with an
                 ' XML declaration followed by a PatientDebugger root. The root's first child is
                 ' the header and its second holds the data rows.
-                If xmlDebug.ChildNodes.Item(1).Name = "PatientDebugger" Then
+                If xmlDebug.ChildNodes.Count > 1 AndAlso xmlDebug.ChildNodes.Item(1).Name = "PatientDebugger" Then
                     Try
                         xmlHeader = xmlDebug.ChildNodes.Item(1).ChildNodes.Item(0)
                         ' Header children are read by position: practice name, practice code,
@@ -591,7 +600,7 @@ Partial Public Class SVToolMain
 
 
                     Catch ex As Exception
-
+                        MessageBox.Show("The selected file could not be read as patient debug information")
                     End Try
                     ' Runs whether or not the report was built. Imported rows never stay in the
                     ' Debug table, and the debugger menu stays disabled until a patient is
