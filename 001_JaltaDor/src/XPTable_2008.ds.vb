@@ -311,6 +311,8 @@ Public Class ServiceTab
               Else
                 selNode = selNode.Parent
               End If
+            Else
+              selNode = selNode.Parent
             End If
           Else
             selNode = selNode.Parent
