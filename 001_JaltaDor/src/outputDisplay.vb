@@ -672,21 +672,11 @@ Public Class outputDisplay
                 If AnnualProgress > 100 Then
                     AnnualBudgetBar.Value = CInt(10000 / AnnualProgress)
                     AnnualBudgetBar.BackColor = System.Drawing.Color.Red
-                    ' The tooltip wording depends on whether a period bar is also shown. The
-                    ' figures are always the annual payment and budget.
-                    If ShowPeriodBudget Then
-                        HelpToolTip.SetToolTip(AnnualBudgetBar, "Over Budget" & vbCrLf & "Current payment for this period: " & AnnualPayment.ToString("£0.00") & vbCrLf & "Budget for this year: " & AnnualBudget.ToString("£0.00"))
-                    Else
-                        HelpToolTip.SetToolTip(AnnualBudgetBar, "Over Budget" & vbCrLf & "Current payment for this year: " & AnnualPayment.ToString("£0.00") & vbCrLf & "Budget for this year: " & AnnualBudget.ToString("£0.00"))
-                    End If
+                    HelpToolTip.SetToolTip(AnnualBudgetBar, "Over Budget" & vbCrLf & "Current payment for this year: " & AnnualPayment.ToString("£0.00") & vbCrLf & "Budget for this year: " & AnnualBudget.ToString("£0.00"))
                 Else
                     AnnualBudgetBar.BackColor = Colours.lightBlueGrey
                     AnnualBudgetBar.Value = AnnualProgress
-                    If ShowPeriodBudget Then
-                        HelpToolTip.SetToolTip(AnnualBudgetBar, "Current payment for this period: " & AnnualPayment.ToString("£0.00") & vbCrLf & "Budget for this year: " & AnnualBudget.ToString("£0.00"))
-                    Else
-                        HelpToolTip.SetToolTip(AnnualBudgetBar, "Current payment for this year: " & AnnualPayment.ToString("£0.00") & vbCrLf & "Budget for this year: " & AnnualBudget.ToString("£0.00"))
-                    End If
+                    HelpToolTip.SetToolTip(AnnualBudgetBar, "Current payment for this year: " & AnnualPayment.ToString("£0.00") & vbCrLf & "Budget for this year: " & AnnualBudget.ToString("£0.00"))
                 End If
                 currentY += 24
             End If
