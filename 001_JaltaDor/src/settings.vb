@@ -10,6 +10,7 @@ Public Class settings
     Private Structure auditFlag
         Dim serviceName As String
         Dim state As Boolean
+        Dim budgetText As String
     End Structure
     ''' <summary>
     ''' Holds the starting checkbox state per service, filled in Load. Cancel uses it to detect
@@ -319,6 +320,7 @@ Public Class settings
             Dim flag As auditFlag
             flag.serviceName = srv.serviceName
             flag.state = srv.settingsChkBox.Checked
+            flag.budgetText = srv.budgetTxt.Text
             auditFlags.Add(flag)
 
             nTabIndex += 1
@@ -386,7 +388,7 @@ Public Class settings
             btnTest.Enabled = False
             'run the connection test on another thread so UI is not blocked
             If Not BackgroundWorkerTestConn.IsBusy Then
-                BackgroundWorkerTestConn.RunWorkerAsync()
+                BackgroundWorkerTestConn.RunWorkerAsync(New String() {txtBoxServerName.Text, txtBoxReportsDB.Text})
             End If
         Else
 
@@ -412,6 +414,15 @@ Public Class settings
         Next
         Return Nothing
 
+    End Function
+
+    Private Function getOldBudget(ByVal serviceName As String) As String
+        For Each flag As auditFlag In auditFlags
+            If (flag.serviceName = serviceName) Then
+                Return flag.budgetText
+            End If
+        Next
+        Return Nothing
     End Function
 
     Private Sub ButtonCancel_Click(sender As Object, e As EventArgs) Handles ButtonCancel.Click
@@ -457,6 +468,7 @@ Public Class settings
             'reset audit controls to saved state
             For Each srv As SVToolMain.ServiceControls In SVToolMain.availableServices
                 srv.settingsChkBox.Checked = getOldState(srv.serviceName)
+                srv.budgetTxt.Text = getOldBudget(srv.serviceName)
             Next
             Me.Close()
         End If
@@ -500,8 +512,9 @@ Public Class settings
 
         ' Built from the text boxes rather than saved values, with a 30-second timeout. This
         ' overwrites SVToolMain.ConnectionString even if the dialog is later cancelled.
-        SVToolMain.ConnectionString = "Integrated Security=SSPI;Packet Size=4096;Data Source=" & txtBoxServerName.Text & ";Tag with column collation when " & _
-            "possible=False;Initial Catalog=" & txtBoxReportsDB.Text & ";" & _
+        Dim names As String() = CType(e.Argument, String())
+        SVToolMain.ConnectionString = "Integrated Security=SSPI;Packet Size=4096;Data Source=" & names(0) & ";Tag with column collation when " & _
+            "possible=False;Initial Catalog=" & names(1) & ";" & _
             "Use Procedure for Prepare=1;Auto Translate=" & _
             "True;Persist Security Info=False;Connect Timeout=30;Provider=" & _
             """SQLOLEDB.1"";Workstation ID=DEVSTATION;Use Encryption for Data=False;OLE DB Services=-4"

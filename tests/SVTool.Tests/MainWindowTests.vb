@@ -63,6 +63,12 @@ Public Class MainWindowTests
         Assert.False(SVToolMain.ServiceControls.getServiceState("AntiCoag"))
         Assert.Equal(900D, SVToolMain.ServiceControls.getBudget("Alcohol Users"))
         Assert.Equal("Run Alcohol Users", restarted.RunSplitButton.Text)
+        'a budget edited and cancelled is not kept
+        Dim cancelled As New settings
+        cancelled.Show()
+        SVToolMain.ServiceControls.getBudgetTxt("Alcohol Users").Text = "100"
+        cancelled.ButtonCancel.PerformClick()
+        Assert.Equal(900D, SVToolMain.ServiceControls.getBudget("Alcohol Users"))
         restarted.Close()
         Registry.CurrentUser.DeleteSubKeyTree("SOFTWARE\Talrivik")
     End Sub

@@ -36,13 +36,11 @@ Public Class ReportingDatabaseTests
     End Sub
 
     ''' <summary>
-    ''' Runs the dialog's own connection test (its worker's DoWork, without the message it shows
-    ''' when done).
+    ''' Runs the dialog's own connection test (its worker's DoWork with the names that the test
+    ''' button hands it, without the message it shows when done).
     ''' </summary>
     Private Shared Function TestConnection(ByVal server As String, ByVal dialog As settings) As String
-        dialog.txtBoxServerName.Text = server
-        dialog.txtBoxReportsDB.Text = "svreports"
-        Dim work As New System.ComponentModel.DoWorkEventArgs(Nothing)
+        Dim work As New System.ComponentModel.DoWorkEventArgs(New String() {server, "svreports"})
         GetType(settings).GetMethod("BackgroundWorkerTestConn_DoWork", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dialog, New Object() {Nothing, work})
         Return work.Result
     End Function
