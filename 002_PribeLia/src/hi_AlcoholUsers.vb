@@ -339,7 +339,7 @@ Public Class hi_AlcoholUsers
         For Each ES As Date In ESextensions
             If ES <> InitialESDate Then
                 SVToolMain.addNode(FollowUpNode, SVToolMain.TreeIcon.Result, ES.ToString("dd/MM/yyyy") & " - Enhanced Service Extended", , , Drawing.Color.DarkGray)
-                LastExtension = ES
+                If LastExtension = Nothing Then LastExtension = ES
             End If
         Next
         If LastExtension <> Nothing Then PatientRow("LatestESDate") = LastExtension
@@ -549,7 +549,7 @@ Public Class hi_AlcoholUsers
                                              " financial year when" & vbNewLine & "the last plan is present." & vbNewLine & vbNewLine & description & FullDescription, "Clinical Management Plans", Drawing.Color.Red)
                 ' One fail text covers years after the service started and mentions carry-over;
                 ' the other only states the service start date.
-                If SVToolMain.startOfYear >= ServiceStart Then
+                If SVToolMain.startOfYear > ServiceStart Then
                     SVToolMain.addToFails(_MainDataSet, "Alcohol Users", "clinical management plans", descStart & " recorded. At least 3 clinical " & _
                                           "management plans are required inside a 12 month period to generate a claim in the financial year " & _
                                           "when the last plan is present. Only clinical management plans since the " & ServiceStart.ToLongDateString & " are accepted. Management " & _
@@ -690,7 +690,6 @@ Public Class hi_AlcoholUsers
                             AuditEnd = SVToolMain.AuditEnd
                         Else
                             AuditEnd = CompletionDate
-                            counts.CompletedThisYear.Incriment()
                         End If
 
                         '   1. Diagnosis
