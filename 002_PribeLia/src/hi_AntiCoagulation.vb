@@ -950,6 +950,7 @@ Public Class hi_AntiCoagulation
                             If ServiceDate > InitialDate Then
                                 serviceEndDate = ServiceDate
                                 serviceEndReadcode = r1.Item("ReadCode")
+                                serviceCurrent = False
                             Else
                                 Exit For
                             End If
@@ -961,6 +962,8 @@ Public Class hi_AntiCoagulation
                     If serviceEndDate < SVToolMain.startOfYear Then included = False
                 End If
 
+                ' An excluded patient is still listed, with its history, but gets no criteria.
+                Dim p As ServiceDebug.DebugPatient = antiCoagDebug.addPatient(PatientKey, InitialDate, ReadCode, serviceEndDate, serviceEndReadcode)
 
                 If included Then
 
@@ -970,7 +973,6 @@ Public Class hi_AntiCoagulation
                         EndDate = SVToolMain.AuditEnd
                     End If
 
-                    Dim p As ServiceDebug.DebugPatient = antiCoagDebug.addPatient(PatientKey, InitialDate, ReadCode, serviceEndDate, serviceEndReadcode)
 
 
                     'get all care types recorded and display them                 
@@ -1058,13 +1060,13 @@ Public Class hi_AntiCoagulation
                     DebugScript(CurrentPatientScripts, p, "BNFCode Like '0208%'", "Payment Criteria 2: Warfarin Script", SVToolMain.startOfYear, EndDate)
 
                     '3. Target INR 
-                    DebugDate(CurrentPatientReadcodes, p, ReadCodes.GetWhere("TargetINR"), "Payment Criteria 3: Target INR", InitialDate, EndDate)
+                    DebugDate(CurrentPatientReadcodes, p, ReadCodes.GetWhere("TargetINR"), "Payment Criteria 3: Target INR", FoundStartDate, EndDate)
                     '4. Duration
-                    DebugDate(CurrentPatientReadcodes, p, ReadCodes.GetWhere("Duration"), "Payment Criteria 4: Duration", InitialDate, EndDate)
+                    DebugDate(CurrentPatientReadcodes, p, ReadCodes.GetWhere("Duration"), "Payment Criteria 4: Duration", FoundStartDate, EndDate)
                     '5. Diagnosis
                     DebugDate(CurrentPatientReadcodes, p, ReadCodes.GetWhere("Diagnosis"), "Payment Criteria 5: Diagnosis", Nothing, SVToolMain.AuditEnd)
                     '6. Anticoag therapy discussed
-                    DebugDate(CurrentPatientReadcodes, p, ReadCodes.GetWhere("TherapyRec"), "Payment Criteria 6: Anticoag therapy discussed", InitialDate, EndDate)
+                    DebugDate(CurrentPatientReadcodes, p, ReadCodes.GetWhere("TherapyRec"), "Payment Criteria 6: Anticoag therapy discussed", FoundStartDate, EndDate)
                 End If
             Next
 

@@ -74,6 +74,11 @@ Public Class AuditRunTests
         main.RcData.Debug.Clear()
         main.DebugPatientLocal(New JaltaDor.TreeInfo("WILSON", "THOMAS", #3/8/1952#, "", "P007", "Anti-Coagulation"))
         Assert.NotEmpty(main.RcData.Debug.Select("PatientID LIKE 'AntiCoag %' AND Criteria = 'History' AND ReadCode = '9k2..'"))
+        'stopped before this year: excluded from the audit, so the debugger shows the history and scores no criteria
+        main.RcData.Debug.Clear()
+        main.DebugPatientLocal(New JaltaDor.TreeInfo("GRANT", "ISOBEL", #6/25/1948#, "", "P008", "Anti-Coagulation"))
+        Assert.NotEmpty(main.RcData.Debug.Select("Criteria = 'History'"))
+        Assert.Empty(main.RcData.Debug.Select("Criteria LIKE 'Payment Criteria%'"))
         main.Close()
     End Sub
 
