@@ -210,9 +210,10 @@ Partial Public Class SVToolMain
     ''' <returns>The path of the file, or "" when it could not be written.</returns>
     Public Function createXML(ByVal ForSubmission As Boolean) As String
         Dim SubmitFile As String = ""
+        Dim w As XmlTextWriter = Nothing
         Try
             SubmitFile = Path.Combine(SubmissionDir, PracticeCode & "_" & AuditEnd.ToString("yyyyMMdd") & ".xml")
-            Dim w As New XmlTextWriter(SubmitFile, Encoding.UTF8)
+            w = New XmlTextWriter(SubmitFile, Encoding.UTF8)
             w.Formatting = Formatting.Indented
             w.Indentation = 4
             w.WriteStartDocument()
@@ -230,6 +231,8 @@ Partial Public Class SVToolMain
         Catch ex As Exception
             MessageBox.Show("The submission file could not be saved." & vbCrLf & vbCrLf & ex.Message, "Submission file", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return ""
+        Finally
+            If w IsNot Nothing Then w.Close()
         End Try
         If Not ForSubmission Then
             MessageBox.Show("The submission file has been saved as" & vbCrLf & SubmitFile, "Submission file", MessageBoxButtons.OK, MessageBoxIcon.Information)
