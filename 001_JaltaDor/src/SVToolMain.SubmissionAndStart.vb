@@ -119,7 +119,7 @@ Partial Public Class SVToolMain
         End If
         Dim pendingerrors As String = ""
         For Each errorNode As TreeNode In ClaimNode.Nodes
-            If errorNode.ImageIndex = 13 Then
+            If errorNode.ImageIndex = TreeIcon._13_RedCross Then
                 If pendingerrors = "" Then
                     pendingerrors = errorNode.Text
                 Else

@@ -192,17 +192,17 @@ Public Class hi_AlcoholUsers
         Dim Rows As DataRow() = _AuditTable.Select("Included = True AND Enabled = True", "Surname, Forename, DateOfBirth")
         ' The labels use the audit counts, not the number of nodes added below.
         Dim activeP As New TreeNode("Passed (" & counts.pass.Value & ")")
-        activeP.ImageIndex = 12
-        activeP.SelectedImageIndex = 12
+        activeP.ImageIndex = SVToolMain.TreeIcon.Test
+        activeP.SelectedImageIndex = SVToolMain.TreeIcon.Test
         Dim activeF As New TreeNode("Failed (" & counts.fail.Value & ")")
-        activeF.ImageIndex = 13
-        activeF.SelectedImageIndex = 13
+        activeF.ImageIndex = SVToolMain.TreeIcon.Alert
+        activeF.SelectedImageIndex = SVToolMain.TreeIcon.Alert
         Dim inActiveP As New TreeNode("Passed (" & counts.InactivePass.Value & ")")
-        inActiveP.ImageIndex = 12
-        inActiveP.SelectedImageIndex = 12
+        inActiveP.ImageIndex = SVToolMain.TreeIcon.Test
+        inActiveP.SelectedImageIndex = SVToolMain.TreeIcon.Test
         Dim inActiveF As New TreeNode("Failed (" & counts.InactiveFail.Value & ")")
-        inActiveF.ImageIndex = 13
-        inActiveF.SelectedImageIndex = 13
+        inActiveF.ImageIndex = SVToolMain.TreeIcon.Alert
+        inActiveF.SelectedImageIndex = SVToolMain.TreeIcon.Alert
         For Each pRow As DataRow In Rows
             ' NodeID is set by AuditPatient; rows without a stored node are skipped.
             Dim node As TreeNode = nodes.getNode(CInt(pRow.Item("NodeID")))
@@ -581,11 +581,11 @@ Public Class hi_AlcoholUsers
                 ' The image numbers pair up with the icon legend in CompleteAudit: 16 and 15 while
                 ' on the register, 18 and 17 once the service is complete.
                 If OnRegister Then
-                    FollowUpNode.ImageIndex = 16
-                    FollowUpNode.SelectedImageIndex = 16
+                    FollowUpNode.ImageIndex = SVToolMain.TreeIcon.CircleTickGreen
+                    FollowUpNode.SelectedImageIndex = SVToolMain.TreeIcon.CircleTickGreen
                 Else
-                    FollowUpNode.ImageIndex = 18
-                    FollowUpNode.SelectedImageIndex = 18
+                    FollowUpNode.ImageIndex = SVToolMain.TreeIcon.SquareTickGreen
+                    FollowUpNode.SelectedImageIndex = SVToolMain.TreeIcon.SquareTickGreen
                 End If
                 ' The claim is exported only when AuditEnd is on or after ServiceStart, at the
                 ' fixed Payment rate.
@@ -596,11 +596,11 @@ Public Class hi_AlcoholUsers
                 If Active Then counts.fail.Incriment() Else counts.InactiveFail.Incriment()
                 PatientRow("Pass") = False
                 If OnRegister Then
-                    FollowUpNode.ImageIndex = 15
-                    FollowUpNode.SelectedImageIndex = 15
+                    FollowUpNode.ImageIndex = SVToolMain.TreeIcon.CircleCrossRed
+                    FollowUpNode.SelectedImageIndex = SVToolMain.TreeIcon.CircleCrossRed
                 Else
-                    FollowUpNode.ImageIndex = 17
-                    FollowUpNode.SelectedImageIndex = 17
+                    FollowUpNode.ImageIndex = SVToolMain.TreeIcon.SquareCrossRed
+                    FollowUpNode.SelectedImageIndex = SVToolMain.TreeIcon.SquareCrossRed
                 End If
             End If
             ' ****************************************

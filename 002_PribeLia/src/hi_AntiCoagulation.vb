@@ -438,7 +438,7 @@ Public Class hi_AntiCoagulation
                         counts.Incriment("onRegister")
                     Else
                         'if the state of onRegister has been set false then the enhance service has stopped
-                        SVToolMain.addNode(PatientNode, 0, serviceEndDate.ToString("dd/MM/yyyy") & " Enhanced service complete", "Read code: " & serviceEndReadcode, "Enhanced Service Complete", Color.DarkGreen, Nothing)
+                        SVToolMain.addNode(PatientNode, SVToolMain.TreeIcon._00_GreyArrow, serviceEndDate.ToString("dd/MM/yyyy") & " Enhanced service complete", "Read code: " & serviceEndReadcode, "Enhanced Service Complete", Color.DarkGreen, Nothing)
                         EndDate = serviceEndDate
 
                         'if enahcne service has stoped before the start of the year then exclude from audit
@@ -483,7 +483,7 @@ Public Class hi_AntiCoagulation
                                         careRecorded = True
                                 End Select
 
-                                SVToolMain.addNode(PatientNode, 0, CareString, "Read code: " & nodeReadcodes(0).Item("ReadCode"), "Locus of care", Color.DarkGreen, Nothing)
+                                SVToolMain.addNode(PatientNode, SVToolMain.TreeIcon._00_GreyArrow, CareString, "Read code: " & nodeReadcodes(0).Item("ReadCode"), "Locus of care", Color.DarkGreen, Nothing)
                                 PatientNode.Nodes(PatientNode.Nodes.Count - 1).BackColor = Color.Lavender
 
                             Else
@@ -491,7 +491,7 @@ Public Class hi_AntiCoagulation
                                 ' groupByFullList to put the patient in the no-care groups.
                                 ' Payment stays 0 and careRecorded stays False.
                                 CareString = "Not Registered"
-                                SVToolMain.addNode(PatientNode, 0, CareString, "Locus of care must be recorded to determine payment level", "Locus of care", Color.DarkGreen, Nothing)
+                                SVToolMain.addNode(PatientNode, SVToolMain.TreeIcon._00_GreyArrow, CareString, "Locus of care must be recorded to determine payment level", "Locus of care", Color.DarkGreen, Nothing)
                                 PatientNode.Nodes(PatientNode.Nodes.Count - 1).BackColor = Color.Lavender
                                 payment = 0
                             End If
@@ -516,7 +516,7 @@ Public Class hi_AntiCoagulation
 
                                 If CurrentDateCompare <= SVToolMain.AuditEnd Then
                                     FoundStartDate = CurrentDateCompare
-                                    SVToolMain.addNode(PatientNode, 12, CurrentDateCompare.ToString("dd/MM/yyyy") & " - Warfarin Treatment Started", "Read code: " & r.Item("ReadCode"), "Warfarin treatment started", Color.DarkGreen, Nothing)
+                                    SVToolMain.addNode(PatientNode, SVToolMain.TreeIcon._12_GreenTick, CurrentDateCompare.ToString("dd/MM/yyyy") & " - Warfarin Treatment Started", "Read code: " & r.Item("ReadCode"), "Warfarin treatment started", Color.DarkGreen, Nothing)
                                     p.Item("WarfarinStarted") = "Pass"
                                     counts.Incriment("PassHighRisk")
                                     passBool = True
@@ -525,11 +525,11 @@ Public Class hi_AntiCoagulation
                                 End If
                             Next
                             If Not passBool Then
-                                SVToolMain.addNode(PatientNode, 13, "Warfarin treatment started - not recorded", "Must be recorded on date of or before commencing enhanced service", "Warfarin treatment started", Color.Red, Nothing)
+                                SVToolMain.addNode(PatientNode, SVToolMain.TreeIcon._13_RedCross, "Warfarin treatment started - not recorded", "Must be recorded on date of or before commencing enhanced service", "Warfarin treatment started", Color.Red, Nothing)
                                 p.Item("WarfarinStarted") = "Fail"
                             End If
                         Else
-                            SVToolMain.addNode(PatientNode, 13, "Warfarin treatment started - not recorded", "Must be recorded once", "Warfarin treatment started", Color.Red, Nothing)
+                            SVToolMain.addNode(PatientNode, SVToolMain.TreeIcon._13_RedCross, "Warfarin treatment started - not recorded", "Must be recorded once", "Warfarin treatment started", Color.Red, Nothing)
                             p.Item("WarfarinStarted") = "Fail"
                             ' The row's Included value was already stored above and this block is
                             ' already running, so this assignment changes neither the grouping nor
@@ -680,7 +680,7 @@ Public Class hi_AntiCoagulation
                                 'check that this isn;t the same visit entered twice
                                 If previousDomic = Nothing Then
                                     'if it is the first domicillary we've looped through then add it
-                                    SVToolMain.addNode(DomicasNode, 12, currentDate.ToString("dd/MM/yyyy") & " - Phlebotomy Domiciliary Visit Done", "", "", Color.DarkGreen, Nothing)
+                                    SVToolMain.addNode(DomicasNode, SVToolMain.TreeIcon._12_GreenTick, currentDate.ToString("dd/MM/yyyy") & " - Phlebotomy Domiciliary Visit Done", "", "", Color.DarkGreen, Nothing)
                                     previousDomic = currentDate
                                     ' TotalDomic grows for every included patient, passing or
                                     ' failing. Visits add nothing to paymentTotal; the domiciliary
@@ -689,7 +689,7 @@ Public Class hi_AntiCoagulation
                                     DomicilaryCount += 1
                                 Else
                                     If currentDate <> previousDomic Then
-                                        SVToolMain.addNode(DomicasNode, 12, currentDate.ToString("dd/MM/yyyy") & " - Phlebotomy Domiciliary Visit Done", "", "", Color.DarkGreen, Nothing)
+                                        SVToolMain.addNode(DomicasNode, SVToolMain.TreeIcon._12_GreenTick, currentDate.ToString("dd/MM/yyyy") & " - Phlebotomy Domiciliary Visit Done", "", "", Color.DarkGreen, Nothing)
                                         previousDomic = currentDate
                                         counts.Incriment("TotalDomic")
                                         DomicilaryCount += 1
@@ -715,12 +715,12 @@ Public Class hi_AntiCoagulation
                             passed = True
                             If onRegister Then
                                 'on the register and passing
-                                PatientNode.ImageIndex = 16
-                                PatientNode.SelectedImageIndex = 16
+                                PatientNode.ImageIndex = SVToolMain.TreeIcon._16_OpenPass
+                                PatientNode.SelectedImageIndex = SVToolMain.TreeIcon._16_OpenPass
                             Else
                                 'off the register and passing
-                                PatientNode.ImageIndex = 20
-                                PatientNode.SelectedImageIndex = 20
+                                PatientNode.ImageIndex = SVToolMain.TreeIcon._20_StoppedPassed
+                                PatientNode.SelectedImageIndex = SVToolMain.TreeIcon._20_StoppedPassed
                             End If
                         Else
                             'is a fail
@@ -730,12 +730,12 @@ Public Class hi_AntiCoagulation
                             potentialTotal += payment
                             If onRegister Then
                                 'onthe register but failing
-                                PatientNode.ImageIndex = 15
-                                PatientNode.SelectedImageIndex = 15
+                                PatientNode.ImageIndex = SVToolMain.TreeIcon._15_OpenFail
+                                PatientNode.SelectedImageIndex = SVToolMain.TreeIcon._15_OpenFail
                             Else
                                 'off the register and failing
-                                PatientNode.ImageIndex = 19
-                                PatientNode.SelectedImageIndex = 19
+                                PatientNode.ImageIndex = SVToolMain.TreeIcon._19_StoppedFailed
+                                PatientNode.SelectedImageIndex = SVToolMain.TreeIcon._19_StoppedFailed
                             End If
                         End If
 
@@ -848,15 +848,15 @@ Public Class hi_AntiCoagulation
 
             'add icons
             output.AddIcon("Patient Icons")
-            output.AddIcon(15, "Failed", "")
-            output.AddIcon(16, "Passed", "")
-            output.AddIcon(19, "Failed and Enhanced Service Complete", "")
-            output.AddIcon(20, "Passed and Enhanced Service Complete", "")
+            output.AddIcon(SVToolMain.TreeIcon._15_OpenFail, "Failed", "")
+            output.AddIcon(SVToolMain.TreeIcon._16_OpenPass, "Passed", "")
+            output.AddIcon(SVToolMain.TreeIcon._19_StoppedFailed, "Failed and Enhanced Service Complete", "")
+            output.AddIcon(SVToolMain.TreeIcon._20_StoppedPassed, "Passed and Enhanced Service Complete", "")
 
 
             output.AddIcon("Criteria Icons")
-            output.AddIcon(12, "Passed", "")
-            output.AddIcon(13, "Failed", "")
+            output.AddIcon(SVToolMain.TreeIcon._12_GreenTick, "Passed", "")
+            output.AddIcon(SVToolMain.TreeIcon._13_RedCross, "Failed", "")
 
         Else
             'no claimable patients
@@ -1114,9 +1114,9 @@ Public Class hi_AntiCoagulation
                     WorkingDate = currentdate.Date
                     If WorkingDate <= EndDate Then
                         If includeReadcode Then
-                            SVToolMain.addNode(NodeName, 12, WorkingDate.ToString("dd/MM/yyyy") & " - " & Subject & ": " & PatResults(i).Item("Readcode"), "", "", Color.DarkGreen, Nothing)
+                            SVToolMain.addNode(NodeName, SVToolMain.TreeIcon._12_GreenTick, WorkingDate.ToString("dd/MM/yyyy") & " - " & Subject & ": " & PatResults(i).Item("Readcode"), "", "", Color.DarkGreen, Nothing)
                         Else
-                            SVToolMain.addNode(NodeName, 12, WorkingDate.ToString("dd/MM/yyyy") & " - " & Subject, "Read code: " & PatResults(i).Item("Readcode"), Subject, Color.DarkGreen, Nothing)
+                            SVToolMain.addNode(NodeName, SVToolMain.TreeIcon._12_GreenTick, WorkingDate.ToString("dd/MM/yyyy") & " - " & Subject, "Read code: " & PatResults(i).Item("Readcode"), Subject, Color.DarkGreen, Nothing)
                         End If
 
                         AuditResult.pass = True
@@ -1124,7 +1124,7 @@ Public Class hi_AntiCoagulation
                         Exit For
 
                     ElseIf WorkingDate < StartDate Then
-                        SVToolMain.addNode(NodeName, 13, Subject & " not recorded", "Last result on " & WorkingDate.ToString("dd/MM/yyyy") & vbNewLine & "Read code: " & PatResults(i).Item("ReadCode") & vbNewLine & failToolTip, Subject, Color.Red, Nothing)
+                        SVToolMain.addNode(NodeName, SVToolMain.TreeIcon._13_RedCross, Subject & " not recorded", "Last result on " & WorkingDate.ToString("dd/MM/yyyy") & vbNewLine & "Read code: " & PatResults(i).Item("ReadCode") & vbNewLine & failToolTip, Subject, Color.Red, Nothing)
                         Exit For
                     End If
                 Next
@@ -1134,15 +1134,15 @@ Public Class hi_AntiCoagulation
                     WorkingDate = currentdate.Date
                     If WorkingDate >= StartDate And WorkingDate <= EndDate Then
                         If includeReadcode Then
-                            SVToolMain.addNode(NodeName, 12, WorkingDate.ToString("dd/MM/yyyy") & " - " & Subject & ": " & PatResults(i).Item("Readcode"), "", "", Color.DarkGreen, Nothing)
+                            SVToolMain.addNode(NodeName, SVToolMain.TreeIcon._12_GreenTick, WorkingDate.ToString("dd/MM/yyyy") & " - " & Subject & ": " & PatResults(i).Item("Readcode"), "", "", Color.DarkGreen, Nothing)
                         Else
-                            SVToolMain.addNode(NodeName, 12, WorkingDate.ToString("dd/MM/yyyy") & " - " & Subject & " recorded", "Read code: " & PatResults(i).Item("Readcode"), Subject, Color.DarkGreen, Nothing)
+                            SVToolMain.addNode(NodeName, SVToolMain.TreeIcon._12_GreenTick, WorkingDate.ToString("dd/MM/yyyy") & " - " & Subject & " recorded", "Read code: " & PatResults(i).Item("Readcode"), Subject, Color.DarkGreen, Nothing)
                         End If
                         AuditResult.pass = True
                         AuditResult.ReadCode = PatResults(i).Item("ReadCode")
                         Exit For
                     ElseIf WorkingDate < StartDate Then
-                        SVToolMain.addNode(NodeName, 13, Subject & " not recorded", "Last result on " & WorkingDate.ToString("dd/MM/yyyy") & "(Read code: " & PatResults(i).Item("Readcode") & ")" & vbNewLine & failToolTip, Subject, Color.Red, Nothing)
+                        SVToolMain.addNode(NodeName, SVToolMain.TreeIcon._13_RedCross, Subject & " not recorded", "Last result on " & WorkingDate.ToString("dd/MM/yyyy") & "(Read code: " & PatResults(i).Item("Readcode") & ")" & vbNewLine & failToolTip, Subject, Color.Red, Nothing)
                         AuditResult.pass = False
                         AuditResult.failReason = "Last result on " & WorkingDate.ToString("dd/MM/yyyy") & ". " & failToolTip
                         Exit For
@@ -1152,7 +1152,7 @@ Public Class hi_AntiCoagulation
 
         Else
             'no readcodes found at all
-            SVToolMain.addNode(NodeName, 13, Subject & " not recorded", "No result recorded ever" & vbNewLine & failToolTip, Subject, Color.Red, Nothing)
+            SVToolMain.addNode(NodeName, SVToolMain.TreeIcon._13_RedCross, Subject & " not recorded", "No result recorded ever" & vbNewLine & failToolTip, Subject, Color.Red, Nothing)
             AuditResult.pass = False
             AuditResult.failReason = "No result recorded ever. " & failToolTip
         End If
@@ -1179,9 +1179,9 @@ Public Class hi_AntiCoagulation
                 If workingdate >= StartDate And workingdate <= EndDate Then
                     If NodeState Then
                         If includeDrugName Then
-                            SVToolMain.addNode(NodeName, 0, workingdate.ToString("dd/MM/yyyy") & " - " & subject & ": " & r.Item("DrugName"), "", "", Color.DarkGreen, Nothing)
+                            SVToolMain.addNode(NodeName, SVToolMain.TreeIcon._00_GreyArrow, workingdate.ToString("dd/MM/yyyy") & " - " & subject & ": " & r.Item("DrugName"), "", "", Color.DarkGreen, Nothing)
                         Else
-                            SVToolMain.addNode(NodeName, 12, workingdate.ToString("dd/MM/yyyy") & " - " & subject & " prescription", "", "", Color.DarkGreen, Nothing)
+                            SVToolMain.addNode(NodeName, SVToolMain.TreeIcon._12_GreenTick, workingdate.ToString("dd/MM/yyyy") & " - " & subject & " prescription", "", "", Color.DarkGreen, Nothing)
                         End If
                     End If
                     AuditResult.pass = True
@@ -1191,7 +1191,7 @@ Public Class hi_AntiCoagulation
         End If
         If Not AuditResult.pass Then
             If NodeState And Not NoTextOnFail Then
-                SVToolMain.addNode(NodeName, 13, "No prescription for " & subject & " found", FailTooltip, subject, Color.Red, Nothing)
+                SVToolMain.addNode(NodeName, SVToolMain.TreeIcon._13_RedCross, "No prescription for " & subject & " found", FailTooltip, subject, Color.Red, Nothing)
             End If
 
             AuditResult.failReason = "No prescription for " & subject & " found. " & FailTooltip
@@ -1385,20 +1385,20 @@ Public Class hi_AntiCoagulation
         Tab.clearTree()
 
         Dim passNode As New TreeNode("Passed (" & counts.GetCount("passed").ToString & ")")
-        passNode.ImageIndex = 12
-        passNode.SelectedImageIndex = 12
+        passNode.ImageIndex = SVToolMain.TreeIcon._12_GreenTick
+        passNode.SelectedImageIndex = SVToolMain.TreeIcon._12_GreenTick
         Dim failNode As New TreeNode("Failed (" & counts.GetCount("Failed").ToString & ")")
-        failNode.ImageIndex = 13
-        failNode.SelectedImageIndex = 13
+        failNode.ImageIndex = SVToolMain.TreeIcon._13_RedCross
+        failNode.SelectedImageIndex = SVToolMain.TreeIcon._13_RedCross
 
         Dim noCarePassNode As New TreeNode("Passed - Locus of care not recorded (" & counts.GetCount("noCare Pass").ToString & ")")
-        noCarePassNode.ImageIndex = 12
-        noCarePassNode.SelectedImageIndex = 12
+        noCarePassNode.ImageIndex = SVToolMain.TreeIcon._12_GreenTick
+        noCarePassNode.SelectedImageIndex = SVToolMain.TreeIcon._12_GreenTick
         noCarePassNode.Tag = TreeInfo.ToolTipOnly("If your practice only provides full care you can set the SV tool to default all patients to full care in the settings", "")
 
         Dim noCareFailNode As New TreeNode("Failed - Locus of care not recorded (" & counts.GetCount("noCare Fail").ToString & ")")
-        noCareFailNode.ImageIndex = 13
-        noCareFailNode.SelectedImageIndex = 13
+        noCareFailNode.ImageIndex = SVToolMain.TreeIcon._13_RedCross
+        noCareFailNode.SelectedImageIndex = SVToolMain.TreeIcon._13_RedCross
         noCareFailNode.Tag = TreeInfo.ToolTipOnly("If your practice only provides full care you can set the SV tool to default all patients to full care in the settings", "")
 
 
