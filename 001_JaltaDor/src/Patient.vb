@@ -24,22 +24,18 @@ Public Class Patient
     ''' on to the caller, so no partly filled patient is returned.
     ''' </summary>
     Public Sub New(ByVal PatientRow As DataRow)
-        Try
-            Me._PatientKey = CType(PatientRow("PatientKey"), String)
-            Me._Surname = CType(PatientRow("Surname"), String)
-            Me._Forename = CType(PatientRow("Forename"), String)
-            Me._DateOfBirth = CType(PatientRow("DateOfBirth"), Date)
-            If Not IsDBNull(PatientRow("CHINumber")) Then
-                ' A CHI value that is not numeric is dropped, leaving CHINumber as "" so that
-                ' ToString leaves out the CHI part.
-                If IsNumeric(PatientRow("CHINumber")) Then
-                    Me._CHINumber = PatientRow("CHINumber").ToString
-                End If
+        Me._PatientKey = CType(PatientRow("PatientKey"), String)
+        Me._Surname = CType(PatientRow("Surname"), String)
+        Me._Forename = CType(PatientRow("Forename"), String)
+        Me._DateOfBirth = CType(PatientRow("DateOfBirth"), Date)
+        If Not IsDBNull(PatientRow("CHINumber")) Then
+            ' A CHI value that is not numeric is dropped, leaving CHINumber as "" so that
+            ' ToString leaves out the CHI part.
+            If IsNumeric(PatientRow("CHINumber")) Then
+                Me._CHINumber = PatientRow("CHINumber").ToString
             End If
-            Me._IsDeducted = CType(PatientRow("IsDeducted"), Boolean)
-        Catch ex As Exception
-            Throw
-        End Try
+        End If
+        Me._IsDeducted = CType(PatientRow("IsDeducted"), Boolean)
 
     End Sub
 
@@ -80,7 +76,7 @@ Public Class Patient
 
     Public Property IsDeducted() As Boolean
         Get
-            Return CType(_IsDeducted, Boolean)
+            Return _IsDeducted
         End Get
         Set(ByVal Value As Boolean)
             _IsDeducted = Value

@@ -1,8 +1,5 @@
 Imports System.Data.OleDb
 Imports System.ComponentModel
-Imports JaltaDor.ServiceItem
-Imports JaltaDor.ServiceSummary
-Imports JaltaDor.AuditTable
 
 
 
@@ -883,7 +880,7 @@ Partial Public Class SVToolMain
                     End If
 
                     ' this process must be after the excludeListSucces query.
-                    '20130122   get the clinicians for update later on.
+                    'get the clinicians for update later on.
                     If Step7 Then
                         Try
                             ' Clinician and data pump loads are optional; any failure is swallowed

@@ -171,13 +171,11 @@ Partial Public Class SVToolMain
         Dim endPoint As New Point(0, 26)
 
         Dim bottomGradientBrush As New _
-          Drawing2D.LinearGradientBrush(startPoint, endPoint, Color.FromArgb(CType(231, Byte), CType(234, Byte), CType(239, Byte)), Color.FromArgb(CType(197, Byte), CType(204, Byte), CType(216, Byte)))
+          Drawing2D.LinearGradientBrush(startPoint, endPoint, Color.FromArgb(231, 234, 239), Color.FromArgb(197, 204, 216))
 
-        Dim p As New Pen(bottomGradientBrush)
         Dim roundedPath As Drawing2D.GraphicsPath = CreateRoundedRectPath(e.ClipRectangle, 2)
         e.Graphics.FillPath(bottomGradientBrush, roundedPath)
         roundedPath.Dispose()
-        p.Dispose()
         bottomGradientBrush.Dispose()
 
     End Sub

@@ -1,7 +1,4 @@
-Imports JaltaDor.ServiceVisit_Functions
 Imports CrystalDecisions.CrystalReports.Engine
-Imports TalrivikFunctions.EfunctionsNET
-Imports JaltaDor.VVAI
 Imports CrystalDecisions.Shared
 
 Partial Public Class SVToolMain

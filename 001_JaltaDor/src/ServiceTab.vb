@@ -84,7 +84,7 @@ Public Class ServiceTab
     HideButton.Height = HidePanel.Height - 100
     HideButton.Left = 4
     ' Anchoring top and bottom keeps the 50-pixel gaps above and below as HidePanel resizes.
-    HideButton.Anchor = CType(AnchorStyles.Top Or AnchorStyles.Bottom, Global.System.Windows.Forms.AnchorStyles)
+    HideButton.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom
     treeToolTip.AutoPopDelay = 20000
     treeToolTip.InitialDelay = 5000
     treeToolTip.ReshowDelay = 1000
