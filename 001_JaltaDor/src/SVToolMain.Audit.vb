@@ -527,15 +527,15 @@ Partial Public Class SVToolMain
     Public Sub InitAudit(Optional ByVal service As String = "")
         'this  procedure starts the process.
         Dim TriggerResult As New DialogResult
-        Dim endDiff As Date
-        Dim startDiff As Date
+        Dim endYearEnd As Date
+        Dim startYearEnd As Date
         ' yearEnd maps each date to the end of its financial year; different results mean the
         ' range spans more than one year. The prompt appears only while the start picker is
         ' visible.
-        startDiff = yearEnd(DTPStart.Value)                                                                         'set start and end of dates to last day of the year so that we can compare the rear parts only
-        endDiff = yearEnd(DTPEnd.Value)
+        startYearEnd = yearEnd(DTPStart.Value)                                                                         'set start and end of dates to last day of the year so that we can compare the rear parts only
+        endYearEnd = yearEnd(DTPEnd.Value)
         Dim ValidRange As Boolean = True
-        If startDiff <> endDiff And DTPStart.Visible = True Then                                'if dates are different
+        If startYearEnd <> endYearEnd And DTPStart.Visible = True Then                                'if dates are different
             TriggerResult = MessageBox.Show("You have selected a date range which extends through more than one financial year." & vbNewLine & _
                 "Some services are based on the financial year in which the audit period ends, this" & vbNewLine & _
                 "can result in some unusual results when run though multiple finanical years." & vbNewLine & vbNewLine & _
@@ -717,15 +717,15 @@ Partial Public Class SVToolMain
         '   these are the readcode table, the scripts table and possibly and careValues table. It eventually runs the audit.
 
         Dim StepProgress As Decimal
-        Dim Step1 As Boolean
-        Dim Step2 As Boolean
-        Dim Step3 As Boolean
-        Dim patTable As DataTable
-        Dim Step4 As Boolean
-        Dim Step5 As Boolean
-        Dim Step6 As Boolean
-        Dim Step7 As Boolean
-        Dim Datapump As Boolean
+        Dim PatientsExists As Boolean
+        Dim PatientsPlusDeductedExists As Boolean
+        Dim ReadCodeEventExists As Boolean
+        Dim tablesSchema As DataTable
+        Dim CareValuesExists As Boolean
+        Dim PrescribedDrugExists As Boolean
+        Dim RepeatDatesExists As Boolean
+        Dim CliniciansExists As Boolean
+        Dim DataPumpLogExists As Boolean
         Dim ScreenExists As Boolean
 
 
@@ -756,15 +756,15 @@ Partial Public Class SVToolMain
 
             'Create a tabletouse and read in the patient data
 
-            Step1 = False                                                                                            'in this step we are populating the patient table.
-            Step2 = False                                                                                            'but we only want to popuate the patient table once.
-            Step3 = False
-            Step4 = False
+            PatientsExists = False
+            PatientsPlusDeductedExists = False
+            ReadCodeEventExists = False
+            CareValuesExists = False
             ScreenExists = False
-            Step5 = False
-            Step6 = False
-            Step7 = False
-            Datapump = False
+            PrescribedDrugExists = False
+            RepeatDatesExists = False
+            CliniciansExists = False
+            DataPumpLogExists = False
 
 
             'this code is to check if tables exist. we wont spend too much time on optimising this code beyond this point because the bulk of the processing
@@ -778,31 +778,30 @@ Partial Public Class SVToolMain
                 con.Open()
                 ' A restriction array holding only Nothing applies no filter, so every table the
                 ' provider reports is listed.
-                patTable = con.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing})
-                ' These flags record which tables exist, not which steps have run. A table missing
-                ' from this list leaves its flag False, and its step is later skipped without
-                ' raising an error.
-                For i As Integer = 0 To patTable.Rows.Count - 1                                                         'check if table exists
-                    Dim tableName As String = patTable.Rows(i).Item("TABLE_NAME")
+                tablesSchema = con.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing})
+                ' A table missing from this list leaves its flag False, and its step is later
+                ' skipped without raising an error.
+                For i As Integer = 0 To tablesSchema.Rows.Count - 1                                                         'check if table exists
+                    Dim tableName As String = tablesSchema.Rows(i).Item("TABLE_NAME")
                     Select Case tableName
                         Case "xv_Patients"
-                            Step1 = True
+                            PatientsExists = True
                         Case "xv_PatientsPlusDeducted"
-                            Step2 = True
+                            PatientsPlusDeductedExists = True
                         Case "xv_ReadCodeEvent"
-                            Step3 = True
+                            ReadCodeEventExists = True
                         Case "xv_CRValuesEvent"
-                            Step4 = True
+                            CareValuesExists = True
                         Case "xv_ScreeningEvent"
                             ScreenExists = True
                         Case "xv_PrescribedDrug"
-                            Step5 = True
+                            PrescribedDrugExists = True
                         Case "xv_RepeatDates"
-                            Step6 = True
+                            RepeatDatesExists = True
                         Case "xv_Clinician"
-                            Step7 = True
+                            CliniciansExists = True
                         Case "DataPumpRunLog"
-                            Datapump = True
+                            DataPumpLogExists = True
                     End Select
                 Next
             Catch ex As Exception
@@ -822,7 +821,7 @@ Partial Public Class SVToolMain
 
                 'is the database open????
                 'Check we can open the database and pupulate the readcodes according to the Trigger.....
-                If Step1 Then
+                If PatientsExists Then
                     'this is the primary filtering table - decisions about inclusion or exclusion of patients are made here.
                     'in effect if the readcode is not in here it is not returned as part of the audit....
                     If Me.QueryReadcodes.TriggerCount(1) > 0 Then
@@ -841,7 +840,7 @@ Partial Public Class SVToolMain
 
 
                 ' Groups 2 and 3 both depend on xv_PatientsPlusDeducted.
-                If Step2 Then
+                If PatientsPlusDeductedExists Then
                     If Me.QueryReadcodes.TriggerCount(2) > 0 Then
                         If Not poptriggers(Me.QueryReadcodes.GetTriggerWhere(2), RcData.Triggers, con, False) Then
                             Me.queryError = True
@@ -870,7 +869,7 @@ Partial Public Class SVToolMain
 
                         ' Reached only when PracticeSize is 0. Without xv_Patients, TotalPatients
                         ' keeps whatever value it held before this run.
-                        If Step1 Then
+                        If PatientsExists Then
                             TotalPatients = getPatientCount(con)
                         End If
                     Else
@@ -881,7 +880,7 @@ Partial Public Class SVToolMain
 
                     ' this process must be after the excludeListSucces query.
                     'get the clinicians for update later on.
-                    If Step7 Then
+                    If CliniciansExists Then
                         Try
                             ' Clinician and data pump loads are optional; any failure is swallowed
                             ' and the audit continues without them.
@@ -892,7 +891,7 @@ Partial Public Class SVToolMain
                         End Try
                     End If
 
-                    If Datapump Then
+                    If DataPumpLogExists Then
                         Try
                             Dim dbDpCommand As New OleDbCommand("SELECT LogID, EventDate, ClinicalSystem, Result FROM DataPumpRunLog", con)
                             Dim dbDpDataAdapter As New OleDbDataAdapter(dbDpCommand)
@@ -919,7 +918,7 @@ Partial Public Class SVToolMain
                     ' events all append to this same table, so clearing it after any of them would
                     ' drop that source's rows.
                     RcData.Tables("Readcodes").Clear()                                                                      'get the table ready to populate
-                    If Step3 Then                                                                                           'does the table exist
+                    If ReadCodeEventExists Then                                                                                           'does the table exist
                         If QueryReadcodes.ReadCodeCount() > 0 Then                                                          'is there anything to find
                             If Not PopCriteria(QueryReadcodes.GetWhere(), RcData.Readcodes, con, True) Then                 'populate the readcode table
                                 queryError = True
@@ -929,7 +928,7 @@ Partial Public Class SVToolMain
                     progressPercent += StepProgress
                     MainBackgroundWorker.ReportProgress(progressPercent)
                     'if the care string variable is empty then there is nothing to populate.
-                    If careString <> "" And Step4 Then                                                                      'does the table exist
+                    If careString <> "" And CareValuesExists Then                                                                      'does the table exist
                         SetStatusText("Populating criteria table with care values")
                         If Not PopCriteriaCV(careString, RcData.Readcodes, con, True) Then
                             queryError = True
@@ -950,7 +949,7 @@ Partial Public Class SVToolMain
                     End If
 
                     'this next block of code sorts the scripting...
-                    If ScriptOr <> "" And Step6 And Step5 Then
+                    If ScriptOr <> "" And RepeatDatesExists And PrescribedDrugExists Then
                         SetStatusText("Populating scripts table")
                         'if the dbSuccess variable is true then populate the script table. If the variable is false then
                         'there is at least one oder instance of script searching so we would expect to load the table but not get to this point unless there 

@@ -437,18 +437,18 @@ Partial Public Class SVToolMain
             Exit Sub
         End If
 
-        Dim keysused As Boolean = True
+        Dim useLocalDebug As Boolean = True
         ' Services in EnhancedServices debug the patient themselves. DebugPatientLocal is used
         ' only when none of them matches the tree's service name.
         For Each activeService As EnhancedService In EnhancedServices
             If activeService.ServiceName = patientInfo.ServiceName Then
                 activeService.DebugPatient(patientInfo.PatientKey)
-                keysused = False
+                useLocalDebug = False
                 Exit For
             End If
         Next
 
-        If keysused Then
+        If useLocalDebug Then
             DebugPatientLocal(patientInfo)
         End If
 

@@ -166,13 +166,11 @@ Partial Public Class SVToolMain
 
     Public Overridable Sub sendSubmission()
         popSubmit()
-        Dim Output As String
-        Dim BindNotes As String = createXML(True)
-        Output = ""
+        Dim submissionFile As String = createXML(True)
         Dim submissionemail As String = CHPlist.getEmail(CHP)
         Dim receipt() As String = Nothing
         If EnableReceiptEmail And ReceiptEmail <> "" Then receipt = New String() {ReceiptEmail}
-        sendEmail(submissionemail, "Monthly Submission", Output, BindNotes, receipt)
+        sendEmail(submissionemail, "Monthly Submission", "", submissionFile, receipt)
 
         Me.BringToFront()
     End Sub
@@ -495,11 +493,11 @@ Partial Public Class SVToolMain
     End Sub
 
     Public Shared Function GetWebMail() As String
-        Dim EmailFile As System.Uri
-        EmailFile = New System.Uri(mailSettingsUrl)
-        Dim File As New System.Net.WebClient
+        Dim mailSettingsUri As System.Uri
+        mailSettingsUri = New System.Uri(mailSettingsUrl)
+        Dim client As New System.Net.WebClient
         Try
-            File.DownloadFile(EmailFile, Application.StartupPath & "/EmailSettings.talrivik")
+            client.DownloadFile(mailSettingsUri, Application.StartupPath & "/EmailSettings.talrivik")
             Return Application.StartupPath & "/EmailSettings.talrivik"
         Catch ex As Exception
             If System.IO.File.Exists(Application.StartupPath & "/EmailSettings.talrivik") Then
@@ -946,12 +944,12 @@ Partial Public Class SVToolMain
                     If Not IsDBNull(SelectRows(row)("ClinicalSystem")) Then clinSys = SelectRows(row)("ClinicalSystem")
                     If Not IsDBNull(SelectRows(row)("Result")) Then result = SelectRows(row)("Result")
                     If LogRedim Then
-                        Dim NewArray As Array = DPLogArray
+                        Dim oldArray As Array = DPLogArray
                         Dim upperBounds As Integer = UBound(DPLogArray)
                         ReDim DPLogArray(UBound(DPLogArray) + 1, 3)
                         For Cnt1 As Integer = 0 To upperBounds
                             For Cnt2 As Integer = 0 To 3
-                                DPLogArray(Cnt1, Cnt2) = NewArray(Cnt1, Cnt2)
+                                DPLogArray(Cnt1, Cnt2) = oldArray(Cnt1, Cnt2)
                             Next
                         Next
                     Else

@@ -428,7 +428,7 @@ Public Class settings
     Private Sub ButtonCancel_Click(sender As Object, e As EventArgs) Handles ButtonCancel.Click
 
         'check for unsaved changes
-        Dim confirmExit As Boolean = False
+        Dim stayOpen As Boolean = False
         Dim checkboxChanges As Boolean = False
         For Each srv As SVToolMain.ServiceControls In SVToolMain.availableServices
             If Not srv.settingsChkBox.Checked = getOldState(srv.serviceName) Then
@@ -454,9 +454,9 @@ Public Class settings
             Not CheckBoxEMIS.Checked = SVToolMain.UseEMIS Then
 
 
-            ' confirmExit becomes True when the user answers No, which keeps the dialog open.
+            ' stayOpen becomes True when the user answers No.
             If MessageBox.Show("Are you sure you want to cancel changes?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
-                confirmExit = True
+                stayOpen = True
             End If
 
         End If
@@ -464,7 +464,7 @@ Public Class settings
         ' The service checkboxes belong to SVToolMain's service entries, so their ticks must be
         ' put back to the load-time state before closing. Otherwise the unsaved selection would
         ' remain on the shared controls.
-        If Not confirmExit Then
+        If Not stayOpen Then
             'reset audit controls to saved state
             For Each srv As SVToolMain.ServiceControls In SVToolMain.availableServices
                 srv.settingsChkBox.Checked = getOldState(srv.serviceName)
