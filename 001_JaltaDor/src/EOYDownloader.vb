@@ -94,7 +94,6 @@ Public Class EOYDownloader
 
                         If fvi.ProductVersion <> Nothing Then
                             Dim fVersionFromFile As Integer = CInt(fvi.ProductVersion.Replace(".", ""))
-                            Dim fi As New System.IO.FileInfo(Application.StartupPath & "\" & d_FileName)
                             If fVersionFromFile = d_VersionNumber Then d_downloaded = True
                         End If
 

@@ -324,7 +324,6 @@ Public MustInherit Class EnhancedService
                     pInfo.AllowDebug = True
                     pInfo.ToolTipTitle = LastName & ", " & FirstName
 
-                    Dim Readcd As String = AuditRow("Readcode")
                     SVToolMain.SetStatusText(_ServiceName & ": Auditing " & LastName & ", " & FirstName)
 
                     ' NoPatients turns False once any row's AuditPatient returns True, and it
@@ -841,12 +840,12 @@ Public MustInherit Class EnhancedService
         Return pReadcodes
     End Function
     Protected Function GetPatientsScripts(ByVal patientKey As String) As DataTable
-        Dim pReadcodes As DataTable = _MainDataSet.Tables("Scripts").Clone
+        Dim patientScripts As DataTable = _MainDataSet.Tables("Scripts").Clone
         Dim rows As DataRow() = _MainDataSet.Tables("Scripts").Select("PatientKey = '" & Replace(patientKey, "'", "''") & "'")
         For Each newrow In rows
-            pReadcodes.ImportRow(newrow)
+            patientScripts.ImportRow(newrow)
         Next
-        Return pReadcodes
+        Return patientScripts
     End Function
 #End Region
 
@@ -1048,7 +1047,6 @@ Public MustInherit Class EnhancedService
                 returnResult.ReadCode = row("ReadCode")
                 returnResult.ResultDate = PlainDate
                 returnResult.pass = True
-            Else
             End If
 
             debugCriteria.addEvent(row("ReadCode"), PlainDate, "", row("Source"), fail)
@@ -1078,7 +1076,6 @@ Public MustInherit Class EnhancedService
                         EndOfNumeric = True
                     ElseIf EndOfNumeric Then
                         Exit For
-                    Else
                     End If
                 Next
                 If IsNumeric(trimmed) Then
@@ -1110,7 +1107,6 @@ Public MustInherit Class EnhancedService
                         EndOfNumeric = True
                     ElseIf EndOfNumeric Then
                         Exit For
-                    Else
                     End If
                 Next
                 If IsNumeric(trimmed) Then

@@ -454,11 +454,7 @@ Partial Public Class SVToolMain
 
         debugViewed = False
         Dim PatientDebugWin As New PatientDebug()
-        Dim debugTable As DataTable
-
-        debugTable = RcData.Debug
-
-        PatientDebugWin.DebugTable = debugTable
+        PatientDebugWin.DebugTable = RcData.Debug
         PatientDebugWin.ShowDialog()
         ' Enabled so the same debug data can be reopened later from the menu.
         PatientDebuggerToolStripMenuItem.Enabled = True
@@ -615,11 +611,7 @@ Partial Public Class SVToolMain
 
     Private Sub PatientDebuggerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PatientDebuggerToolStripMenuItem.Click
         Dim PatientDebugWin As New PatientDebug()
-        Dim debugTable As DataTable
-
-        debugTable = RcData.Debug
-
-        PatientDebugWin.DebugTable = debugTable
+        PatientDebugWin.DebugTable = RcData.Debug
         PatientDebugWin.ShowDialog()
     End Sub
 

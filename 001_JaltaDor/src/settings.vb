@@ -302,8 +302,7 @@ Public Class settings
                 ' and a panel height of 74.
                 Dim top As Integer = 26
                 For Each extra As SVToolMain.ServiceControls.ExtraControl In srv.ExtraControls
-                    Dim chg As Integer = extra.addToPanel(pan, top)
-                    top += chg
+                    top += extra.addToPanel(pan, top)
                 Next
                 pan.Height = top + 4
             Else
@@ -354,18 +353,13 @@ Public Class settings
         Dim r As Regex = New Regex("\w+([-+.]\w+)*@\w+([-.]\w+)*\.\w+([-.]\w+)*")
 
         ' Match the regular expressions with the provided text.
-        Dim matchboth As Boolean = r.IsMatch(TxtBoxTestEmail.Text)
-
-        Dim srcMatch As Boolean = r.IsMatch(txtBoxEmail.Text)
-        Dim sendFailed As Boolean = False
-        Dim useDefaultMail As Boolean = False
-        Dim useOutlook As Boolean = False
+        Dim testAddressValid As Boolean = r.IsMatch(TxtBoxTestEmail.Text)
 
         Dim successMessage As String = "The test email was successfully sent, you should receive an email confirmation"
 
         ' Only the test address is checked. IsMatch finds the pattern anywhere in the text, so
         ' characters around an address-like part still pass.
-        If matchboth Then
+        If testAddressValid Then
             If SVToolMain.sendEmail(TxtBoxTestEmail.Text, "TalriVik SV Tool Test Email", SVToolMain.GetTestMailBody(Me), Me, New String() {}) Then
                 MessageBox.Show(successMessage, msg_title, MessageBoxButtons.OK)
                 ' Only a successful send sets this flag, and nothing here resets it.
@@ -412,7 +406,7 @@ Public Class settings
                 Return flag.state
             End If
         Next
-        Return Nothing
+        Return False
 
     End Function
 

@@ -283,7 +283,7 @@ Public Class hi_AlcoholUsers
         Dim Include As Boolean = False
 
         ' Get Readcodes
-        Dim RCtable As DataTable = GetPatientsReadcodes(DirectCast(pInfo, Patient).PatientKey) 'TalriVik Function 
+        Dim RCtable As DataTable = GetPatientsReadcodes(pInfo.PatientKey) 'TalriVik Function 
         Dim RCrows As DataRow() = RCtable.Select(readcodes.GetWhere("Cycle"), "StartDate DESC, ReadCode")
 
         Dim FollowUpNode As New TreeNode()
@@ -634,7 +634,6 @@ Public Class hi_AlcoholUsers
                     Dim CompletionReadCode As String = ""
                     If Not (IsDBNull(row("CompletionDate"))) Then CompletionDate = CDate(row("CompletionDate")).Date
                     If Not (IsDBNull(row("CompletionReadCode"))) Then CompletionReadCode = CStr(row("CompletionReadCode"))
-                    Dim active As Boolean = True
 
                     Dim patient As ServiceDebug.DebugPatient = e_PatientDebug.addPatient(patientKey, InitialESDate, initialCode, CompletionDate, CompletionReadCode)
 
@@ -778,7 +777,7 @@ Public Class hi_AlcoholUsers
         output.AddMoney("Budget", True)
         output.AddMoney("Annual Budget", CDbl(Budget))
         ' The budget comparison is added only when a budget is set.
-        If Budget <> 0 Then output.AddAnnualBudget(Payment * CDec(counts.pass.Value), Budget)
+        If Budget <> 0 Then output.AddAnnualBudget(Payment * counts.pass.Value, Budget)
 
         output.AddIcon("Patient Icons")
         output.AddIcon(SVToolMain.TreeIcon.CircleCrossRed, "Failed", "")
@@ -790,7 +789,7 @@ Public Class hi_AlcoholUsers
         output.AddIcon(SVToolMain.TreeIcon.Alert, "Failed", "")
 
         ' The financial summary uses active passes only.
-        SVToolMain.AddToFinancial(_MainDataSet, ServiceName, counts.pass.Value, Budget, Payment * CDec(counts.pass.Value))
+        SVToolMain.AddToFinancial(_MainDataSet, ServiceName, counts.pass.Value, Budget, Payment * counts.pass.Value)
 
     End Sub
 
@@ -826,7 +825,7 @@ Public Class hi_AlcoholUsers
                     Dim EndDate As Date
                     ' A plan dated after SearchEnd gets a window that ends before it, so it can
                     ' never link and never passes.
-                    If CDate(FirstManDate).AddMonths(12) > CDate(SearchEnd) Then
+                    If FirstManDate.AddMonths(12) > CDate(SearchEnd) Then
                         EndDate = CDate(SearchEnd)
                     Else
                         EndDate = CDate(FirstManDate).AddMonths(12)
