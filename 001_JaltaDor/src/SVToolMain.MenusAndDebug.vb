@@ -10,31 +10,27 @@ Partial Public Class SVToolMain
     ''' ServerSuffix.
     ''' </summary>
     Public Shared Function getSMTPserver() As String
-        Dim pathComponents() As String
-        Dim userName, area, smtpserver, num As String
-        Dim increment, firstchar, servipoint, position As Integer
+        Dim domain, smtpserver As String
+        Dim increment, lastIndex, backslashPos As Integer
 
         Dim p As System.Security.Principal.WindowsPrincipal
-        Dim i As System.Security.Principal.WindowsIdentity
 
         p = New System.Security.Principal.WindowsPrincipal(System.Security.Principal.WindowsIdentity.GetCurrent())
-        smtpserver = ""
 
-        servipoint = InStr(p.Identity.Name, "\")
+        backslashPos = InStr(p.Identity.Name, "\")
         ' The account name must contain a backslash; the part before it is taken as the domain.
-        area = Mid(p.Identity.Name, 1, servipoint - 1)
-        userName = Mid(p.Identity.Name, servipoint + 1, p.Identity.Name.Length)
+        domain = Mid(p.Identity.Name, 1, backslashPos - 1)
 
         smtpserver = "smtp.gp"
-        firstchar = area.Length
+        lastIndex = domain.Length
         ' A trailing digit is left out of the host name.
-        If IsNumeric(Mid(area, area.Length, 1)) Then
-            firstchar = area.Length - 1
+        If IsNumeric(Mid(domain, domain.Length, 1)) Then
+            lastIndex = domain.Length - 1
         End If
 
-        For increment = 1 To firstchar
-            If IsNumeric(Mid(area, increment, 1)) Then
-                smtpserver = smtpserver & Mid(area, increment, 1)
+        For increment = 1 To lastIndex
+            If IsNumeric(Mid(domain, increment, 1)) Then
+                smtpserver = smtpserver & Mid(domain, increment, 1)
             End If
         Next
         Return smtpserver & ServerSuffix
