@@ -356,7 +356,7 @@ Public Class hi_AntiCoagulation
                     Dim InitialDate As Date = BaseDate.Date             'the eariliset start date
                     Dim ReadCode As String = p.Item("Readcode")
 
-                    Dim EnhancedKey As String = p.Item("PatientKey")
+                    Dim patientKey As String = p.Item("PatientKey")
 
                     Dim failTooltip As String = ""
 
@@ -373,7 +373,7 @@ Public Class hi_AntiCoagulation
 
                     'patient node
                     Dim PatientNode As New TreeNode
-                    Dim nodeInfo As New TreeInfo(surname, firstname, dob, CHINumber, EnhancedKey, "Anti-Coagulation")
+                    Dim nodeInfo As New TreeInfo(surname, firstname, dob, CHINumber, patientKey, "Anti-Coagulation")
 
                     PatientNode.Tag = nodeInfo
 
@@ -390,7 +390,7 @@ Public Class hi_AntiCoagulation
                     Dim CurrentPatientReadcodes As DataTable = MainDataSet.Tables("ReadCodes").Clone
                     ' Copying only this patient's rows means every later Select on
                     ' CurrentPatientReadcodes sees just this patient.
-                    For Each r As DataRow In MainDataSet.Tables("ReadCodes").Select("patientkey = '" & EnhancedKey & "'")
+                    For Each r As DataRow In MainDataSet.Tables("ReadCodes").Select("patientkey = '" & patientKey & "'")
                         CurrentPatientReadcodes.ImportRow(r)
                     Next
 
@@ -565,7 +565,7 @@ Public Class hi_AntiCoagulation
                         '2. Prescription for warfarn in FY
                         'build script list
                         Dim CurrentPatientScripts As DataTable = MainDataSet.Tables("Scripts").Clone
-                        For Each r As DataRow In MainDataSet.Tables("Scripts").Select("PatientKey = '" & EnhancedKey & "'")
+                        For Each r As DataRow In MainDataSet.Tables("Scripts").Select("PatientKey = '" & patientKey & "'")
                             CurrentPatientScripts.ImportRow(r)
                         Next
 
@@ -664,7 +664,7 @@ Public Class hi_AntiCoagulation
                         ' counted.
                         Dim previousDomic As Date = Nothing
 
-                        Dim DomicasNode As New TreeNode("Domiciliary Visits")
+                        Dim domiciliaryNode As New TreeNode("Domiciliary Visits")
 
                         nodeReadcodes = CurrentPatientReadcodes.Select(ReadCodes.GetWhere("Domiciliary"), "StartDate DESC")
 
@@ -680,7 +680,7 @@ Public Class hi_AntiCoagulation
                                 'check that this isn;t the same visit entered twice
                                 If previousDomic = Nothing Then
                                     'if it is the first domicillary we've looped through then add it
-                                    SVToolMain.addNode(DomicasNode, SVToolMain.TreeIcon._12_GreenTick, currentDate.ToString("dd/MM/yyyy") & " - Phlebotomy Domiciliary Visit Done", "", "", Color.DarkGreen, Nothing)
+                                    SVToolMain.addNode(domiciliaryNode, SVToolMain.TreeIcon._12_GreenTick, currentDate.ToString("dd/MM/yyyy") & " - Phlebotomy Domiciliary Visit Done", "", "", Color.DarkGreen, Nothing)
                                     previousDomic = currentDate
                                     ' TotalDomic grows for every included patient, passing or
                                     ' failing. Visits add nothing to paymentTotal; the domiciliary
@@ -689,7 +689,7 @@ Public Class hi_AntiCoagulation
                                     DomicilaryCount += 1
                                 Else
                                     If currentDate <> previousDomic Then
-                                        SVToolMain.addNode(DomicasNode, SVToolMain.TreeIcon._12_GreenTick, currentDate.ToString("dd/MM/yyyy") & " - Phlebotomy Domiciliary Visit Done", "", "", Color.DarkGreen, Nothing)
+                                        SVToolMain.addNode(domiciliaryNode, SVToolMain.TreeIcon._12_GreenTick, currentDate.ToString("dd/MM/yyyy") & " - Phlebotomy Domiciliary Visit Done", "", "", Color.DarkGreen, Nothing)
                                         previousDomic = currentDate
                                         counts.Incriment("TotalDomic")
                                         DomicilaryCount += 1
@@ -700,7 +700,7 @@ Public Class hi_AntiCoagulation
 
                         p.Item("DomiciliaryVisits") = DomicilaryCount
 
-                        If DomicasNode.Nodes.Count > 0 Then PatientNode.Nodes.Add(DomicasNode)
+                        If domiciliaryNode.Nodes.Count > 0 Then PatientNode.Nodes.Add(domiciliaryNode)
 
                         p.Item("Points") = passCounter
 
@@ -999,7 +999,7 @@ Public Class hi_AntiCoagulation
                     'display all subsequently recorded read code, even if recorded after the audit end date
 
                     If nodeReadcodes.Length > 0 Then
-                        Dim passcounter As Boolean = False
+                        Dim startFound As Boolean = False
                         For Each r2 As DataRow In nodeReadcodes
 
                             Dim currentDate As DateTime = r2.Item("StartDate")
@@ -1008,10 +1008,10 @@ Public Class hi_AntiCoagulation
                             Dim note As String = ""
                             ' Every start code is listed, including those after AuditEnd. Only the
                             ' newest one on or before AuditEnd is noted as the entry used.
-                            If CurrentDateCompare <= SVToolMain.AuditEnd And passcounter = False Then
+                            If CurrentDateCompare <= SVToolMain.AuditEnd And startFound = False Then
                                 FoundStartDate = CurrentDateCompare
                                 note = "Most recent entry"
-                                passcounter = True
+                                startFound = True
                                 c1.passed = True
                             End If
 
@@ -1025,8 +1025,8 @@ Public Class hi_AntiCoagulation
                     nodeReadcodes = CurrentPatientReadcodes.Select(ReadCodes.GetWhere("Stopped"), "StartDate ASC")
                     If nodeReadcodes.Length > 0 Then
 
-                        Dim critPass As ServiceDebug.debugCriteria = p.newCriteria("Warfarin Treatment Stopped", ReadCodes.GetWhere("Stopped"))
-                        critPass.passed = True
+                        Dim stoppedCriteria As ServiceDebug.debugCriteria = p.newCriteria("Warfarin Treatment Stopped", ReadCodes.GetWhere("Stopped"))
+                        stoppedCriteria.passed = True
                         Dim passbool As Boolean = False
 
                         For Each r2 As DataRow In nodeReadcodes
@@ -1046,13 +1046,13 @@ Public Class hi_AntiCoagulation
                                         note = "Current Warfarin treatment stop date"
                                     Else
                                         note = "Warfarin treatment stopped before financial year start"
-                                        critPass.passed = False
+                                        stoppedCriteria.passed = False
                                     End If
 
                                 End If
 
                             End If
-                            critPass.addEvent(r2.Item("Readcode"), CurrentDateCompare, "", r2.Item("source"), note)
+                            stoppedCriteria.addEvent(r2.Item("Readcode"), CurrentDateCompare, "", r2.Item("source"), note)
                         Next
                     End If
 
