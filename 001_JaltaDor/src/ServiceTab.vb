@@ -152,18 +152,18 @@ Public Class ServiceTab
 
       If _ReportButtons.Count > 0 Then
         Dim left As Integer
-        Dim height As Integer
+        Dim buttonTop As Integer
         Dim count As Integer
         ' Buttons go two per row at left 16 and 144, in rows 26 pixels apart starting at top 18. A
         ' lone last button is centred at 80, since (260 - 100) / 2 = 80. With three buttons:
         ' (16,18), (144,18), (80,44), and the group height is 74.
         If _ReportButtons.Count > 1 Then
           left = 16
-          height = 18
+          buttonTop = 18
           count = 1
         Else
           left = 80
-          height = 18
+          buttonTop = 18
           count = 1
         End If
 
@@ -172,13 +172,13 @@ Public Class ServiceTab
           _button.Width = 100
           _button.Height = 23
           _button.Left = left
-          _button.Top = height
+          _button.Top = buttonTop
           count += 1
 
           If left = 16 Then
             left = 144
           Else
-            height += 26
+            buttonTop += 26
 
             ' count is one past the number placed, so equality here means exactly one button is
             ' left.
@@ -189,7 +189,7 @@ Public Class ServiceTab
             End If
           End If
         Next
-        ReportBtnGroup.Height = height + 4
+        ReportBtnGroup.Height = buttonTop + 4
         ReportBtnGroup.Width = 260
       Else
         ReportBtnGroup.Visible = False

@@ -59,7 +59,7 @@ Public Class outputDisplay
     ''' One row of the Legend box. Header rows carry GreyArrow as a placeholder icon.
     ''' </summary>
     Private Structure IconDisplay
-        Dim iconInt As TreeIcon
+        Dim icon As TreeIcon
         Dim text As String
         Dim title As Boolean
         Dim toolTip As String
@@ -294,7 +294,7 @@ Public Class outputDisplay
         Dim currentvalue As New IconDisplay
         currentvalue.text = text
         currentvalue.title = True
-        currentvalue.iconInt = (TreeIcon._00_GreyArrow)
+        currentvalue.icon = (TreeIcon._00_GreyArrow)
         currentvalue.toolTip = ""
         IconList.Add(currentvalue)
     End Sub
@@ -302,7 +302,7 @@ Public Class outputDisplay
     Public Sub AddIcon(ByVal imageIndex As TreeIcon, ByVal text As String, Optional ByVal toolTipText As String = "") 'add a line with an icon and tooltip
         Dim currentvalue As New IconDisplay
         currentvalue.text = text
-        currentvalue.iconInt = imageIndex
+        currentvalue.icon = imageIndex
         currentvalue.title = False
         currentvalue.toolTip = toolTipText
         IconList.Add(currentvalue)
@@ -718,7 +718,7 @@ Public Class outputDisplay
                     ' GreyArrow is the icon stored on header rows by the text-only AddIcon
                     ' overload. On a data row it means "no icon", so the text is shown in
                     ' italics without a picture.
-                    If result.iconInt = TreeIcon._00_GreyArrow Then
+                    If result.icon = TreeIcon._00_GreyArrow Then
                         Dim iconLabel As New Label
                         iconLabel.Parent = iconGroup
                         iconLabel.Top = currentY + 3
@@ -742,7 +742,7 @@ Public Class outputDisplay
                         iconImage.Height = 16
                         ' The enum value is used directly as an index into the tab's image
                         ' list, so each TreeIcon value must match an image position there.
-                        iconImage.Image = tab.getImageList().Images(CInt(result.iconInt))
+                        iconImage.Image = tab.getImageList().Images(CInt(result.icon))
                         Dim iconLabel As New Label
                         iconLabel.Parent = iconGroup
                         iconLabel.Top = currentY + 3

@@ -800,13 +800,13 @@ Public Class hi_AlcoholUsers
 
             ' Rows are sorted ascending, so same-day duplicates sit next to each other and only
             ' one plan per date is stored.
-            Dim LastCode As Date = Nothing
+            Dim lastDate As Date = Nothing
             For Each rcRow As DataRow In RCrows
                 Dim ManDate As Date = CDate(rcRow("StartDate")).Date
-                If ManDate <> LastCode Then
+                If ManDate <> lastDate Then
                     Result.AddPlan(ManDate, CStr(rcRow("ReadCode")), CStr(rcRow("Source")))
                 End If
-                LastCode = ManDate
+                lastDate = ManDate
             Next
 
             Dim EndSearch As Integer
@@ -828,19 +828,19 @@ Public Class hi_AlcoholUsers
                     If FirstManDate.AddMonths(12) > CDate(SearchEnd) Then
                         EndDate = CDate(SearchEnd)
                     Else
-                        EndDate = CDate(FirstManDate).AddMonths(12)
+                        EndDate = FirstManDate.AddMonths(12)
                     End If
 
-                    LastCode = Nothing
+                    lastDate = Nothing
                     Dim LinkedPlans As Integer = 0
                     If EndSearch <= RCrows.GetUpperBound(0) Then
-                        ' Seeding LastCode with the opening date stops further rows of that same
+                        ' Seeding lastDate with the opening date stops further rows of that same
                         ' day being counted as links.
-                        LastCode = FirstManDate
+                        lastDate = FirstManDate
                         For LinkCode As Integer = EndSearch To RCrows.GetUpperBound(0)
                             Dim LinkDate As Date = CDate(RCrows(LinkCode)("Startdate")).Date
-                            If LastCode <> LinkDate Then
-                                LastCode = LinkDate
+                            If lastDate <> LinkDate Then
+                                lastDate = LinkDate
                                 If LinkDate > FirstManDate AndAlso LinkDate <= EndDate Then LinkedPlans += 1
                             End If
                         Next
