@@ -102,11 +102,11 @@ Public Class CountObject
     End Sub
     Public Function clone() As CountObject
         ' Only the names are copied. Every counter in the clone starts at zero.
-        Dim found As New CountObject
+        Dim copy As New CountObject
 
         For Each c As CountItem In Me.CountList
-            found.Add(c.name)
+            copy.Add(c.name)
         Next
-        Return found
+        Return copy
     End Function
 End Class

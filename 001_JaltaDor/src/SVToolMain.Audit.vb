@@ -884,9 +884,9 @@ Partial Public Class SVToolMain
                         Try
                             ' Clinician and data pump loads are optional; any failure is swallowed
                             ' and the audit continues without them.
-                            Dim dbParticiapntsCommand As New OleDbCommand("select ClinicianCode as Code, ClinicianName as Name from xv_clinician", con)
-                            Dim dbParticipantsDataAdapter As New OleDbDataAdapter(dbParticiapntsCommand)
-                            dbParticipantsDataAdapter.Fill(RcData, "Clinicians")
+                            Dim cliniciansCommand As New OleDbCommand("select ClinicianCode as Code, ClinicianName as Name from xv_clinician", con)
+                            Dim cliniciansAdapter As New OleDbDataAdapter(cliniciansCommand)
+                            cliniciansAdapter.Fill(RcData, "Clinicians")
                         Catch ex As Exception
                         End Try
                     End If

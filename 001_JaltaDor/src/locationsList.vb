@@ -41,6 +41,6 @@ Public Class locationsList
         For Each st As CHPstructure In CHPListing
             If st.CHPName = name Then Return True
         Next
-        Return Nothing
+        Return False
     End Function
 End Class

@@ -29,9 +29,9 @@ Public Class sGpass
             Dim encounter As New NewGpass.Encounter
             Dim Patient As NewGpass.Patient = Nothing
             Gpass = CType(CreateObject("newgpass.Application"), NewGpass.IGPASSApplication)
-            Dim CHINumnum As Double = 0
-            If IsNumeric(CHINumber) Then CHINumnum = CDbl(CHINumber)
-            Dim PatientCollection As NewGpass.GenericCollection = Gpass.PatientsQuery2(Surname, Forename, CHINumnum, "", "", "", DateOfBirth, DateOfBirth, "")
+            Dim chiValue As Double = 0
+            If IsNumeric(CHINumber) Then chiValue = CDbl(CHINumber)
+            Dim PatientCollection As NewGpass.GenericCollection = Gpass.PatientsQuery2(Surname, Forename, chiValue, "", "", "", DateOfBirth, DateOfBirth, "")
 
             Try
                 If PatientCollection.Count = 1 Then

@@ -238,12 +238,12 @@ Public Class settings
         If SVToolMain.runStarted Then
             ' This label exists only when a run has started, and sits at the top-left of the
             ' server tab.
-            Dim oldPosLbl As New Label
-            oldPosLbl.Text = "These settings cannot be changed after the tool has been run"
-            oldPosLbl.Parent = TabPageServer
-            oldPosLbl.AutoSize = True
-            oldPosLbl.Left = 7
-            oldPosLbl.Top = 7
+            Dim lockedLabel As New Label
+            lockedLabel.Text = "These settings cannot be changed after the tool has been run"
+            lockedLabel.Parent = TabPageServer
+            lockedLabel.AutoSize = True
+            lockedLabel.Left = 7
+            lockedLabel.Top = 7
 
             LabelServices.Text = "These settings cannot be changed after the tool has been run"
             txtBoxServerName.Enabled = False

@@ -455,18 +455,18 @@ Public Class hi_AlcoholUsers
                 PatientRow("Criteria_Detox") = "Fail"
 
                 'Fail Message
-                Dim ED As String = "Must be recorded at least once during the episode of care which started on " &
+                Dim episodeDescription As String = "Must be recorded at least once during the episode of care which started on " &
                     InitialESDate.ToString("dd/MM/yyyy")
-                If CompletionDate <> Nothing Then ED = ED & " and ended on " & AuditEnd.ToString("dd/MM/yyyy")
+                If CompletionDate <> Nothing Then episodeDescription = episodeDescription & " and ended on " & AuditEnd.ToString("dd/MM/yyyy")
 
                 ' RCrows here holds Detox rows of any date, so Length 0 means the patient has
                 ' never had one recorded.
                 If RCrows.Length = 0 Then
-                    SVToolMain.addNode(FollowUpNode, SVToolMain.TreeIcon.Alert, "In-house Counselling / Detoxification - not recorded", "No result recorded ever." & vbNewLine & ED, "Counselling / Detoxification", Drawing.Color.Red, DetoxificationNode)
+                    SVToolMain.addNode(FollowUpNode, SVToolMain.TreeIcon.Alert, "In-house Counselling / Detoxification - not recorded", "No result recorded ever." & vbNewLine & episodeDescription, "Counselling / Detoxification", Drawing.Color.Red, DetoxificationNode)
                     SVToolMain.addToFails(_MainDataSet, "Alcohol Users", "In-house counselling / Detoxification", "In-house counselling / detoxification not recorded during the current episode of care. At least one item from this category must be recorded at least once during the episode of care. " &
                     "No result recorded ever.", PatientRow)
                 Else
-                    SVToolMain.addNode(FollowUpNode, SVToolMain.TreeIcon.Alert, "In-house Counselling / Detoxification - not recorded", "Last result recorded on " & LatestDetox.ToString("dd/MM/yyyy") & vbNewLine & ED, "Counselling / Detoxification", Drawing.Color.Red, DetoxificationNode)
+                    SVToolMain.addNode(FollowUpNode, SVToolMain.TreeIcon.Alert, "In-house Counselling / Detoxification - not recorded", "Last result recorded on " & LatestDetox.ToString("dd/MM/yyyy") & vbNewLine & episodeDescription, "Counselling / Detoxification", Drawing.Color.Red, DetoxificationNode)
                     SVToolMain.addToFails(_MainDataSet, "Alcohol Users", "In-house counselling / Detoxification", "In-house counselling / detoxification not recorded during the current episode of care. At least one item from this category must be recorded at least once during the episode of care. " &
                     "Last result recorded on " & LatestDetox.ToString("dd/MM/yyyy"), PatientRow)
                 End If
