@@ -400,23 +400,22 @@ Public Class settings
     ''' <returns></returns>
     ''' <remarks></remarks>
     Private Function getOldState(ByVal serviceName As String) As Boolean
-
-        For Each flag As auditFlag In auditFlags
-            If (flag.serviceName = serviceName) Then
-                Return flag.state
-            End If
-        Next
-        Return False
-
+        Return getOldFlag(serviceName).state
     End Function
 
-    Private Function getOldBudget(ByVal serviceName As String) As String
+    ''' <summary>
+    ''' The load-time entry of a service: its checkbox state and budget text. A service Load did
+    ''' not list gets an empty entry (unchecked, no budget text).
+    ''' </summary>
+    Private Function getOldFlag(ByVal serviceName As String) As auditFlag
+
         For Each flag As auditFlag In auditFlags
             If (flag.serviceName = serviceName) Then
-                Return flag.budgetText
+                Return flag
             End If
         Next
-        Return Nothing
+        Return New auditFlag
+
     End Function
 
     Private Sub ButtonCancel_Click(sender As Object, e As EventArgs) Handles ButtonCancel.Click
@@ -462,7 +461,7 @@ Public Class settings
             'reset audit controls to saved state
             For Each srv As SVToolMain.ServiceControls In SVToolMain.availableServices
                 srv.settingsChkBox.Checked = getOldState(srv.serviceName)
-                srv.budgetTxt.Text = getOldBudget(srv.serviceName)
+                srv.budgetTxt.Text = getOldFlag(srv.serviceName).budgetText
             Next
             Me.Close()
         End If
