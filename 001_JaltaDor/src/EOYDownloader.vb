@@ -81,8 +81,8 @@ Public Class EOYDownloader
                 Dim fVersion As String = System.Web.HttpUtility.UrlDecode(response.Headers.Item("EOY-Version"))
                 If IsNumeric(fVersion.Replace(".", "")) Then d_VersionNumber = CLng(fVersion.Replace(".", ""))
 
-                'Get filename
-                d_FileName = System.Web.HttpUtility.UrlDecode(response.Headers.Item("EOY-filename"))
+                'Get filename, its name alone, so the module is saved and run in the program's folder
+                d_FileName = System.IO.Path.GetFileName(Replace(System.Web.HttpUtility.UrlDecode(response.Headers.Item("EOY-filename")), "\", "/"))
 
                 If d_DownloadURL <> "" And fVersion <> "" And d_FileName <> "" Then
                     d_available = True
